@@ -1,0 +1,93 @@
+Public Class countries
+    Property Title As String
+    Property Value As Long
+    Property Value_percent As Double
+    Sub New(title As String, value As Long, value_percent As Double)
+        Me.Title = title
+        Me.Value = value
+        Me.Value_percent = value_percent
+    End Sub
+End Class
+Public Class downloads
+    Property Title As String
+    Property Value As Long
+    Property Value_percent As Double
+    Property Url As String
+    Sub New(title As String, value As Long, value_percent As Double, url As String)
+        Me.Title = title
+        Me.Value = value
+        Me.Value_percent = value_percent
+        Me.Url = url
+    End Sub
+End Class
+Public Class engagementActions
+    Property Title As String
+    Property Value As Long
+    Property Value_percent As Double
+    Sub New(title As String, value As Long, value_percent As Double)
+        Me.Title = title
+        Me.Value = value
+        Me.Value_percent = value_percent
+    End Sub
+End Class
+Public Class engagementTimes
+    Property Title As String
+    Property Value As Long
+    Property Value_percent As Double
+    Sub New(title As String, value As Long, value_percent As Double)
+        Me.Title = title
+        Me.Value = value
+        Me.Value_percent = value_percent
+    End Sub
+End Class
+Public Class entrance
+    Property Title As String
+    Property Value As Long
+    Property Value_percent As Double
+    Property Url As String
+    Sub New(title As String, value As Long, value_percent As Double, url As String)
+        Me.Title = title
+        Me.Value = value
+        Me.Value_percent = value_percent
+        Me.Url = url
+    End Sub
+End Class
+Public Class events
+    Private _url As String
+    Property Title As String
+    Property Value As Long
+    Property Value_percent As Double
+    ''' <summary>
+    ''' Exposed as a Double but held as text: each set formats with CStr and each get parses again
+    ''' with CDbl, both using the current culture.
+    ''' </summary>
+    Property Url As Double
+        Get
+            Return CDbl(_url)
+        End Get
+        Set(value As Double)
+            _url = CStr(value)
+        End Set
+    End Property
+    Sub New(title As String, value As Long, value_percent As Double, url As String)
+        Me.Title = title
+        Me.Value = value
+        Me.Value_percent = value_percent
+        ' The url text must parse as a number under the current culture, or CDbl throws
+        ' InvalidCastException; "12.5" converts, a page path does not.
+        Me.Url = CDbl(url)
+    End Sub
+End Class
+''' <summary>
+''' Unlike the other row kinds, exit pages carry no percentage share.
+''' </summary>
+Public Class exitPages
+    Property Title As String
+    Property Value As Long
+    Property Url As String
+    Sub New(title As String, value As Long, url As String)
+        Me.Title = title
+        Me.Value = value
+        Me.Url = url
+    End Sub
+End Class
