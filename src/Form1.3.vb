@@ -24,27 +24,27 @@ Partial Public Class Form1
     Friend WithEvents ᲀ As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ᲁ As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ᲂ As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ᲆ As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents startBtn As DevExpress.XtraEditors.SimpleButton
 
     Public Sub New()
         InitSkins()
-        ek()
+        InitializeComponent()
         InitSkinGallery()
         DisableGridEditing()
     End Sub
 
     Public Sub ThreadGetAllDataComplete() Handles func.ThreadGetAllDataComplete
-        If mj.InvokeRequired Then
-            Dim d As New SetTextCallback(AddressOf ᶫ)
+        If ComboBox1.InvokeRequired Then
+            Dim d As New SetTextCallback(AddressOf ThreadGetAllDataComplete)
             Me.Invoke(d, New Object() {Me.Text})
         Else
-            mj.Enabled = True
-            ᱛ.Enabled = True
-            ᲆ.Enabled = True
-            ᰉ.Enabled = False
-            ᱯ.EditValue = 100
+            ComboBox1.Enabled = True
+            sitesCb.Enabled = True
+            startBtn.Enabled = True
+            stopReportBtn.Enabled = False
+            progressLine.EditValue = 100
             stopAllFlag = False
-            ᱯ.Caption = fk(2) & ᱛ.SelectedItem & fk("#Īȡ") & mj.SelectedItem & fk("#īȡ")
+            progressLine.Caption = clicky.Decode(2) & sitesCb.SelectedItem & clicky.Decode("#Īȡ") & ComboBox1.SelectedItem & clicky.Decode("#īȡ")
         End If
     End Sub
 
@@ -55,176 +55,176 @@ Partial Public Class Form1
     Public Sub ThreadBasicDataComplete() Handles func.ThreadBasicDataComplete
         Progress()
         basicDataBtnProcess()
-        ᱝ.Enabled = True
+        refreshBtn.Enabled = True
     End Sub
 
     Public Sub ThreadVisitorListComplete() Handles func.ThreadVisitorListComplete
         Progress()
-        lb.Enabled = True
+        visitorBtn.Enabled = True
     End Sub
 
     Public Sub ThreadActionListComplete() Handles func.ThreadActionListComplete
         Progress()
-        lc.Enabled = True
+        actionBtn.Enabled = True
     End Sub
 
     Public Sub ThreadTrafficSourceListComplete() Handles func.ThreadTrafficSourceListComplete
         Progress()
-        ld.Enabled = True
+        trafficSourcesBtn.Enabled = True
     End Sub
 
     Public Sub ThreadEngagementActionsListComplete() Handles func.ThreadEngagementActionsListComplete
         Progress()
-        le.Enabled = True
+        engagementActionsBtn.Enabled = True
     End Sub
 
     Public Sub ThreadEngagementTimesListComplete() Handles func.ThreadEngagementTimesListComplete
         Progress()
-        lf.Enabled = True
+        engagementTimeBtn.Enabled = True
     End Sub
 
     Public Sub ThreadPagesListComplete() Handles func.ThreadPagesListComplete
         Progress()
-        lg.Enabled = True
+        pagesBtn.Enabled = True
     End Sub
 
     Public Sub ThreadEntranceListComplete() Handles func.ThreadEntranceListComplete
         Progress()
-        lh.Enabled = True
+        entranceBtn.Enabled = True
     End Sub
 
     Public Sub ThreadExitPagesListComplete() Handles func.ThreadExitPagesListComplete
         Progress()
-        li.Enabled = True
+        exitBtn.Enabled = True
     End Sub
 
     Public Sub ThreadDownloadsListComplete() Handles func.ThreadDownloadsListComplete
         Progress()
-        lj.Enabled = True
+        downloadBtn.Enabled = True
     End Sub
 
     Public Sub ThreadEventsListComplete() Handles func.ThreadEventsListComplete
         Progress()
-        lk.Enabled = True
+        eventsBtn.Enabled = True
     End Sub
 
     Public Sub ThreadVideoListComplete() Handles func.ThreadVideoListComplete
         Progress()
-        ll.Enabled = True
+        videoBtn.Enabled = True
     End Sub
 
     Public Sub ThreadReferrersListComplete() Handles func.ThreadReferrersListComplete
         Progress()
-        lm.Enabled = True
+        referrerBtn.Enabled = True
     End Sub
 
     Public Sub ThreadReferingDomainsListComplete() Handles func.ThreadReferingDomainsListComplete
         Progress()
-        ln.Enabled = True
+        referringDomainBtn.Enabled = True
     End Sub
 
     Public Sub ThreadOutbondLinksListComplete() Handles func.ThreadOutbondLinksListComplete
         Progress()
-        lo.Enabled = True
+        outboundLinksBtn.Enabled = True
     End Sub
 
     Public Sub ThreadSearchesListComplete() Handles func.ThreadSearchesListComplete
         Progress()
-        lp.Enabled = True
+        searchesBtn.Enabled = True
     End Sub
 
     Public Sub ThreadKeywordsListComplete() Handles func.ThreadKeywordsListComplete
         Progress()
-        lq.Enabled = True
+        keywordsBtn.Enabled = True
     End Sub
 
     Public Sub ThreadSearchesEngineListComplete() Handles func.ThreadSearchesEngineListComplete
         Progress()
-        lr.Enabled = True
+        searchEnginesBtn.Enabled = True
     End Sub
 
     Public Sub ThreadGoalsListComplete() Handles func.ThreadGoalsListComplete
         Progress()
-        ᲀ.Enabled = True
+        goalsBtn.Enabled = True
     End Sub
 
     Public Sub ThreadSplitTestsListComplete() Handles func.ThreadSplitTestsListComplete
         Progress()
-        ᲁ.Enabled = True
+        splitTestBtn.Enabled = True
     End Sub
 
     Public Sub ThreadCampaignsListComplete() Handles func.ThreadCampaignsListComplete
         Progress()
-        ᲂ.Enabled = True
+        campaignBtn.Enabled = True
     End Sub
 
     Public Sub ThreadTweetsListComplete() Handles func.ThreadTweetsListComplete
         Progress()
-        ly.Enabled = True
+        tweetsBtn.Enabled = True
     End Sub
 
     Public Sub ThreadCountriesListComplete() Handles func.ThreadCountriesListComplete
         Progress()
-        lz.Enabled = True
+        countriesBtn.Enabled = True
     End Sub
 
     Public Sub ThreadRegionsListComplete() Handles func.ThreadRegionsListComplete
         Progress()
-        ᱍ.Enabled = True
+        regionsBtn.Enabled = True
     End Sub
 
     Public Sub ThreadCitiesListComplete() Handles func.ThreadCitiesListComplete
         Progress()
-        ᱎ.Enabled = True
+        citiesBtn.Enabled = True
     End Sub
 
     Public Sub ThreadLanguagesListComplete() Handles func.ThreadLanguagesListComplete
         Progress()
-        ᱏ.Enabled = True
+        languageBtn.Enabled = True
     End Sub
 
     Public Sub ThreadOrganizationsListComplete() Handles func.ThreadOrganizationsListComplete
         Progress()
-        ma.Enabled = True
+        organizationsBtn.Enabled = True
     End Sub
 
     Public Sub ThreadHostnamesListComplete() Handles func.ThreadHostnamesListComplete
         Progress()
-        mb.Enabled = True
+        hostnamesBtn.Enabled = True
     End Sub
 
     Public Sub ThreadWebBrowsersListComplete() Handles func.ThreadWebBrowsersListComplete
         Progress()
-        mc.Enabled = True
+        webBrowserBtn.Enabled = True
     End Sub
 
     Public Sub ThreadOperatingSystemsListComplete() Handles func.ThreadOperatingSystemsListComplete
         Progress()
-        md.Enabled = True
+        operatingsystemBtn.Enabled = True
     End Sub
 
     Public Sub ThreadHardwareListComplete() Handles func.ThreadHardwareListComplete
         Progress()
-        [me].Enabled = True
+        hardwareBtn.Enabled = True
     End Sub
 
     Public Sub ThreadScreenResolutionsListComplete() Handles func.ThreadScreenResolutionsListComplete
         Progress()
-        mf.Enabled = True
+        screenResolutionBtn.Enabled = True
     End Sub
 
     Public Sub InitSkins()
         SkinManager.EnableFormSkins()
         DevExpress.UserSkins.BonusSkins.Register()
-        DevExpress.LookAndFeel.UserLookAndFeel.Default.SetSkinStyle(fk(2))
+        DevExpress.LookAndFeel.UserLookAndFeel.Default.SetSkinStyle(clicky.Decode(2))
     End Sub
 
     Private Sub InitSkinGallery()
-        SkinHelper.InitSkinGallery(ᰖ, True)
+        SkinHelper.InitSkinGallery(galleryItem, True)
     End Sub
 
     Private Sub DisableGridEditing()
-        ᰆ.OptionsBehavior.Editable = False
+        viewList.OptionsBehavior.Editable = False
     End Sub
 
     Private Sub Form1_Shown(sender As Object, e As EventArgs) Handles Me.Shown
@@ -235,229 +235,229 @@ Partial Public Class Form1
         DevExpress.Data.CurrencyDataController.DisableThreadingProblemsDetection = True
     End Sub
 
-    Private Sub AboutItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ᰋ.ItemClick
+    Private Sub AboutItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles iAbout.ItemClick
         My.Forms.about.ShowDialog()
     End Sub
 
-    Private Sub VisitorsItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles lb.ItemClick
-        ᱟ.Hide()
+    Private Sub VisitorsItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles visitorBtn.ItemClick
+        basic_panel.Hide()
         resetAllBtn()
-        lb.Down = True
-        ᰅ.DataSource = Nothing
-        ᰆ.Columns.Clear()
-        ᰅ.DataSource = clicky.gridVisitorList
-        ᰆ.Columns(1).Caption = fk(
+        visitorBtn.Down = True
+        rsView.DataSource = Nothing
+        viewList.Columns.Clear()
+        rsView.DataSource = clicky.gridVisitorList
+        viewList.Columns(1).Caption = clicky.Decode(
             "#,##0#,#0#,####Īȡ")
-        ᰆ.Columns(3).Caption = fk("XŤɾͨѤԧِݬࡷ४੶୲")
-        ᰆ.Columns(4).Caption = fk(
+        viewList.Columns(3).Caption = clicky.Decode("XŤɾͨѤԧِݬࡷ४੶୲")
+        viewList.Columns(4).Caption = clicky.Decode(
             "#,##0#,#0#,####")
-        ᰆ.Columns(5).Caption = fk(
+        viewList.Columns(5).Caption = clicky.Decode(
             "#,##0#,#0#,####")
-        ᰆ.Columns(6).Caption = fk(
+        viewList.Columns(6).Caption = clicky.Decode(
             "#,##0#,#0#,####")
-        ᰆ.Columns(7).Caption = fk(
+        viewList.Columns(7).Caption = clicky.Decode(
             "#,##0#,#0#,####&###%")
     End Sub
 
     Sub visitorBtnProcess()
-        If ᰅ.InvokeRequired Then
-            Dim d As New SetTextCallback(AddressOf ᶭ)
+        If rsView.InvokeRequired Then
+            Dim d As New SetTextCallback(AddressOf visitorBtnProcess)
             Me.Invoke(d, New Object() {Me.Text})
         Else
-            ᰅ.DataSource = Nothing
-            ᰆ.Columns.Clear()
+            rsView.DataSource = Nothing
+            viewList.Columns.Clear()
         End If
 
-        If ᰅ.InvokeRequired Then
-            Dim d As New SetTextCallback(AddressOf ᶯ)
+        If rsView.InvokeRequired Then
+            Dim d As New SetTextCallback(AddressOf visitorBtnProcess)
             Me.Invoke(d, New Object() {Me.Text})
         Else
-            ᰅ.DataSource = clicky.gridVisitorList
+            rsView.DataSource = clicky.gridVisitorList
         End If
-        If ᱟ.InvokeRequired Then
-            Dim d As New SetTextCallback(AddressOf ᶱ)
+        If basic_panel.InvokeRequired Then
+            Dim d As New SetTextCallback(AddressOf visitorBtnProcess)
             Me.Invoke(d, New Object() {Me.Text})
         Else
-            ᱟ.Hide()
+            basic_panel.Hide()
         End If
     End Sub
 
-    Private Sub ActionsItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles lc.ItemClick
+    Private Sub ActionsItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles actionBtn.ItemClick
         resetAllBtn()
-        lc.Down = True
-        ᰅ.DataSource = Nothing
-        ᰆ.Columns.Clear()
-        ᰅ.DataSource = clicky.gridActionList
-        ᰆ.Columns(1).Caption = fk(
+        actionBtn.Down = True
+        rsView.DataSource = Nothing
+        viewList.Columns.Clear()
+        rsView.DataSource = clicky.gridActionList
+        viewList.Columns(1).Caption = clicky.Decode(
             "#,##0#,#0#,####")
-        ᰆ.Columns(2).Caption = fk(
+        viewList.Columns(2).Caption = clicky.Decode(
             "#,##0#,#0#,####")
-        ᰆ.Columns(3).Caption = fk(
+        viewList.Columns(3).Caption = clicky.Decode(
             "#,##0#,#0#,####&###%")
     End Sub
 
     Sub actionBtnProcess()
-        If ᰅ.InvokeRequired Then
-            Dim d As New SetTextCallback(AddressOf ᶳ)
+        If rsView.InvokeRequired Then
+            Dim d As New SetTextCallback(AddressOf actionBtnProcess)
             Me.Invoke(d, New Object() {Me.Text})
         Else
-            ᰅ.DataSource = Nothing
-            ᰆ.Columns.Clear()
-            ᰅ.DataSource = clicky.gridActionList
+            rsView.DataSource = Nothing
+            viewList.Columns.Clear()
+            rsView.DataSource = clicky.gridActionList
         End If
     End Sub
 
-    Private Sub TrafficSourcesItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ld.ItemClick
+    Private Sub TrafficSourcesItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles trafficSourcesBtn.ItemClick
         resetAllBtn()
-        lc.Down = False
-        ld.Down = True
-        ᰅ.DataSource = Nothing
-        ᰆ.Columns.Clear()
-        ᰅ.DataSource = clicky.gridTrafficSourceList
-        ᰆ.Columns(2).Caption = fk(
+        actionBtn.Down = False
+        trafficSourcesBtn.Down = True
+        rsView.DataSource = Nothing
+        viewList.Columns.Clear()
+        rsView.DataSource = clicky.gridTrafficSourceList
+        viewList.Columns(2).Caption = clicky.Decode(
             "#,##0#,#0#,####&###%")
     End Sub
 
     Sub trafficSourcesBtnProcess()
-        If ᰅ.InvokeRequired Then
-            Dim d As New SetTextCallback(AddressOf ᶵ)
+        If rsView.InvokeRequired Then
+            Dim d As New SetTextCallback(AddressOf trafficSourcesBtnProcess)
             Me.Invoke(d, New Object() {Me.Text})
         Else
-            ᰅ.DataSource = Nothing
-            ᰆ.Columns.Clear()
-            ᰅ.DataSource = clicky.gridTrafficSourceList
+            rsView.DataSource = Nothing
+            viewList.Columns.Clear()
+            rsView.DataSource = clicky.gridTrafficSourceList
         End If
     End Sub
 
-    Private Sub EngagementActionsItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles le.ItemClick
+    Private Sub EngagementActionsItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles engagementActionsBtn.ItemClick
         resetAllBtn()
-        le.Down = True
-        ᰅ.DataSource = Nothing
-        ᰆ.Columns.Clear()
-        ᰅ.DataSource = clicky.gridEngagementActionsList
-        ᰆ.Columns(2).Caption = fk(
+        engagementActionsBtn.Down = True
+        rsView.DataSource = Nothing
+        viewList.Columns.Clear()
+        rsView.DataSource = clicky.gridEngagementActionsList
+        viewList.Columns(2).Caption = clicky.Decode(
             "#,##0#,#0#,####&###%")
     End Sub
 
     Sub engagementActionsBtnProcess()
-        If ᰅ.InvokeRequired Then
-            Dim d As New SetTextCallback(AddressOf ᶷ)
+        If rsView.InvokeRequired Then
+            Dim d As New SetTextCallback(AddressOf engagementActionsBtnProcess)
             Me.Invoke(d, New Object() {Me.Text})
         Else
-            ᰅ.DataSource = Nothing
-            ᰆ.Columns.Clear()
-            ᰅ.DataSource = clicky.gridEngagementActionsList
+            rsView.DataSource = Nothing
+            viewList.Columns.Clear()
+            rsView.DataSource = clicky.gridEngagementActionsList
         End If
     End Sub
 
-    Private Sub EngagementTimesItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles lf.ItemClick
+    Private Sub EngagementTimesItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles engagementTimeBtn.ItemClick
         resetAllBtn()
-        lf.Down = True
-        ᰅ.DataSource = Nothing
-        ᰆ.Columns.Clear()
-        ᰅ.DataSource = clicky.gridEngagementTimesList
-        ᰆ.Columns(2).Caption = fk(
+        engagementTimeBtn.Down = True
+        rsView.DataSource = Nothing
+        viewList.Columns.Clear()
+        rsView.DataSource = clicky.gridEngagementTimesList
+        viewList.Columns(2).Caption = clicky.Decode(
             "#,##0#,#0#,####&###%")
     End Sub
 
     Sub engagementTimeBtnProcess()
-        If ᰅ.InvokeRequired Then
-            Dim d As New SetTextCallback(AddressOf ᶹ)
+        If rsView.InvokeRequired Then
+            Dim d As New SetTextCallback(AddressOf engagementTimeBtnProcess)
             Me.Invoke(d, New Object() {Me.Text})
         Else
-            ᰅ.DataSource = Nothing
-            ᰆ.Columns.Clear()
-            ᰅ.DataSource = clicky.gridEngagementTimesList
+            rsView.DataSource = Nothing
+            viewList.Columns.Clear()
+            rsView.DataSource = clicky.gridEngagementTimesList
         End If
     End Sub
 
-    Private Sub HardwareItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles [me].ItemClick
+    Private Sub HardwareItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles hardwareBtn.ItemClick
         resetAllBtn()
-        [me].Down = True
-        ᰅ.DataSource = Nothing
-        ᰆ.Columns.Clear()
-        ᰅ.DataSource = clicky.gridHardwareList
-        ᰆ.Columns(2).Caption = fk(
+        hardwareBtn.Down = True
+        rsView.DataSource = Nothing
+        viewList.Columns.Clear()
+        rsView.DataSource = clicky.gridHardwareList
+        viewList.Columns(2).Caption = clicky.Decode(
             "#,##0#,#0#,####&###%")
     End Sub
 
     Sub hardwareBtnProcess()
-        If ᰅ.InvokeRequired Then
-            Dim d As New SetTextCallback(AddressOf ᶻ)
+        If rsView.InvokeRequired Then
+            Dim d As New SetTextCallback(AddressOf hardwareBtnProcess)
             Me.Invoke(d, New Object() {Me.Text})
         Else
-            ᰅ.DataSource = Nothing
-            ᰆ.Columns.Clear()
-            ᰅ.DataSource = clicky.gridHardwareList
+            rsView.DataSource = Nothing
+            viewList.Columns.Clear()
+            rsView.DataSource = clicky.gridHardwareList
         End If
     End Sub
 
-    Private Sub TimeCombo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles mj.SelectedIndexChanged
-        clicky.seltime = CShort(mj.SelectedIndex)
+    Private Sub TimeCombo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
+        clicky.seltime = CShort(ComboBox1.SelectedIndex)
     End Sub
 
-    Private Sub ReferrersItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles lm.ItemClick
+    Private Sub ReferrersItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles referrerBtn.ItemClick
         resetAllBtn()
-        lm.Down = True
-        ᰅ.DataSource = Nothing
-        ᰆ.Columns.Clear()
-        ᰅ.DataSource = clicky.gridReferrersList
-        ᰆ.Columns(2).Caption = fk(
+        referrerBtn.Down = True
+        rsView.DataSource = Nothing
+        viewList.Columns.Clear()
+        rsView.DataSource = clicky.gridReferrersList
+        viewList.Columns(2).Caption = clicky.Decode(
             "#,##0#,#0#,####&###%")
-        ᰆ.Columns(3).Caption = fk("VŐɍ")
+        viewList.Columns(3).Caption = clicky.Decode("VŐɍ")
     End Sub
 
     Sub referrerBtnProcess()
-        If ᰅ.InvokeRequired Then
-            Dim d As New SetTextCallback(AddressOf ᶽ)
+        If rsView.InvokeRequired Then
+            Dim d As New SetTextCallback(AddressOf referrerBtnProcess)
             Me.Invoke(d, New Object() {Me.Text})
         Else
-            ᰅ.DataSource = Nothing
-            ᰆ.Columns.Clear()
-            ᰅ.DataSource = clicky.gridReferrersList
+            rsView.DataSource = Nothing
+            viewList.Columns.Clear()
+            rsView.DataSource = clicky.gridReferrersList
         End If
     End Sub
 
-    Private Sub ReferringDomainsItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ln.ItemClick
+    Private Sub ReferringDomainsItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles referringDomainBtn.ItemClick
         resetAllBtn()
-        ln.Down = True
-        ᰅ.DataSource = Nothing
-        ᰆ.Columns.Clear()
-        ᰅ.DataSource = clicky.gridReferingDomainsList
-        ᰆ.Columns(2).Caption = fk(
+        referringDomainBtn.Down = True
+        rsView.DataSource = Nothing
+        viewList.Columns.Clear()
+        rsView.DataSource = clicky.gridReferingDomainsList
+        viewList.Columns(2).Caption = clicky.Decode(
             "#,##0#,#0#,####&###%")
     End Sub
 
     Sub referringDomainBtnProcess()
-        If ᰅ.InvokeRequired Then
-            Dim d As New SetTextCallback(AddressOf ᶿ)
+        If rsView.InvokeRequired Then
+            Dim d As New SetTextCallback(AddressOf referringDomainBtnProcess)
             Me.Invoke(d, New Object() {Me.Text})
         Else
-            ᰅ.DataSource = Nothing
-            ᰆ.Columns.Clear()
-            ᰅ.DataSource = clicky.gridReferingDomainsList
+            rsView.DataSource = Nothing
+            viewList.Columns.Clear()
+            rsView.DataSource = clicky.gridReferingDomainsList
         End If
     End Sub
 
-    Private Sub OutboundLinksItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles lo.ItemClick
+    Private Sub OutboundLinksItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles outboundLinksBtn.ItemClick
         resetAllBtn()
-        lo.Down = True
-        ᰅ.DataSource = Nothing
-        ᰆ.Columns.Clear()
-        ᰅ.DataSource = clicky.gridOutbondLinksList
-        ᰆ.Columns(2).Caption = fk(
+        outboundLinksBtn.Down = True
+        rsView.DataSource = Nothing
+        viewList.Columns.Clear()
+        rsView.DataSource = clicky.gridOutbondLinksList
+        viewList.Columns(2).Caption = clicky.Decode(
             "#,##0#,#0#,####&###%")
-        ᰆ.Columns(3).Caption = fk("VŐɍ")
+        viewList.Columns(3).Caption = clicky.Decode("VŐɍ")
     End Sub
 
     Sub outboundLinksBtnProcess()
-        If ᰅ.InvokeRequired Then
-            Dim d As New SetTextCallback(AddressOf el)
+        If rsView.InvokeRequired Then
+            Dim d As New SetTextCallback(AddressOf outboundLinksBtnProcess)
             Me.Invoke(d, New Object() {Me.Text})
         Else
-            ᰅ.DataSource = Nothing
-            ᰆ.Columns.Clear()
-            ᰅ.DataSource = clicky.gridOutbondLinksList
+            rsView.DataSource = Nothing
+            viewList.Columns.Clear()
+            rsView.DataSource = clicky.gridOutbondLinksList
         End If
     End Sub
 End Class

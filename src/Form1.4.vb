@@ -25,9 +25,9 @@ Partial Public Class Form1
     Friend WithEvents campaignBtn As DevExpress.XtraBars.BarButtonItem
 
 #Region "Pages"
-    Private Sub PagesEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles pages.ItemClick
+    Private Sub PagesEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles pagesBtn.ItemClick
         resetAllBtn()
-        pages.Down = True
+        pagesBtn.Down = True
         rsView.DataSource = Nothing
         viewList.Columns.Clear()
         rsView.DataSource = clicky.gridPagesList
@@ -554,7 +554,7 @@ Partial Public Class Form1
         Else
             resetAllBtn()
             refreshBtn.Down = True
-            changeVisiblity.Enabled = False
+            clickExportSelectedBtn.Enabled = False
             basic_panel.Show()
             visitNow_value.Text = clicky.visitors_online
             visits_value.Text = clicky.visitors

@@ -56,12 +56,12 @@ Partial Public Class Form1
         splitTestBtn.Enabled = False
         trafficSourcesBtn.Enabled = False
 
-        BasicDataBtn.Enabled = False
+        refreshBtn.Enabled = False
         screenresolutionBtn.Enabled = False
         operatingsystemBtn.Enabled = False
-        WebBrowsersBtn.Enabled = False
+        webBrowserBtn.Enabled = False
         Hostnamesbtn.Enabled = False
-        organizatiobBtn.Enabled = False
+        organizationsBtn.Enabled = False
         languageBtn.Enabled = False
         regionsBtn.Enabled = False
         citiesBtn.Enabled = False
@@ -82,7 +82,7 @@ Partial Public Class Form1
     End Sub
     Sub resetAllBtn()
         clickExportSelectedBtn.Enabled = True
-        actionsPanel.Hide()
+        basic_panel.Hide()
 
 
         GoalsBtn.Down = False
@@ -100,12 +100,12 @@ Partial Public Class Form1
         splitTestBtn.Down = False
         trafficSourcesBtn.Down = False
 
-        BasicDataBtn.Down = False
+        refreshBtn.Down = False
         screenresolutionBtn.Down = False
         operatingsystemBtn.Down = False
-        WebBrowsersBtn.Down = False
+        webBrowserBtn.Down = False
         Hostnamesbtn.Down = False
-        organizatiobBtn.Down = False
+        organizationsBtn.Down = False
         languageBtn.Down = False
         regionsBtn.Down = False
         citiesBtn.Down = False
@@ -125,7 +125,7 @@ Partial Public Class Form1
 
     End Sub
     Public Sub Progress()
-        If actionsPanel.InvokeRequired Then
+        If basic_panel.InvokeRequired Then
             Dim d As New SetTextCallback(AddressOf Progress)
             Invoke(d, New Object() {Me.Text})
         Else
@@ -157,12 +157,12 @@ Partial Public Class Form1
         Dim locationFile As String
         locationFile = savingFD.FileName
         If savingFD.FilterIndex = 1 Then
-            baseGrid.ExportToXls(locationFile)
+            rsView.ExportToXls(locationFile)
 
         ElseIf savingFD.FilterIndex = 2 Then
-            baseGrid.ExportToXlsx(locationFile)
+            rsView.ExportToXlsx(locationFile)
         ElseIf savingFD.FilterIndex = 3 Then
-            baseGrid.ExportToCsv(locationFile)
+            rsView.ExportToCsv(locationFile)
         End If
 
 
@@ -178,9 +178,9 @@ Partial Public Class Form1
                 clicky.miscInfo = ""
 
 
-                Startup.pn.Hide()
-                Startup.licBox.Hide()
-                Startup.nextBtn.Location = New Point(200, 202)
+                Startup.BuyNow1.Hide()
+                Startup.Label1.Hide()
+                Startup.StartBtn.Location = New Point(200, 202)
 
                 upgradeBtn.Enabled = False
                 Exit Sub
@@ -207,6 +207,18 @@ Partial Public Class Form1
 
         startProcessFirst()
 
+    End Sub
+
+    Public Sub startProcessFirst()
+        disableAllBtn()
+        ComboBox1.Enabled = False
+        sitesCb.Enabled = False
+        startBtn.Enabled = False
+        stopReportBtn.Enabled = True
+        progressLine.EditValue = 0
+        Dim getAllDataThread As New Threading.Thread(AddressOf func.getAllData)
+        getAllDataThread.IsBackground = True
+        getAllDataThread.Start()
     End Sub
 
     Private Sub contact1Btn_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles contact1Btn.ItemClick, clickaboutBtn.ItemClick

@@ -9,11 +9,11 @@ Partial Class Form1
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.SplitContainerControl1 = New DevExpress.XtraEditors.SplitContainerControl
-        Me.Veaplanme1 = New DevExpress.XtraEditors.SimpleButton
+        Me.startBtn = New DevExpress.XtraEditors.SimpleButton
         Me.Veanbveabme1 = New DevExpress.XtraNavBar.NavBarControl
         Me.Veayeabme1 = New DevExpress.XtraNavBar.NavBarGroup
         Me.veagtcame1 = New DevExpress.XtraNavBar.NavBarGroupControlContainer
-        Me.Veagtylrme1 = New System.Windows.Forms.ComboBox
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox
         Me.Veayomeabme1 = New DevExpress.XtraNavBar.NavBarItem
         Me.Veatitlbeabme1 = New DevExpress.XtraNavBar.NavBarItem
         Me.Veabyneabme1 = New DevExpress.XtraNavBar.NavBarItem
@@ -24,52 +24,52 @@ Partial Class Form1
         Me.Veaworkme1 = New DevExpress.XtraNavBar.NavBarItem
         Me.Veastrtme1 = New DevExpress.XtraNavBar.NavBarItem
         Me.veagtcame2 = New DevExpress.XtraNavBar.NavBarGroupControlContainer
-        Me.Vemetri000 = New System.Windows.Forms.ComboBox
+        Me.sitesCb = New System.Windows.Forms.ComboBox
         Me.Veagyesghgse = New DevExpress.XtraNavBar.NavBarGroup
         Me.Veaprexplitr = New DevExpress.XtraNavBar.NavBarItem
         Me.Veaaboutpl = New DevExpress.XtraNavBar.NavBarItem
         Me.Veasrarehou1 = New DevExpress.XtraNavBar.NavBarItem
         Me.ImageList2 = New System.Windows.Forms.ImageList(Me.components)
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
-        Me.My_Panel1 = New System.Windows.Forms.Panel
+        Me.basic_panel = New System.Windows.Forms.Panel
         Me.Vecallsrtme2 = New System.Windows.Forms.Label
         Me.Veng = New System.Windows.Forms.GroupBox
         Me.Vedatapanme1 = New System.Windows.Forms.Panel
         Me.Vedatelabme1 = New System.Windows.Forms.Label
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
-        Me.Vedatlablme1 = New System.Windows.Forms.Label
+        Me.bounce_value = New System.Windows.Forms.Label
         Me.Vesensesppannse2 = New System.Windows.Forms.Panel
         Me.Vealineebppanne4 = New System.Windows.Forms.PictureBox
         Me.Vealbelabmve1 = New System.Windows.Forms.Label
-        Me.Vealinlabmve1 = New System.Windows.Forms.Label
+        Me.visits_value = New System.Windows.Forms.Label
         Me.Velevepanme1 = New System.Windows.Forms.Panel
         Me.Velevepictme1 = New System.Windows.Forms.PictureBox
-        Me.Vewgtlabme1 = New System.Windows.Forms.Label
+        Me.avgtmperv_value = New System.Windows.Forms.Label
         Me.Veldlabmee2 = New System.Windows.Forms.Label
         Me.Vewgtpanme2 = New System.Windows.Forms.Panel
-        Me.Veelabemre1 = New System.Windows.Forms.Label
+        Me.totalTime_value = New System.Windows.Forms.Label
         Me.Vewgtlabme2 = New System.Windows.Forms.Label
         Me.Vewgtpictme2 = New System.Windows.Forms.PictureBox
         Me.Verdmsfd = New System.Windows.Forms.Panel
         Me.Vealgelabme1 = New System.Windows.Forms.Label
-        Me.Velabelbrmef = New System.Windows.Forms.Label
+        Me.actions_value = New System.Windows.Forms.Label
         Me.Vebecewmabme1 = New System.Windows.Forms.PictureBox
         Me.Velevepanme2 = New System.Windows.Forms.Panel
         Me.Vebecewmabme2 = New System.Windows.Forms.Label
-        Me.Veynbedrielmve2 = New System.Windows.Forms.Label
+        Me.aplv_value = New System.Windows.Forms.Label
         Me.Veeldlabmee3 = New System.Windows.Forms.PictureBox
-        Me.Veelbelahv1 = New System.Windows.Forms.Label
-        Me.Veagrid = New DevExpress.XtraGrid.GridControl
-        Me.VeaView = New DevExpress.XtraGrid.Views.Grid.GridView
+        Me.visitNow_value = New System.Windows.Forms.Label
+        Me.rsView = New DevExpress.XtraGrid.GridControl
+        Me.viewList = New DevExpress.XtraGrid.Views.Grid.GridView
         Me.vengmewbsf1 = New DevExpress.XtraBars.Ribbon.ApplicationMenu(Me.components)
         Me.Veawemainewndbmewsf1 = New DevExpress.XtraBars.PopupControlContainer(Me.components)
         Me.Vette2 = New DevExpress.XtraEditors.ButtonEdit
         Me.ribbonControl1 = New DevExpress.XtraBars.Ribbon.RibbonControl
         Me.ibmnebme1 = New DevExpress.Utils.ImageCollection(Me.components)
-        Me.Veaprbewabme1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veanewebme1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veasaveme11 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veahelpme1 = New DevExpress.XtraBars.BarButtonItem
+        Me.clickExportSelectedBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.stopReportBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.clickaboutBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.iAbout = New DevExpress.XtraBars.BarButtonItem
         Me.Veacanvesbf1 = New DevExpress.XtraBars.BarStaticItem
         Me.Veacanve2 = New DevExpress.XtraBars.BarStaticItem
         Me.Veacrubeibme = New DevExpress.XtraBars.BarButtonGroup
@@ -80,7 +80,7 @@ Partial Class Form1
         Me.Veacksriprintme1 = New DevExpress.XtraBars.BarButtonItem
         Me.Veaprivew = New DevExpress.XtraBars.BarButtonItem
         Me.Veavbewnvewebtn = New DevExpress.XtraBars.BarButtonItem
-        Me.Vewsnwegellrpwf = New DevExpress.XtraBars.RibbonGalleryBarItem
+        Me.galleryItem = New DevExpress.XtraBars.RibbonGalleryBarItem
         Me.Vabemrwebme1 = New DevExpress.XtraBars.BarButtonItem
         Me.Veabptexebeampn = New DevExpress.XtraBars.BarButtonItem
         Me.Vepacybnsebef = New DevExpress.XtraBars.BarButtonItem
@@ -93,47 +93,47 @@ Partial Class Form1
         Me.Vefprdfew = New DevExpress.XtraBars.BarButtonItem
         Me.Veasaveme1 = New DevExpress.XtraBars.BarButtonItem
         Me.Veaback = New DevExpress.XtraBars.BarButtonItem
-        Me.Veaforward = New DevExpress.XtraBars.BarButtonItem
-        Me.Veareseteme1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veastretuem1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veanumslsiceanc1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veasversew = New DevExpress.XtraBars.BarButtonItem
-        Me.Veadesttytrtme2 = New DevExpress.XtraBars.BarButtonItem
-        Me.SubscriptBarButtonItem = New DevExpress.XtraBars.BarButtonItem
-        Me.Veasbsceripteb1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veafoltfet1 = New DevExpress.XtraBars.BarButtonItem
-        Me.FontGrowBarButtonItem = New DevExpress.XtraBars.BarButtonItem
-        Me.FontShrinkBarButtonItem = New DevExpress.XtraBars.BarButtonItem
-        Me.Vefontsizeme111 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veadelbefe1 = New DevExpress.XtraBars.BarButtonItem
-        Me.FontColorBarButtonItem = New DevExpress.XtraBars.BarButtonItem
-        Me.Veawplucanbef1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veachangecaseme1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veacrurnbefe1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veastale2 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veahanddtip2 = New DevExpress.XtraBars.BarButtonItem
-        Me.Vetlbrusbme = New DevExpress.XtraBars.BarButtonItem
-        Me.Velcobefe1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veancikbefe1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veapensebefe1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veavadebefe1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Vehiliebefe1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veapenebefe1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veagrisebeve1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Velefeebefe1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Vecetyebefe = New DevExpress.XtraBars.BarButtonItem
-        Me.Verighebtnx1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Velefjuscme1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Vetwotyebefe1 = New DevExpress.XtraBars.BarButtonItem
-        Me.VeatwothXIRPme1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veapptyme111 = New DevExpress.XtraBars.BarButtonItem
-        Me.Velmedebefe1 = New DevExpress.XtraBars.BarEditItem
-        Me.Veprodewbarme1 = New DevExpress.XtraEditors.Repository.RepositoryItemProgressBar
-        Me.Veapageme1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veacolourme1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veanbgcoloebe1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veatexbefescd = New DevExpress.XtraBars.BarButtonItem
-        Me.Ribbover = New DevExpress.XtraBars.BarButtonItem
+        Me.visitorBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.actionBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.trafficSourcesBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.engagementActionsBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.engagementTimeBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.pagesBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.entranceBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.exitBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.downloadBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.eventsBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.videoBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.referrerBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.referringDomainBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.outboundLinksBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.searchesBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.keywordsBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.searchEnginesBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.goalsNavBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.splitTestNavBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.campaignNavBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.tweetsBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.countriesBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.regionsBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.citiesBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.languageBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.organizationsBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.hostnamesBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.webBrowserBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.operatingsystemBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.hardwareBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.screenResolutionBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.contact1Btn = New DevExpress.XtraBars.BarButtonItem
+        Me.refreshBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.siteManageloginBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.progressLine = New DevExpress.XtraBars.BarEditItem
+        Me.RepositoryItemProgressBar1 = New DevExpress.XtraEditors.Repository.RepositoryItemProgressBar
+        Me.goalsBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.splitTestBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.campaignBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.upgradeBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.regBtn = New DevExpress.XtraBars.BarButtonItem
         Me.ribbonImageCollection = New DevExpress.Utils.ImageCollection(Me.components)
         Me.Vewnbepageme1 = New DevExpress.XtraBars.Ribbon.RibbonPage
         Me.Veabapagegpme3 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
@@ -157,14 +157,14 @@ Partial Class Form1
         Me.Veroklbstl1 = New DevExpress.XtraEditors.LabelControl
         Me.Veayeabme3 = New DevExpress.XtraNavBar.NavBarGroup
         Me.Veanbpanpag13 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
-        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog
+        Me.savingFD = New System.Windows.Forms.SaveFileDialog
         CType(Me.SplitContainerControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SplitContainerControl1.SuspendLayout()
         CType(Me.Veanbveabme1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Veanbveabme1.SuspendLayout()
         Me.veagtcame1.SuspendLayout()
         Me.veagtcame2.SuspendLayout()
-        Me.My_Panel1.SuspendLayout()
+        Me.basic_panel.SuspendLayout()
         Me.Veng.SuspendLayout()
         Me.Vedatapanme1.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -178,15 +178,15 @@ Partial Class Form1
         CType(Me.Vebecewmabme1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Velevepanme2.SuspendLayout()
         CType(Me.Veeldlabmee3, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Veagrid, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.VeaView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.rsView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.viewList, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.vengmewbsf1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Veawemainewndbmewsf1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Veawemainewndbmewsf1.SuspendLayout()
         CType(Me.Vette2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ribbonControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ibmnebme1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Veprodewbarme1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemProgressBar1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ribbonImageCollection, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Veerldpmfe, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Veerldpmfe.SuspendLayout()
@@ -201,27 +201,27 @@ Partial Class Form1
         '
         'SplitContainerControl1.Panel1
         '
-        Me.SplitContainerControl1.Panel1.Controls.Add(Me.Veaplanme1)
+        Me.SplitContainerControl1.Panel1.Controls.Add(Me.startBtn)
         Me.SplitContainerControl1.Panel1.Controls.Add(Me.Veanbveabme1)
         Me.SplitContainerControl1.Panel1.Text = ""
         '
         'SplitContainerControl1.Panel2
         '
-        Me.SplitContainerControl1.Panel2.Controls.Add(Me.My_Panel1)
-        Me.SplitContainerControl1.Panel2.Controls.Add(Me.Veagrid)
+        Me.SplitContainerControl1.Panel2.Controls.Add(Me.basic_panel)
+        Me.SplitContainerControl1.Panel2.Controls.Add(Me.rsView)
         Me.SplitContainerControl1.Panel2.Text = ""
         Me.SplitContainerControl1.Size = New System.Drawing.Size(882, 362)
         Me.SplitContainerControl1.SplitterPosition = 174
         Me.SplitContainerControl1.TabIndex = 1
         Me.SplitContainerControl1.Text = ""
         '
-        'Veaplanme1
+        'startBtn
         '
-        Me.Veaplanme1.Location = New System.Drawing.Point(36, 150)
-        Me.Veaplanme1.Name = ""
-        Me.Veaplanme1.Size = New System.Drawing.Size(84, 27)
-        Me.Veaplanme1.TabIndex = 3
-        Me.Veaplanme1.Text = ""
+        Me.startBtn.Location = New System.Drawing.Point(36, 150)
+        Me.startBtn.Name = ""
+        Me.startBtn.Size = New System.Drawing.Size(84, 27)
+        Me.startBtn.TabIndex = 3
+        Me.startBtn.Text = ""
         '
         'Veanbveabme1
         '
@@ -255,21 +255,21 @@ Partial Class Form1
         '
         'veagtcame1
         '
-        Me.veagtcame1.Controls.Add(Me.Veagtylrme1)
+        Me.veagtcame1.Controls.Add(Me.ComboBox1)
         Me.veagtcame1.Name = ""
         Me.veagtcame1.Size = New System.Drawing.Size(166, 40)
         Me.veagtcame1.TabIndex = 0
         '
-        'Veagtylrme1
+        'ComboBox1
         '
-        Me.Veagtylrme1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.Veagtylrme1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Veagtylrme1.Font = New System.Drawing.Font("", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Veagtylrme1.Items.AddRange(New Object() {"", "", "", "", "", "", "", "", "", "", "", "", ""})
-        Me.Veagtylrme1.Location = New System.Drawing.Point(3, 3)
-        Me.Veagtylrme1.Name = ""
-        Me.Veagtylrme1.Size = New System.Drawing.Size(157, 23)
-        Me.Veagtylrme1.TabIndex = 0
+        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.ComboBox1.Font = New System.Drawing.Font("", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ComboBox1.Items.AddRange(New Object() {"", "", "", "", "", "", "", "", "", "", "", "", ""})
+        Me.ComboBox1.Location = New System.Drawing.Point(3, 3)
+        Me.ComboBox1.Name = ""
+        Me.ComboBox1.Size = New System.Drawing.Size(157, 23)
+        Me.ComboBox1.TabIndex = 0
         '
         'Veayomeabme1
         '
@@ -326,20 +326,20 @@ Partial Class Form1
         '
         'veagtcame2
         '
-        Me.veagtcame2.Controls.Add(Me.Vemetri000)
+        Me.veagtcame2.Controls.Add(Me.sitesCb)
         Me.veagtcame2.Name = ""
         Me.veagtcame2.Size = New System.Drawing.Size(166, 35)
         Me.veagtcame2.TabIndex = 1
         '
-        'Vemetri000
+        'sitesCb
         '
-        Me.Vemetri000.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.Vemetri000.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Vemetri000.Font = New System.Drawing.Font("", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Vemetri000.Location = New System.Drawing.Point(1, 3)
-        Me.Vemetri000.Name = ""
-        Me.Vemetri000.Size = New System.Drawing.Size(157, 23)
-        Me.Vemetri000.TabIndex = 1
+        Me.sitesCb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.sitesCb.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.sitesCb.Font = New System.Drawing.Font("", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.sitesCb.Location = New System.Drawing.Point(1, 3)
+        Me.sitesCb.Name = ""
+        Me.sitesCb.Size = New System.Drawing.Size(157, 23)
+        Me.sitesCb.TabIndex = 1
         '
         'Veagyesghgse
         '
@@ -373,32 +373,24 @@ Partial Class Form1
         '
         Me.ImageList2.ImageStream = CType(resources.GetObject(""), System.Windows.Forms.ImageListStreamer)
         Me.ImageList2.TransparentColor = System.Drawing.Color.Transparent
-        Me.ImageList2.Images.SetKeyName(0, "")
-        Me.ImageList2.Images.SetKeyName(1, "")
         '
         'ImageList1
         '
         Me.ImageList1.ImageStream = CType(resources.GetObject(""), System.Windows.Forms.ImageListStreamer)
         Me.ImageList1.TransparentColor = System.Drawing.Color.Transparent
-        Me.ImageList1.Images.SetKeyName(0, "")
-        Me.ImageList1.Images.SetKeyName(1, "")
-        Me.ImageList1.Images.SetKeyName(2, "")
-        Me.ImageList1.Images.SetKeyName(3, "")
-        Me.ImageList1.Images.SetKeyName(4, "")
-        Me.ImageList1.Images.SetKeyName(5, "")
         '
-        'My_Panel1
+        'basic_panel
         '
-        Me.My_Panel1.BackColor = System.Drawing.Color.White
-        Me.My_Panel1.Controls.Add(Me.Vecallsrtme2)
-        Me.My_Panel1.Controls.Add(Me.Veng)
-        Me.My_Panel1.Controls.Add(Me.Veelbelahv1)
-        Me.My_Panel1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.My_Panel1.Font = New System.Drawing.Font("", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.My_Panel1.Location = New System.Drawing.Point(0, 0)
-        Me.My_Panel1.Name = ""
-        Me.My_Panel1.Size = New System.Drawing.Size(691, 350)
-        Me.My_Panel1.TabIndex = 2
+        Me.basic_panel.BackColor = System.Drawing.Color.White
+        Me.basic_panel.Controls.Add(Me.Vecallsrtme2)
+        Me.basic_panel.Controls.Add(Me.Veng)
+        Me.basic_panel.Controls.Add(Me.visitNow_value)
+        Me.basic_panel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.basic_panel.Font = New System.Drawing.Font("", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.basic_panel.Location = New System.Drawing.Point(0, 0)
+        Me.basic_panel.Name = ""
+        Me.basic_panel.Size = New System.Drawing.Size(691, 350)
+        Me.basic_panel.TabIndex = 2
         '
         'Vecallsrtme2
         '
@@ -428,7 +420,7 @@ Partial Class Form1
         '
         Me.Vedatapanme1.Controls.Add(Me.Vedatelabme1)
         Me.Vedatapanme1.Controls.Add(Me.PictureBox1)
-        Me.Vedatapanme1.Controls.Add(Me.Vedatlablme1)
+        Me.Vedatapanme1.Controls.Add(Me.bounce_value)
         Me.Vedatapanme1.Location = New System.Drawing.Point(14, 209)
         Me.Vedatapanme1.Name = ""
         Me.Vedatapanme1.Size = New System.Drawing.Size(295, 28)
@@ -452,21 +444,21 @@ Partial Class Form1
         Me.PictureBox1.TabIndex = 17
         Me.PictureBox1.TabStop = False
         '
-        'Vedatlablme1
+        'bounce_value
         '
-        Me.Vedatlablme1.AutoSize = True
-        Me.Vedatlablme1.Location = New System.Drawing.Point(226, 4)
-        Me.Vedatlablme1.Name = ""
-        Me.Vedatlablme1.Size = New System.Drawing.Size(40, 21)
-        Me.Vedatlablme1.TabIndex = 3
-        Me.Vedatlablme1.Text = ""
+        Me.bounce_value.AutoSize = True
+        Me.bounce_value.Location = New System.Drawing.Point(226, 4)
+        Me.bounce_value.Name = ""
+        Me.bounce_value.Size = New System.Drawing.Size(40, 21)
+        Me.bounce_value.TabIndex = 3
+        Me.bounce_value.Text = ""
         '
         'Vesensesppannse2
         '
         Me.Vesensesppannse2.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
         Me.Vesensesppannse2.Controls.Add(Me.Vealineebppanne4)
         Me.Vesensesppannse2.Controls.Add(Me.Vealbelabmve1)
-        Me.Vesensesppannse2.Controls.Add(Me.Vealinlabmve1)
+        Me.Vesensesppannse2.Controls.Add(Me.visits_value)
         Me.Vesensesppannse2.Location = New System.Drawing.Point(14, 32)
         Me.Vesensesppannse2.Name = ""
         Me.Vesensesppannse2.Size = New System.Drawing.Size(295, 28)
@@ -490,20 +482,20 @@ Partial Class Form1
         Me.Vealbelabmve1.TabIndex = 11
         Me.Vealbelabmve1.Text = ""
         '
-        'Vealinlabmve1
+        'visits_value
         '
-        Me.Vealinlabmve1.AutoSize = True
-        Me.Vealinlabmve1.Location = New System.Drawing.Point(226, 3)
-        Me.Vealinlabmve1.Name = ""
-        Me.Vealinlabmve1.Size = New System.Drawing.Size(40, 21)
-        Me.Vealinlabmve1.TabIndex = 0
-        Me.Vealinlabmve1.Text = ""
+        Me.visits_value.AutoSize = True
+        Me.visits_value.Location = New System.Drawing.Point(226, 3)
+        Me.visits_value.Name = ""
+        Me.visits_value.Size = New System.Drawing.Size(40, 21)
+        Me.visits_value.TabIndex = 0
+        Me.visits_value.Text = ""
         '
         'Velevepanme1
         '
         Me.Velevepanme1.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
         Me.Velevepanme1.Controls.Add(Me.Velevepictme1)
-        Me.Velevepanme1.Controls.Add(Me.Vewgtlabme1)
+        Me.Velevepanme1.Controls.Add(Me.avgtmperv_value)
         Me.Velevepanme1.Controls.Add(Me.Veldlabmee2)
         Me.Velevepanme1.Location = New System.Drawing.Point(14, 173)
         Me.Velevepanme1.Name = ""
@@ -519,14 +511,14 @@ Partial Class Form1
         Me.Velevepictme1.TabIndex = 16
         Me.Velevepictme1.TabStop = False
         '
-        'Vewgtlabme1
+        'avgtmperv_value
         '
-        Me.Vewgtlabme1.AutoSize = True
-        Me.Vewgtlabme1.Location = New System.Drawing.Point(222, 3)
-        Me.Vewgtlabme1.Name = ""
-        Me.Vewgtlabme1.Size = New System.Drawing.Size(40, 21)
-        Me.Vewgtlabme1.TabIndex = 4
-        Me.Vewgtlabme1.Text = ""
+        Me.avgtmperv_value.AutoSize = True
+        Me.avgtmperv_value.Location = New System.Drawing.Point(222, 3)
+        Me.avgtmperv_value.Name = ""
+        Me.avgtmperv_value.Size = New System.Drawing.Size(40, 21)
+        Me.avgtmperv_value.TabIndex = 4
+        Me.avgtmperv_value.Text = ""
         '
         'Veldlabmee2
         '
@@ -539,7 +531,7 @@ Partial Class Form1
         '
         'Vewgtpanme2
         '
-        Me.Vewgtpanme2.Controls.Add(Me.Veelabemre1)
+        Me.Vewgtpanme2.Controls.Add(Me.totalTime_value)
         Me.Vewgtpanme2.Controls.Add(Me.Vewgtlabme2)
         Me.Vewgtpanme2.Controls.Add(Me.Vewgtpictme2)
         Me.Vewgtpanme2.Location = New System.Drawing.Point(14, 139)
@@ -547,14 +539,14 @@ Partial Class Form1
         Me.Vewgtpanme2.Size = New System.Drawing.Size(295, 28)
         Me.Vewgtpanme2.TabIndex = 16
         '
-        'Veelabemre1
+        'totalTime_value
         '
-        Me.Veelabemre1.AutoSize = True
-        Me.Veelabemre1.Location = New System.Drawing.Point(226, 4)
-        Me.Veelabemre1.Name = ""
-        Me.Veelabemre1.Size = New System.Drawing.Size(40, 21)
-        Me.Veelabemre1.TabIndex = 5
-        Me.Veelabemre1.Text = ""
+        Me.totalTime_value.AutoSize = True
+        Me.totalTime_value.Location = New System.Drawing.Point(226, 4)
+        Me.totalTime_value.Name = ""
+        Me.totalTime_value.Size = New System.Drawing.Size(40, 21)
+        Me.totalTime_value.TabIndex = 5
+        Me.totalTime_value.Text = ""
         '
         'Vewgtlabme2
         '
@@ -577,7 +569,7 @@ Partial Class Form1
         'Verdmsfd
         '
         Me.Verdmsfd.Controls.Add(Me.Vealgelabme1)
-        Me.Verdmsfd.Controls.Add(Me.Velabelbrmef)
+        Me.Verdmsfd.Controls.Add(Me.actions_value)
         Me.Verdmsfd.Controls.Add(Me.Vebecewmabme1)
         Me.Verdmsfd.Location = New System.Drawing.Point(14, 66)
         Me.Verdmsfd.Name = ""
@@ -593,14 +585,14 @@ Partial Class Form1
         Me.Vealgelabme1.TabIndex = 10
         Me.Vealgelabme1.Text = ""
         '
-        'Velabelbrmef
+        'actions_value
         '
-        Me.Velabelbrmef.AutoSize = True
-        Me.Velabelbrmef.Location = New System.Drawing.Point(224, 3)
-        Me.Velabelbrmef.Name = ""
-        Me.Velabelbrmef.Size = New System.Drawing.Size(40, 21)
-        Me.Velabelbrmef.TabIndex = 1
-        Me.Velabelbrmef.Text = ""
+        Me.actions_value.AutoSize = True
+        Me.actions_value.Location = New System.Drawing.Point(224, 3)
+        Me.actions_value.Name = ""
+        Me.actions_value.Size = New System.Drawing.Size(40, 21)
+        Me.actions_value.TabIndex = 1
+        Me.actions_value.Text = ""
         '
         'Vebecewmabme1
         '
@@ -615,7 +607,7 @@ Partial Class Form1
         '
         Me.Velevepanme2.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
         Me.Velevepanme2.Controls.Add(Me.Vebecewmabme2)
-        Me.Velevepanme2.Controls.Add(Me.Veynbedrielmve2)
+        Me.Velevepanme2.Controls.Add(Me.aplv_value)
         Me.Velevepanme2.Controls.Add(Me.Veeldlabmee3)
         Me.Velevepanme2.Location = New System.Drawing.Point(14, 105)
         Me.Velevepanme2.Name = ""
@@ -631,14 +623,14 @@ Partial Class Form1
         Me.Vebecewmabme2.TabIndex = 9
         Me.Vebecewmabme2.Text = ""
         '
-        'Veynbedrielmve2
+        'aplv_value
         '
-        Me.Veynbedrielmve2.AutoSize = True
-        Me.Veynbedrielmve2.Location = New System.Drawing.Point(224, 4)
-        Me.Veynbedrielmve2.Name = ""
-        Me.Veynbedrielmve2.Size = New System.Drawing.Size(40, 21)
-        Me.Veynbedrielmve2.TabIndex = 2
-        Me.Veynbedrielmve2.Text = ""
+        Me.aplv_value.AutoSize = True
+        Me.aplv_value.Location = New System.Drawing.Point(224, 4)
+        Me.aplv_value.Name = ""
+        Me.aplv_value.Size = New System.Drawing.Size(40, 21)
+        Me.aplv_value.TabIndex = 2
+        Me.aplv_value.Text = ""
         '
         'Veeldlabmee3
         '
@@ -649,32 +641,32 @@ Partial Class Form1
         Me.Veeldlabmee3.TabIndex = 14
         Me.Veeldlabmee3.TabStop = False
         '
-        'Veelbelahv1
+        'visitNow_value
         '
-        Me.Veelbelahv1.AutoSize = True
-        Me.Veelbelahv1.Font = New System.Drawing.Font("", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Veelbelahv1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Veelbelahv1.Location = New System.Drawing.Point(243, 38)
-        Me.Veelbelahv1.Name = ""
-        Me.Veelbelahv1.Size = New System.Drawing.Size(62, 32)
-        Me.Veelbelahv1.TabIndex = 13
-        Me.Veelbelahv1.Text = ""
+        Me.visitNow_value.AutoSize = True
+        Me.visitNow_value.Font = New System.Drawing.Font("", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.visitNow_value.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.visitNow_value.Location = New System.Drawing.Point(243, 38)
+        Me.visitNow_value.Name = ""
+        Me.visitNow_value.Size = New System.Drawing.Size(62, 32)
+        Me.visitNow_value.TabIndex = 13
+        Me.visitNow_value.Text = ""
         '
-        'Veagrid
+        'rsView
         '
-        Me.Veagrid.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Veagrid.Location = New System.Drawing.Point(0, 0)
-        Me.Veagrid.MainView = Me.VeaView
-        Me.Veagrid.Name = ""
-        Me.Veagrid.Size = New System.Drawing.Size(691, 350)
-        Me.Veagrid.TabIndex = 1
-        Me.Veagrid.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.VeaView})
+        Me.rsView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.rsView.Location = New System.Drawing.Point(0, 0)
+        Me.rsView.MainView = Me.viewList
+        Me.rsView.Name = ""
+        Me.rsView.Size = New System.Drawing.Size(691, 350)
+        Me.rsView.TabIndex = 1
+        Me.rsView.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.viewList})
         '
-        'VeaView
+        'viewList
         '
-        Me.VeaView.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
-        Me.VeaView.GridControl = Me.Veagrid
-        Me.VeaView.Name = ""
+        Me.viewList.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
+        Me.viewList.GridControl = Me.rsView
+        Me.viewList.Name = ""
         '
         'vengmewbsf1
         '
@@ -713,19 +705,19 @@ Partial Class Form1
         Me.ribbonControl1.ApplicationButtonText = Nothing
         Me.ribbonControl1.ExpandCollapseItem.Id = 0
         Me.ribbonControl1.Images = Me.ibmnebme1
-        Me.ribbonControl1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.ribbonControl1.ExpandCollapseItem, Me.Veaprbewabme1, Me.Veanewebme1, Me.Veasaveme11, Me.Veahelpme1, Me.Veacanvesbf1, Me.Veacanve2, Me.Veacrubeibme, Me.Veacallelnewtbfmf, Me.Veassameme3, Me.Veaasdveme1, Me.Veaesconvene, Me.Veacksriprintme1, Me.Veaprivew, Me.Veavbewnvewebtn, Me.Vewsnwegellrpwf, Me.Vabemrwebme1, Me.Veabptexebeampn, Me.Vepacybnsebef, Me.Veapasebne1, Me.Veacmebewe1, Me.Veapasew, Me.Veagrpvew3, Me.Vedvewmfedtn, Me.Veapapwe, Me.Vefprdfew, Me.Veasaveme1, Me.Veaback, Me.Veaforward, Me.Veareseteme1, Me.Veastretuem1, Me.Veanumslsiceanc1, Me.Veasversew, Me.Veadesttytrtme2, Me.SubscriptBarButtonItem, Me.Veasbsceripteb1, Me.Veafoltfet1, Me.FontGrowBarButtonItem, Me.FontShrinkBarButtonItem, Me.Vefontsizeme111, Me.Veadelbefe1, Me.FontColorBarButtonItem, Me.Veawplucanbef1, Me.Veachangecaseme1, Me.Veacrurnbefe1, Me.Veastale2, Me.Veahanddtip2, Me.Vetlbrusbme, Me.Velcobefe1, Me.Veancikbefe1, Me.Veapensebefe1, Me.Veavadebefe1, Me.Vehiliebefe1, Me.Veapenebefe1, Me.Veagrisebeve1, Me.Velefeebefe1, Me.Vecetyebefe, Me.Verighebtnx1, Me.Velefjuscme1, Me.Vetwotyebefe1, Me.VeatwothXIRPme1, Me.Veapptyme111, Me.Velmedebefe1, Me.Veapageme1, Me.Veacolourme1, Me.Veanbgcoloebe1, Me.Veatexbefescd, Me.Ribbover})
+        Me.ribbonControl1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.ribbonControl1.ExpandCollapseItem, Me.clickExportSelectedBtn, Me.stopReportBtn, Me.clickaboutBtn, Me.iAbout, Me.Veacanvesbf1, Me.Veacanve2, Me.Veacrubeibme, Me.Veacallelnewtbfmf, Me.Veassameme3, Me.Veaasdveme1, Me.Veaesconvene, Me.Veacksriprintme1, Me.Veaprivew, Me.Veavbewnvewebtn, Me.galleryItem, Me.Vabemrwebme1, Me.Veabptexebeampn, Me.Vepacybnsebef, Me.Veapasebne1, Me.Veacmebewe1, Me.Veapasew, Me.Veagrpvew3, Me.Vedvewmfedtn, Me.Veapapwe, Me.Vefprdfew, Me.Veasaveme1, Me.Veaback, Me.visitorBtn, Me.actionBtn, Me.trafficSourcesBtn, Me.engagementActionsBtn, Me.engagementTimeBtn, Me.pagesBtn, Me.entranceBtn, Me.exitBtn, Me.downloadBtn, Me.eventsBtn, Me.videoBtn, Me.referrerBtn, Me.referringDomainBtn, Me.outboundLinksBtn, Me.searchesBtn, Me.keywordsBtn, Me.searchEnginesBtn, Me.goalsNavBtn, Me.splitTestNavBtn, Me.campaignNavBtn, Me.tweetsBtn, Me.countriesBtn, Me.regionsBtn, Me.citiesBtn, Me.languageBtn, Me.organizationsBtn, Me.hostnamesBtn, Me.webBrowserBtn, Me.operatingsystemBtn, Me.hardwareBtn, Me.screenResolutionBtn, Me.contact1Btn, Me.refreshBtn, Me.siteManageloginBtn, Me.progressLine, Me.goalsBtn, Me.splitTestBtn, Me.campaignBtn, Me.upgradeBtn, Me.regBtn})
         Me.ribbonControl1.LargeImages = Me.ribbonImageCollection
         Me.ribbonControl1.Location = New System.Drawing.Point(0, 0)
         Me.ribbonControl1.MaxItemId = 125
         Me.ribbonControl1.Name = ""
-        Me.ribbonControl1.PageHeaderItemLinks.Add(Me.Veahelpme1)
+        Me.ribbonControl1.PageHeaderItemLinks.Add(Me.iAbout)
         Me.ribbonControl1.Pages.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPage() {Me.Vewnbepageme1, Me.VeaViewmePage, Me.Veanbemapage11, Me.Veanbbpanpag15})
-        Me.ribbonControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.Veprodewbarme1})
+        Me.ribbonControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemProgressBar1})
         Me.ribbonControl1.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonControlStyle.Office2010
         Me.ribbonControl1.Size = New System.Drawing.Size(882, 144)
         Me.ribbonControl1.StatusBar = Me.VeaStatusBar
-        Me.ribbonControl1.Toolbar.ItemLinks.Add(Me.Veaprbewabme1)
-        Me.ribbonControl1.Toolbar.ItemLinks.Add(Me.Veasaveme11)
+        Me.ribbonControl1.Toolbar.ItemLinks.Add(Me.clickExportSelectedBtn)
+        Me.ribbonControl1.Toolbar.ItemLinks.Add(Me.clickaboutBtn)
         '
         'ibmnebme1
         '
@@ -781,45 +773,45 @@ Partial Class Form1
         Me.ibmnebme1.Images.SetKeyName(48, "")
         Me.ibmnebme1.Images.SetKeyName(49, "")
         '
-        'Veaprbewabme1
+        'clickExportSelectedBtn
         '
-        Me.Veaprbewabme1.Caption = ""
-        Me.Veaprbewabme1.Description = ""
-        Me.Veaprbewabme1.Hint = ""
-        Me.Veaprbewabme1.Id = 16
-        Me.Veaprbewabme1.ImageIndex = 4
-        Me.Veaprbewabme1.LargeImageIndex = 4
-        Me.Veaprbewabme1.Name = ""
+        Me.clickExportSelectedBtn.Caption = ""
+        Me.clickExportSelectedBtn.Description = ""
+        Me.clickExportSelectedBtn.Hint = ""
+        Me.clickExportSelectedBtn.Id = 16
+        Me.clickExportSelectedBtn.ImageIndex = 4
+        Me.clickExportSelectedBtn.LargeImageIndex = 4
+        Me.clickExportSelectedBtn.Name = ""
         '
-        'Veanewebme1
+        'stopReportBtn
         '
-        Me.Veanewebme1.Caption = ""
-        Me.Veanewebme1.Description = ""
-        Me.Veanewebme1.Hint = ""
-        Me.Veanewebme1.Id = 20
-        Me.Veanewebme1.ImageIndex = 6
-        Me.Veanewebme1.LargeImageIndex = 6
-        Me.Veanewebme1.Name = ""
+        Me.stopReportBtn.Caption = ""
+        Me.stopReportBtn.Description = ""
+        Me.stopReportBtn.Hint = ""
+        Me.stopReportBtn.Id = 20
+        Me.stopReportBtn.ImageIndex = 6
+        Me.stopReportBtn.LargeImageIndex = 6
+        Me.stopReportBtn.Name = ""
         '
-        'Veasaveme11
+        'clickaboutBtn
         '
-        Me.Veasaveme11.Caption = ""
-        Me.Veasaveme11.Description = ""
-        Me.Veasaveme11.Hint = ""
-        Me.Veasaveme11.Id = 22
-        Me.Veasaveme11.ImageIndex = 7
-        Me.Veasaveme11.LargeImageIndex = 7
-        Me.Veasaveme11.Name = ""
+        Me.clickaboutBtn.Caption = ""
+        Me.clickaboutBtn.Description = ""
+        Me.clickaboutBtn.Hint = ""
+        Me.clickaboutBtn.Id = 22
+        Me.clickaboutBtn.ImageIndex = 7
+        Me.clickaboutBtn.LargeImageIndex = 7
+        Me.clickaboutBtn.Name = ""
         '
-        'Veahelpme1
+        'iAbout
         '
-        Me.Veahelpme1.Caption = ""
-        Me.Veahelpme1.Description = ""
-        Me.Veahelpme1.Hint = ""
-        Me.Veahelpme1.Id = 24
-        Me.Veahelpme1.ImageIndex = 8
-        Me.Veahelpme1.LargeImageIndex = 8
-        Me.Veahelpme1.Name = ""
+        Me.iAbout.Caption = ""
+        Me.iAbout.Description = ""
+        Me.iAbout.Hint = ""
+        Me.iAbout.Id = 24
+        Me.iAbout.ImageIndex = 8
+        Me.iAbout.LargeImageIndex = 8
+        Me.iAbout.Name = ""
         '
         'Veacanvesbf1
         '
@@ -895,20 +887,20 @@ Partial Class Form1
         Me.Veavbewnvewebtn.ImageIndex = 14
         Me.Veavbewnvewebtn.Name = ""
         '
-        'Vewsnwegellrpwf
+        'galleryItem
         '
-        Me.Vewsnwegellrpwf.Caption = ""
-        Me.Vewsnwegellrpwf.Gallery.AllowHoverImages = True
-        Me.Vewsnwegellrpwf.Gallery.Appearance.ItemCaptionAppearance.Normal.Options.UseFont = True
-        Me.Vewsnwegellrpwf.Gallery.Appearance.ItemCaptionAppearance.Normal.Options.UseTextOptions = True
-        Me.Vewsnwegellrpwf.Gallery.Appearance.ItemCaptionAppearance.Normal.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.Vewsnwegellrpwf.Gallery.ColumnCount = 4
-        Me.Vewsnwegellrpwf.Gallery.FixedHoverImageSize = False
-        Me.Vewsnwegellrpwf.Gallery.ImageSize = New System.Drawing.Size(32, 17)
-        Me.Vewsnwegellrpwf.Gallery.ItemImageLocation = DevExpress.Utils.Locations.Top
-        Me.Vewsnwegellrpwf.Gallery.RowCount = 4
-        Me.Vewsnwegellrpwf.Id = 60
-        Me.Vewsnwegellrpwf.Name = ""
+        Me.galleryItem.Caption = ""
+        Me.galleryItem.Gallery.AllowHoverImages = True
+        Me.galleryItem.Gallery.Appearance.ItemCaptionAppearance.Normal.Options.UseFont = True
+        Me.galleryItem.Gallery.Appearance.ItemCaptionAppearance.Normal.Options.UseTextOptions = True
+        Me.galleryItem.Gallery.Appearance.ItemCaptionAppearance.Normal.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.galleryItem.Gallery.ColumnCount = 4
+        Me.galleryItem.Gallery.FixedHoverImageSize = False
+        Me.galleryItem.Gallery.ImageSize = New System.Drawing.Size(32, 17)
+        Me.galleryItem.Gallery.ItemImageLocation = DevExpress.Utils.Locations.Top
+        Me.galleryItem.Gallery.RowCount = 4
+        Me.galleryItem.Id = 60
+        Me.galleryItem.Name = ""
         '
         'Vabemrwebme1
         '
@@ -982,370 +974,370 @@ Partial Class Form1
         Me.Veaback.Id = 75
         Me.Veaback.Name = ""
         '
-        'Veaforward
-        '
-        Me.Veaforward.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veaforward.Caption = ""
-        Me.Veaforward.Id = 77
-        Me.Veaforward.ImageIndex = 15
-        Me.Veaforward.LargeImageIndex = 9
-        Me.Veaforward.Name = ""
-        '
-        'Veareseteme1
-        '
-        Me.Veareseteme1.AllowAllUp = True
-        Me.Veareseteme1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veareseteme1.Caption = ""
-        Me.Veareseteme1.GroupIndex = 1
-        Me.Veareseteme1.Id = 78
-        Me.Veareseteme1.ImageIndex = 16
-        Me.Veareseteme1.LargeImageIndex = 10
-        Me.Veareseteme1.Name = ""
-        '
-        'Veastretuem1
-        '
-        Me.Veastretuem1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veastretuem1.Caption = ""
-        Me.Veastretuem1.Id = 79
-        Me.Veastretuem1.ImageIndex = 17
-        Me.Veastretuem1.LargeImageIndex = 11
-        Me.Veastretuem1.Name = ""
-        '
-        'Veanumslsiceanc1
-        '
-        Me.Veanumslsiceanc1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veanumslsiceanc1.Caption = ""
-        Me.Veanumslsiceanc1.Id = 80
-        Me.Veanumslsiceanc1.ImageIndex = 18
-        Me.Veanumslsiceanc1.LargeImageIndex = 12
-        Me.Veanumslsiceanc1.Name = ""
-        '
-        'Veasversew
-        '
-        Me.Veasversew.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veasversew.Caption = ""
-        Me.Veasversew.Id = 81
-        Me.Veasversew.ImageIndex = 19
-        Me.Veasversew.LargeImageIndex = 13
-        Me.Veasversew.Name = ""
-        '
-        'Veadesttytrtme2
-        '
-        Me.Veadesttytrtme2.AllowAllUp = True
-        Me.Veadesttytrtme2.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veadesttytrtme2.Caption = ""
-        Me.Veadesttytrtme2.Id = 82
-        Me.Veadesttytrtme2.ImageIndex = 27
-        Me.Veadesttytrtme2.LargeImageIndex = 21
-        Me.Veadesttytrtme2.Name = ""
-        '
-        'SubscriptBarButtonItem
-        '
-        Me.SubscriptBarButtonItem.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.SubscriptBarButtonItem.Caption = ""
-        Me.SubscriptBarButtonItem.Id = 83
-        Me.SubscriptBarButtonItem.ImageIndex = 28
-        Me.SubscriptBarButtonItem.LargeImageIndex = 22
-        Me.SubscriptBarButtonItem.Name = "SubscriptBarButtonItem"
-        '
-        'Veasbsceripteb1
-        '
-        Me.Veasbsceripteb1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veasbsceripteb1.Caption = ""
-        Me.Veasbsceripteb1.Id = 84
-        Me.Veasbsceripteb1.ImageIndex = 29
-        Me.Veasbsceripteb1.LargeImageIndex = 23
-        Me.Veasbsceripteb1.Name = ""
-        '
-        'Veafoltfet1
-        '
-        Me.Veafoltfet1.AllowAllUp = True
-        Me.Veafoltfet1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veafoltfet1.Caption = ""
-        Me.Veafoltfet1.Id = 85
-        Me.Veafoltfet1.ImageIndex = 30
-        Me.Veafoltfet1.LargeImageIndex = 24
-        Me.Veafoltfet1.Name = ""
-        '
-        'FontGrowBarButtonItem
-        '
-        Me.FontGrowBarButtonItem.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.FontGrowBarButtonItem.Caption = ""
-        Me.FontGrowBarButtonItem.Id = 86
-        Me.FontGrowBarButtonItem.ImageIndex = 31
-        Me.FontGrowBarButtonItem.LargeImageIndex = 25
-        Me.FontGrowBarButtonItem.Name = "FontGrowBarButtonItem"
-        '
-        'FontShrinkBarButtonItem
-        '
-        Me.FontShrinkBarButtonItem.AllowAllUp = True
-        Me.FontShrinkBarButtonItem.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.FontShrinkBarButtonItem.Caption = ""
-        Me.FontShrinkBarButtonItem.Id = 87
-        Me.FontShrinkBarButtonItem.ImageIndex = 32
-        Me.FontShrinkBarButtonItem.LargeImageIndex = 26
-        Me.FontShrinkBarButtonItem.Name = "FontShrinkBarButtonItem"
-        '
-        'Vefontsizeme111
-        '
-        Me.Vefontsizeme111.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Vefontsizeme111.Caption = ""
-        Me.Vefontsizeme111.Id = 88
-        Me.Vefontsizeme111.ImageIndex = 21
-        Me.Vefontsizeme111.LargeImageIndex = 15
-        Me.Vefontsizeme111.Name = ""
-        '
-        'Veadelbefe1
-        '
-        Me.Veadelbefe1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veadelbefe1.Caption = ""
-        Me.Veadelbefe1.Id = 89
-        Me.Veadelbefe1.ImageIndex = 22
-        Me.Veadelbefe1.LargeImageIndex = 16
-        Me.Veadelbefe1.Name = ""
-        '
-        'FontColorBarButtonItem
-        '
-        Me.FontColorBarButtonItem.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.FontColorBarButtonItem.Caption = ""
-        Me.FontColorBarButtonItem.Id = 90
-        Me.FontColorBarButtonItem.ImageIndex = 23
-        Me.FontColorBarButtonItem.LargeImageIndex = 17
-        Me.FontColorBarButtonItem.Name = "FontColorBarButtonItem"
-        '
-        'Veawplucanbef1
-        '
-        Me.Veawplucanbef1.AllowAllUp = True
-        Me.Veawplucanbef1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veawplucanbef1.Caption = ""
-        Me.Veawplucanbef1.Id = 91
-        Me.Veawplucanbef1.ImageIndex = 24
-        Me.Veawplucanbef1.LargeImageIndex = 18
-        Me.Veawplucanbef1.Name = ""
-        '
-        'Veachangecaseme1
-        '
-        Me.Veachangecaseme1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veachangecaseme1.Caption = ""
-        Me.Veachangecaseme1.Id = 92
-        Me.Veachangecaseme1.ImageIndex = 25
-        Me.Veachangecaseme1.LargeImageIndex = 19
-        Me.Veachangecaseme1.Name = ""
-        '
-        'Veacrurnbefe1
-        '
-        Me.Veacrurnbefe1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veacrurnbefe1.Caption = ""
-        Me.Veacrurnbefe1.Id = 93
-        Me.Veacrurnbefe1.ImageIndex = 26
-        Me.Veacrurnbefe1.LargeImageIndex = 20
-        Me.Veacrurnbefe1.Name = ""
-        '
-        'Veastale2
-        '
-        Me.Veastale2.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veastale2.Caption = ""
-        Me.Veastale2.Id = 94
-        Me.Veastale2.ImageIndex = 33
-        Me.Veastale2.LargeImageIndex = 27
-        Me.Veastale2.Name = ""
-        '
-        'Veahanddtip2
-        '
-        Me.Veahanddtip2.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veahanddtip2.Caption = ""
-        Me.Veahanddtip2.Id = 95
-        Me.Veahanddtip2.ImageIndex = 34
-        Me.Veahanddtip2.LargeImageIndex = 28
-        Me.Veahanddtip2.Name = ""
-        '
-        'Vetlbrusbme
-        '
-        Me.Vetlbrusbme.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Vetlbrusbme.Caption = ""
-        Me.Vetlbrusbme.Id = 96
-        Me.Vetlbrusbme.ImageIndex = 35
-        Me.Vetlbrusbme.LargeImageIndex = 29
-        Me.Vetlbrusbme.Name = ""
-        '
-        'Velcobefe1
-        '
-        Me.Velcobefe1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Velcobefe1.Caption = ""
-        Me.Velcobefe1.Id = 97
-        Me.Velcobefe1.ImageIndex = 20
-        Me.Velcobefe1.LargeImageIndex = 14
-        Me.Velcobefe1.Name = ""
-        '
-        'Veancikbefe1
-        '
-        Me.Veancikbefe1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veancikbefe1.Caption = ""
-        Me.Veancikbefe1.Id = 98
-        Me.Veancikbefe1.ImageIndex = 36
-        Me.Veancikbefe1.LargeImageIndex = 30
-        Me.Veancikbefe1.Name = ""
-        '
-        'Veapensebefe1
-        '
-        Me.Veapensebefe1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veapensebefe1.Caption = ""
-        Me.Veapensebefe1.Id = 99
-        Me.Veapensebefe1.ImageIndex = 38
-        Me.Veapensebefe1.LargeImageIndex = 32
-        Me.Veapensebefe1.Name = ""
-        '
-        'Veavadebefe1
-        '
-        Me.Veavadebefe1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veavadebefe1.Caption = ""
-        Me.Veavadebefe1.Id = 100
-        Me.Veavadebefe1.ImageIndex = 37
-        Me.Veavadebefe1.LargeImageIndex = 31
-        Me.Veavadebefe1.Name = ""
-        '
-        'Vehiliebefe1
-        '
-        Me.Vehiliebefe1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Vehiliebefe1.Caption = ""
-        Me.Vehiliebefe1.Id = 101
-        Me.Vehiliebefe1.ImageIndex = 39
-        Me.Vehiliebefe1.LargeImageIndex = 33
-        Me.Vehiliebefe1.Name = ""
-        '
-        'Veapenebefe1
-        '
-        Me.Veapenebefe1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veapenebefe1.Caption = ""
-        Me.Veapenebefe1.Id = 102
-        Me.Veapenebefe1.ImageIndex = 40
-        Me.Veapenebefe1.LargeImageIndex = 34
-        Me.Veapenebefe1.Name = ""
-        '
-        'Veagrisebeve1
-        '
-        Me.Veagrisebeve1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veagrisebeve1.Caption = ""
-        Me.Veagrisebeve1.Id = 103
-        Me.Veagrisebeve1.ImageIndex = 41
-        Me.Veagrisebeve1.LargeImageIndex = 35
-        Me.Veagrisebeve1.Name = ""
-        '
-        'Velefeebefe1
-        '
-        Me.Velefeebefe1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Velefeebefe1.Caption = ""
-        Me.Velefeebefe1.Id = 104
-        Me.Velefeebefe1.ImageIndex = 42
-        Me.Velefeebefe1.LargeImageIndex = 36
-        Me.Velefeebefe1.Name = ""
-        '
-        'Vecetyebefe
-        '
-        Me.Vecetyebefe.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Vecetyebefe.Caption = ""
-        Me.Vecetyebefe.Id = 105
-        Me.Vecetyebefe.ImageIndex = 43
-        Me.Vecetyebefe.LargeImageIndex = 37
-        Me.Vecetyebefe.Name = ""
-        '
-        'Verighebtnx1
-        '
-        Me.Verighebtnx1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Verighebtnx1.Caption = ""
-        Me.Verighebtnx1.Id = 106
-        Me.Verighebtnx1.ImageIndex = 44
-        Me.Verighebtnx1.LargeImageIndex = 38
-        Me.Verighebtnx1.Name = ""
-        '
-        'Velefjuscme1
-        '
-        Me.Velefjuscme1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Velefjuscme1.Caption = ""
-        Me.Velefjuscme1.Id = 107
-        Me.Velefjuscme1.ImageIndex = 45
-        Me.Velefjuscme1.LargeImageIndex = 39
-        Me.Velefjuscme1.Name = ""
-        '
-        'Vetwotyebefe1
-        '
-        Me.Vetwotyebefe1.Caption = ""
-        Me.Vetwotyebefe1.Id = 108
-        Me.Vetwotyebefe1.ImageIndex = 7
-        Me.Vetwotyebefe1.LargeImageIndex = 7
-        Me.Vetwotyebefe1.Name = ""
-        '
-        'VeatwothXIRPme1
-        '
-        Me.VeatwothXIRPme1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.VeatwothXIRPme1.Caption = ""
-        Me.VeatwothXIRPme1.Id = 117
-        Me.VeatwothXIRPme1.ImageIndex = 46
-        Me.VeatwothXIRPme1.LargeImageIndex = 40
-        Me.VeatwothXIRPme1.Name = ""
-        '
-        'Veapptyme111
-        '
-        Me.Veapptyme111.Caption = ""
-        Me.Veapptyme111.Id = 118
-        Me.Veapptyme111.ImageIndex = 47
-        Me.Veapptyme111.LargeImageIndex = 41
-        Me.Veapptyme111.Name = ""
-        '
-        'Velmedebefe1
-        '
-        Me.Velmedebefe1.Caption = ""
-        Me.Velmedebefe1.Edit = Me.Veprodewbarme1
-        Me.Velmedebefe1.Id = 119
-        Me.Velmedebefe1.Name = ""
-        Me.Velmedebefe1.Width = 150
-        '
-        'Veprodewbarme1
-        '
-        Me.Veprodewbarme1.Name = ""
-        '
-        'Veapageme1
-        '
-        Me.Veapageme1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veapageme1.Caption = ""
-        Me.Veapageme1.Id = 120
-        Me.Veapageme1.ImageIndex = 33
-        Me.Veapageme1.LargeImageIndex = 27
-        Me.Veapageme1.Name = ""
-        '
-        'Veacolourme1
-        '
-        Me.Veacolourme1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veacolourme1.Caption = ""
-        Me.Veacolourme1.Id = 121
-        Me.Veacolourme1.ImageIndex = 34
-        Me.Veacolourme1.LargeImageIndex = 28
-        Me.Veacolourme1.Name = ""
-        '
-        'Veanbgcoloebe1
-        '
-        Me.Veanbgcoloebe1.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
-        Me.Veanbgcoloebe1.Caption = ""
-        Me.Veanbgcoloebe1.Id = 122
-        Me.Veanbgcoloebe1.ImageIndex = 35
-        Me.Veanbgcoloebe1.LargeImageIndex = 29
-        Me.Veanbgcoloebe1.Name = ""
-        '
-        'Veatexbefescd
-        '
-        Me.Veatexbefescd.Caption = ""
-        Me.Veatexbefescd.Id = 123
-        Me.Veatexbefescd.ImageIndex = 48
-        Me.Veatexbefescd.LargeImageIndex = 42
-        Me.Veatexbefescd.Name = ""
-        '
-        'Ribbover
-        '
-        Me.Ribbover.Caption = ""
-        Me.Ribbover.Id = 124
-        Me.Ribbover.ImageIndex = 49
-        Me.Ribbover.LargeImageIndex = 43
-        Me.Ribbover.Name = ""
+        'visitorBtn
+        '
+        Me.visitorBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.visitorBtn.Caption = ""
+        Me.visitorBtn.Id = 77
+        Me.visitorBtn.ImageIndex = 15
+        Me.visitorBtn.LargeImageIndex = 9
+        Me.visitorBtn.Name = ""
+        '
+        'actionBtn
+        '
+        Me.actionBtn.AllowAllUp = True
+        Me.actionBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.actionBtn.Caption = ""
+        Me.actionBtn.GroupIndex = 1
+        Me.actionBtn.Id = 78
+        Me.actionBtn.ImageIndex = 16
+        Me.actionBtn.LargeImageIndex = 10
+        Me.actionBtn.Name = ""
+        '
+        'trafficSourcesBtn
+        '
+        Me.trafficSourcesBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.trafficSourcesBtn.Caption = ""
+        Me.trafficSourcesBtn.Id = 79
+        Me.trafficSourcesBtn.ImageIndex = 17
+        Me.trafficSourcesBtn.LargeImageIndex = 11
+        Me.trafficSourcesBtn.Name = ""
+        '
+        'engagementActionsBtn
+        '
+        Me.engagementActionsBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.engagementActionsBtn.Caption = ""
+        Me.engagementActionsBtn.Id = 80
+        Me.engagementActionsBtn.ImageIndex = 18
+        Me.engagementActionsBtn.LargeImageIndex = 12
+        Me.engagementActionsBtn.Name = ""
+        '
+        'engagementTimeBtn
+        '
+        Me.engagementTimeBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.engagementTimeBtn.Caption = ""
+        Me.engagementTimeBtn.Id = 81
+        Me.engagementTimeBtn.ImageIndex = 19
+        Me.engagementTimeBtn.LargeImageIndex = 13
+        Me.engagementTimeBtn.Name = ""
+        '
+        'pagesBtn
+        '
+        Me.pagesBtn.AllowAllUp = True
+        Me.pagesBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.pagesBtn.Caption = ""
+        Me.pagesBtn.Id = 82
+        Me.pagesBtn.ImageIndex = 27
+        Me.pagesBtn.LargeImageIndex = 21
+        Me.pagesBtn.Name = ""
+        '
+        'entranceBtn
+        '
+        Me.entranceBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.entranceBtn.Caption = ""
+        Me.entranceBtn.Id = 83
+        Me.entranceBtn.ImageIndex = 28
+        Me.entranceBtn.LargeImageIndex = 22
+        Me.entranceBtn.Name = "SubscriptBarButtonItem"
+        '
+        'exitBtn
+        '
+        Me.exitBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.exitBtn.Caption = ""
+        Me.exitBtn.Id = 84
+        Me.exitBtn.ImageIndex = 29
+        Me.exitBtn.LargeImageIndex = 23
+        Me.exitBtn.Name = ""
+        '
+        'downloadBtn
+        '
+        Me.downloadBtn.AllowAllUp = True
+        Me.downloadBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.downloadBtn.Caption = ""
+        Me.downloadBtn.Id = 85
+        Me.downloadBtn.ImageIndex = 30
+        Me.downloadBtn.LargeImageIndex = 24
+        Me.downloadBtn.Name = ""
+        '
+        'eventsBtn
+        '
+        Me.eventsBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.eventsBtn.Caption = ""
+        Me.eventsBtn.Id = 86
+        Me.eventsBtn.ImageIndex = 31
+        Me.eventsBtn.LargeImageIndex = 25
+        Me.eventsBtn.Name = "FontGrowBarButtonItem"
+        '
+        'videoBtn
+        '
+        Me.videoBtn.AllowAllUp = True
+        Me.videoBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.videoBtn.Caption = ""
+        Me.videoBtn.Id = 87
+        Me.videoBtn.ImageIndex = 32
+        Me.videoBtn.LargeImageIndex = 26
+        Me.videoBtn.Name = "FontShrinkBarButtonItem"
+        '
+        'referrerBtn
+        '
+        Me.referrerBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.referrerBtn.Caption = ""
+        Me.referrerBtn.Id = 88
+        Me.referrerBtn.ImageIndex = 21
+        Me.referrerBtn.LargeImageIndex = 15
+        Me.referrerBtn.Name = ""
+        '
+        'referringDomainBtn
+        '
+        Me.referringDomainBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.referringDomainBtn.Caption = ""
+        Me.referringDomainBtn.Id = 89
+        Me.referringDomainBtn.ImageIndex = 22
+        Me.referringDomainBtn.LargeImageIndex = 16
+        Me.referringDomainBtn.Name = ""
+        '
+        'outboundLinksBtn
+        '
+        Me.outboundLinksBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.outboundLinksBtn.Caption = ""
+        Me.outboundLinksBtn.Id = 90
+        Me.outboundLinksBtn.ImageIndex = 23
+        Me.outboundLinksBtn.LargeImageIndex = 17
+        Me.outboundLinksBtn.Name = "FontColorBarButtonItem"
+        '
+        'searchesBtn
+        '
+        Me.searchesBtn.AllowAllUp = True
+        Me.searchesBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.searchesBtn.Caption = ""
+        Me.searchesBtn.Id = 91
+        Me.searchesBtn.ImageIndex = 24
+        Me.searchesBtn.LargeImageIndex = 18
+        Me.searchesBtn.Name = ""
+        '
+        'keywordsBtn
+        '
+        Me.keywordsBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.keywordsBtn.Caption = ""
+        Me.keywordsBtn.Id = 92
+        Me.keywordsBtn.ImageIndex = 25
+        Me.keywordsBtn.LargeImageIndex = 19
+        Me.keywordsBtn.Name = ""
+        '
+        'searchEnginesBtn
+        '
+        Me.searchEnginesBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.searchEnginesBtn.Caption = ""
+        Me.searchEnginesBtn.Id = 93
+        Me.searchEnginesBtn.ImageIndex = 26
+        Me.searchEnginesBtn.LargeImageIndex = 20
+        Me.searchEnginesBtn.Name = ""
+        '
+        'goalsNavBtn
+        '
+        Me.goalsNavBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.goalsNavBtn.Caption = ""
+        Me.goalsNavBtn.Id = 94
+        Me.goalsNavBtn.ImageIndex = 33
+        Me.goalsNavBtn.LargeImageIndex = 27
+        Me.goalsNavBtn.Name = ""
+        '
+        'splitTestNavBtn
+        '
+        Me.splitTestNavBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.splitTestNavBtn.Caption = ""
+        Me.splitTestNavBtn.Id = 95
+        Me.splitTestNavBtn.ImageIndex = 34
+        Me.splitTestNavBtn.LargeImageIndex = 28
+        Me.splitTestNavBtn.Name = ""
+        '
+        'campaignNavBtn
+        '
+        Me.campaignNavBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.campaignNavBtn.Caption = ""
+        Me.campaignNavBtn.Id = 96
+        Me.campaignNavBtn.ImageIndex = 35
+        Me.campaignNavBtn.LargeImageIndex = 29
+        Me.campaignNavBtn.Name = ""
+        '
+        'tweetsBtn
+        '
+        Me.tweetsBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.tweetsBtn.Caption = ""
+        Me.tweetsBtn.Id = 97
+        Me.tweetsBtn.ImageIndex = 20
+        Me.tweetsBtn.LargeImageIndex = 14
+        Me.tweetsBtn.Name = ""
+        '
+        'countriesBtn
+        '
+        Me.countriesBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.countriesBtn.Caption = ""
+        Me.countriesBtn.Id = 98
+        Me.countriesBtn.ImageIndex = 36
+        Me.countriesBtn.LargeImageIndex = 30
+        Me.countriesBtn.Name = ""
+        '
+        'regionsBtn
+        '
+        Me.regionsBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.regionsBtn.Caption = ""
+        Me.regionsBtn.Id = 99
+        Me.regionsBtn.ImageIndex = 38
+        Me.regionsBtn.LargeImageIndex = 32
+        Me.regionsBtn.Name = ""
+        '
+        'citiesBtn
+        '
+        Me.citiesBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.citiesBtn.Caption = ""
+        Me.citiesBtn.Id = 100
+        Me.citiesBtn.ImageIndex = 37
+        Me.citiesBtn.LargeImageIndex = 31
+        Me.citiesBtn.Name = ""
+        '
+        'languageBtn
+        '
+        Me.languageBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.languageBtn.Caption = ""
+        Me.languageBtn.Id = 101
+        Me.languageBtn.ImageIndex = 39
+        Me.languageBtn.LargeImageIndex = 33
+        Me.languageBtn.Name = ""
+        '
+        'organizationsBtn
+        '
+        Me.organizationsBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.organizationsBtn.Caption = ""
+        Me.organizationsBtn.Id = 102
+        Me.organizationsBtn.ImageIndex = 40
+        Me.organizationsBtn.LargeImageIndex = 34
+        Me.organizationsBtn.Name = ""
+        '
+        'hostnamesBtn
+        '
+        Me.hostnamesBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.hostnamesBtn.Caption = ""
+        Me.hostnamesBtn.Id = 103
+        Me.hostnamesBtn.ImageIndex = 41
+        Me.hostnamesBtn.LargeImageIndex = 35
+        Me.hostnamesBtn.Name = ""
+        '
+        'webBrowserBtn
+        '
+        Me.webBrowserBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.webBrowserBtn.Caption = ""
+        Me.webBrowserBtn.Id = 104
+        Me.webBrowserBtn.ImageIndex = 42
+        Me.webBrowserBtn.LargeImageIndex = 36
+        Me.webBrowserBtn.Name = ""
+        '
+        'operatingsystemBtn
+        '
+        Me.operatingsystemBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.operatingsystemBtn.Caption = ""
+        Me.operatingsystemBtn.Id = 105
+        Me.operatingsystemBtn.ImageIndex = 43
+        Me.operatingsystemBtn.LargeImageIndex = 37
+        Me.operatingsystemBtn.Name = ""
+        '
+        'hardwareBtn
+        '
+        Me.hardwareBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.hardwareBtn.Caption = ""
+        Me.hardwareBtn.Id = 106
+        Me.hardwareBtn.ImageIndex = 44
+        Me.hardwareBtn.LargeImageIndex = 38
+        Me.hardwareBtn.Name = ""
+        '
+        'screenResolutionBtn
+        '
+        Me.screenResolutionBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.screenResolutionBtn.Caption = ""
+        Me.screenResolutionBtn.Id = 107
+        Me.screenResolutionBtn.ImageIndex = 45
+        Me.screenResolutionBtn.LargeImageIndex = 39
+        Me.screenResolutionBtn.Name = ""
+        '
+        'contact1Btn
+        '
+        Me.contact1Btn.Caption = ""
+        Me.contact1Btn.Id = 108
+        Me.contact1Btn.ImageIndex = 7
+        Me.contact1Btn.LargeImageIndex = 7
+        Me.contact1Btn.Name = ""
+        '
+        'refreshBtn
+        '
+        Me.refreshBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.refreshBtn.Caption = ""
+        Me.refreshBtn.Id = 117
+        Me.refreshBtn.ImageIndex = 46
+        Me.refreshBtn.LargeImageIndex = 40
+        Me.refreshBtn.Name = ""
+        '
+        'siteManageloginBtn
+        '
+        Me.siteManageloginBtn.Caption = ""
+        Me.siteManageloginBtn.Id = 118
+        Me.siteManageloginBtn.ImageIndex = 47
+        Me.siteManageloginBtn.LargeImageIndex = 41
+        Me.siteManageloginBtn.Name = ""
+        '
+        'progressLine
+        '
+        Me.progressLine.Caption = ""
+        Me.progressLine.Edit = Me.RepositoryItemProgressBar1
+        Me.progressLine.Id = 119
+        Me.progressLine.Name = ""
+        Me.progressLine.Width = 150
+        '
+        'RepositoryItemProgressBar1
+        '
+        Me.RepositoryItemProgressBar1.Name = ""
+        '
+        'goalsBtn
+        '
+        Me.goalsBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.goalsBtn.Caption = ""
+        Me.goalsBtn.Id = 120
+        Me.goalsBtn.ImageIndex = 33
+        Me.goalsBtn.LargeImageIndex = 27
+        Me.goalsBtn.Name = ""
+        '
+        'splitTestBtn
+        '
+        Me.splitTestBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.splitTestBtn.Caption = ""
+        Me.splitTestBtn.Id = 121
+        Me.splitTestBtn.ImageIndex = 34
+        Me.splitTestBtn.LargeImageIndex = 28
+        Me.splitTestBtn.Name = ""
+        '
+        'campaignBtn
+        '
+        Me.campaignBtn.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.Check
+        Me.campaignBtn.Caption = ""
+        Me.campaignBtn.Id = 122
+        Me.campaignBtn.ImageIndex = 35
+        Me.campaignBtn.LargeImageIndex = 29
+        Me.campaignBtn.Name = ""
+        '
+        'upgradeBtn
+        '
+        Me.upgradeBtn.Caption = ""
+        Me.upgradeBtn.Id = 123
+        Me.upgradeBtn.ImageIndex = 48
+        Me.upgradeBtn.LargeImageIndex = 42
+        Me.upgradeBtn.Name = ""
+        '
+        'regBtn
+        '
+        Me.regBtn.Caption = ""
+        Me.regBtn.Id = 124
+        Me.regBtn.ImageIndex = 49
+        Me.regBtn.LargeImageIndex = 43
+        Me.regBtn.Name = ""
         '
         'ribbonImageCollection
         '
@@ -1404,38 +1396,38 @@ Partial Class Form1
         '
         'Veabapagegpme3
         '
-        Me.Veabapagegpme3.ItemLinks.Add(Me.Veaprbewabme1)
-        Me.Veabapagegpme3.ItemLinks.Add(Me.Veapptyme111)
+        Me.Veabapagegpme3.ItemLinks.Add(Me.clickExportSelectedBtn)
+        Me.Veabapagegpme3.ItemLinks.Add(Me.siteManageloginBtn)
         Me.Veabapagegpme3.Name = ""
         Me.Veabapagegpme3.Text = ""
         '
         'Veapanbbpage3
         '
-        Me.Veapanbbpage3.ItemLinks.Add(Me.VeatwothXIRPme1)
+        Me.Veapanbbpage3.ItemLinks.Add(Me.refreshBtn)
         Me.Veapanbbpage3.Name = ""
         Me.Veapanbbpage3.Text = ""
         '
         'Veapanbmepage1
         '
-        Me.Veapanbmepage1.ItemLinks.Add(Me.Veaforward)
-        Me.Veapanbmepage1.ItemLinks.Add(Me.Veareseteme1)
-        Me.Veapanbmepage1.ItemLinks.Add(Me.Veastretuem1)
-        Me.Veapanbmepage1.ItemLinks.Add(Me.Veanumslsiceanc1)
-        Me.Veapanbmepage1.ItemLinks.Add(Me.Veasversew)
+        Me.Veapanbmepage1.ItemLinks.Add(Me.visitorBtn)
+        Me.Veapanbmepage1.ItemLinks.Add(Me.actionBtn)
+        Me.Veapanbmepage1.ItemLinks.Add(Me.trafficSourcesBtn)
+        Me.Veapanbmepage1.ItemLinks.Add(Me.engagementActionsBtn)
+        Me.Veapanbmepage1.ItemLinks.Add(Me.engagementTimeBtn)
         Me.Veapanbmepage1.Name = ""
         Me.Veapanbmepage1.Text = ""
         '
         'Vewnempagegpme2
         '
-        Me.Vewnempagegpme2.ItemLinks.Add(Me.Vefontsizeme111)
-        Me.Vewnempagegpme2.ItemLinks.Add(Me.Veadelbefe1)
-        Me.Vewnempagegpme2.ItemLinks.Add(Me.FontColorBarButtonItem)
+        Me.Vewnempagegpme2.ItemLinks.Add(Me.referrerBtn)
+        Me.Vewnempagegpme2.ItemLinks.Add(Me.referringDomainBtn)
+        Me.Vewnempagegpme2.ItemLinks.Add(Me.outboundLinksBtn)
         Me.Vewnempagegpme2.Name = ""
         Me.Vewnempagegpme2.Text = ""
         '
         'Veapanbbpage7
         '
-        Me.Veapanbbpage7.ItemLinks.Add(Me.Veanewebme1)
+        Me.Veapanbbpage7.ItemLinks.Add(Me.stopReportBtn)
         Me.Veapanbbpage7.Name = ""
         Me.Veapanbbpage7.Text = ""
         '
@@ -1447,34 +1439,34 @@ Partial Class Form1
         '
         'Veanbgepapgme1
         '
-        Me.Veanbgepapgme1.ItemLinks.Add(Me.Velcobefe1)
+        Me.Veanbgepapgme1.ItemLinks.Add(Me.tweetsBtn)
         Me.Veanbgepapgme1.Name = ""
         Me.Veanbgepapgme1.Text = ""
         '
         'Veanbbpanpag9
         '
-        Me.Veanbbpanpag9.ItemLinks.Add(Me.Veawplucanbef1)
-        Me.Veanbbpanpag9.ItemLinks.Add(Me.Veachangecaseme1)
-        Me.Veanbbpanpag9.ItemLinks.Add(Me.Veacrurnbefe1)
+        Me.Veanbbpanpag9.ItemLinks.Add(Me.searchesBtn)
+        Me.Veanbbpanpag9.ItemLinks.Add(Me.keywordsBtn)
+        Me.Veanbbpanpag9.ItemLinks.Add(Me.searchEnginesBtn)
         Me.Veanbbpanpag9.Name = ""
         Me.Veanbbpanpag9.Text = ""
         '
         'Veanbbpanpag10
         '
-        Me.Veanbbpanpag10.ItemLinks.Add(Me.Veadesttytrtme2)
-        Me.Veanbbpanpag10.ItemLinks.Add(Me.SubscriptBarButtonItem)
-        Me.Veanbbpanpag10.ItemLinks.Add(Me.Veasbsceripteb1)
-        Me.Veanbbpanpag10.ItemLinks.Add(Me.Veafoltfet1)
-        Me.Veanbbpanpag10.ItemLinks.Add(Me.FontGrowBarButtonItem)
-        Me.Veanbbpanpag10.ItemLinks.Add(Me.FontShrinkBarButtonItem)
+        Me.Veanbbpanpag10.ItemLinks.Add(Me.pagesBtn)
+        Me.Veanbbpanpag10.ItemLinks.Add(Me.entranceBtn)
+        Me.Veanbbpanpag10.ItemLinks.Add(Me.exitBtn)
+        Me.Veanbbpanpag10.ItemLinks.Add(Me.downloadBtn)
+        Me.Veanbbpanpag10.ItemLinks.Add(Me.eventsBtn)
+        Me.Veanbbpanpag10.ItemLinks.Add(Me.videoBtn)
         Me.Veanbbpanpag10.Name = ""
         Me.Veanbbpanpag10.Text = ""
         '
         'Veanbbpanpag12
         '
-        Me.Veanbbpanpag12.ItemLinks.Add(Me.Veapageme1)
-        Me.Veanbbpanpag12.ItemLinks.Add(Me.Veacolourme1)
-        Me.Veanbbpanpag12.ItemLinks.Add(Me.Veanbgcoloebe1)
+        Me.Veanbbpanpag12.ItemLinks.Add(Me.goalsBtn)
+        Me.Veanbbpanpag12.ItemLinks.Add(Me.splitTestBtn)
+        Me.Veanbbpanpag12.ItemLinks.Add(Me.campaignBtn)
         Me.Veanbbpanpag12.Name = ""
         Me.Veanbbpanpag12.Text = ""
         '
@@ -1486,21 +1478,21 @@ Partial Class Form1
         '
         'Veanbbpanpag11
         '
-        Me.Veanbbpanpag11.ItemLinks.Add(Me.Veancikbefe1)
-        Me.Veanbbpanpag11.ItemLinks.Add(Me.Veavadebefe1)
-        Me.Veanbbpanpag11.ItemLinks.Add(Me.Veapensebefe1)
-        Me.Veanbbpanpag11.ItemLinks.Add(Me.Vehiliebefe1)
-        Me.Veanbbpanpag11.ItemLinks.Add(Me.Veapenebefe1)
-        Me.Veanbbpanpag11.ItemLinks.Add(Me.Veagrisebeve1)
+        Me.Veanbbpanpag11.ItemLinks.Add(Me.countriesBtn)
+        Me.Veanbbpanpag11.ItemLinks.Add(Me.citiesBtn)
+        Me.Veanbbpanpag11.ItemLinks.Add(Me.regionsBtn)
+        Me.Veanbbpanpag11.ItemLinks.Add(Me.languageBtn)
+        Me.Veanbbpanpag11.ItemLinks.Add(Me.organizationsBtn)
+        Me.Veanbbpanpag11.ItemLinks.Add(Me.hostnamesBtn)
         Me.Veanbbpanpag11.Name = ""
         Me.Veanbbpanpag11.Text = ""
         '
         'Veanbbpanpag14
         '
-        Me.Veanbbpanpag14.ItemLinks.Add(Me.Velefeebefe1)
-        Me.Veanbbpanpag14.ItemLinks.Add(Me.Vecetyebefe)
-        Me.Veanbbpanpag14.ItemLinks.Add(Me.Verighebtnx1)
-        Me.Veanbbpanpag14.ItemLinks.Add(Me.Velefjuscme1)
+        Me.Veanbbpanpag14.ItemLinks.Add(Me.webBrowserBtn)
+        Me.Veanbbpanpag14.ItemLinks.Add(Me.operatingsystemBtn)
+        Me.Veanbbpanpag14.ItemLinks.Add(Me.hardwareBtn)
+        Me.Veanbbpanpag14.ItemLinks.Add(Me.screenResolutionBtn)
         Me.Veanbbpanpag14.Name = ""
         Me.Veanbbpanpag14.Text = ""
         '
@@ -1512,16 +1504,16 @@ Partial Class Form1
         '
         'Veanbbpanpag16
         '
-        Me.Veanbbpanpag16.ItemLinks.Add(Me.Veahelpme1)
-        Me.Veanbbpanpag16.ItemLinks.Add(Me.Vetwotyebefe1)
-        Me.Veanbbpanpag16.ItemLinks.Add(Me.Veatexbefescd)
-        Me.Veanbbpanpag16.ItemLinks.Add(Me.Ribbover)
+        Me.Veanbbpanpag16.ItemLinks.Add(Me.iAbout)
+        Me.Veanbbpanpag16.ItemLinks.Add(Me.contact1Btn)
+        Me.Veanbbpanpag16.ItemLinks.Add(Me.upgradeBtn)
+        Me.Veanbbpanpag16.ItemLinks.Add(Me.regBtn)
         Me.Veanbbpanpag16.Name = ""
         Me.Veanbbpanpag16.Text = ""
         '
         'VeaStatusBar
         '
-        Me.VeaStatusBar.ItemLinks.Add(Me.Velmedebefe1)
+        Me.VeaStatusBar.ItemLinks.Add(Me.progressLine)
         Me.VeaStatusBar.Location = New System.Drawing.Point(0, 506)
         Me.VeaStatusBar.Name = ""
         Me.VeaStatusBar.Ribbon = Me.ribbonControl1
@@ -1565,9 +1557,9 @@ Partial Class Form1
         '
         'Veanbpanpag13
         '
-        Me.Veanbpanpag13.ItemLinks.Add(Me.Veastale2)
-        Me.Veanbpanpag13.ItemLinks.Add(Me.Veahanddtip2)
-        Me.Veanbpanpag13.ItemLinks.Add(Me.Vetlbrusbme)
+        Me.Veanbpanpag13.ItemLinks.Add(Me.goalsNavBtn)
+        Me.Veanbpanpag13.ItemLinks.Add(Me.splitTestNavBtn)
+        Me.Veanbpanpag13.ItemLinks.Add(Me.campaignNavBtn)
         Me.Veanbpanpag13.Name = ""
         Me.Veanbpanpag13.Text = ""
         '
@@ -1593,8 +1585,8 @@ Partial Class Form1
         Me.Veanbveabme1.ResumeLayout(False)
         Me.veagtcame1.ResumeLayout(False)
         Me.veagtcame2.ResumeLayout(False)
-        Me.My_Panel1.ResumeLayout(False)
-        Me.My_Panel1.PerformLayout()
+        Me.basic_panel.ResumeLayout(False)
+        Me.basic_panel.PerformLayout()
         Me.Veng.ResumeLayout(False)
         Me.Vedatapanme1.ResumeLayout(False)
         Me.Vedatapanme1.PerformLayout()
@@ -1614,15 +1606,15 @@ Partial Class Form1
         Me.Velevepanme2.ResumeLayout(False)
         Me.Velevepanme2.PerformLayout()
         CType(Me.Veeldlabmee3, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Veagrid, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.VeaView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.rsView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.viewList, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.vengmewbsf1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Veawemainewndbmewsf1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Veawemainewndbmewsf1.ResumeLayout(False)
         CType(Me.Vette2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ribbonControl1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ibmnebme1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Veprodewbarme1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemProgressBar1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ribbonImageCollection, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Veerldpmfe, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Veerldpmfe.ResumeLayout(False)
@@ -1632,4 +1624,124 @@ Partial Class Form1
     End Sub
 
 
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents Veanbveabme1 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents Veayeabme1 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents veagtcame1 As DevExpress.XtraNavBar.NavBarGroupControlContainer
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Veayomeabme1 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents Veatitlbeabme1 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents Veabyneabme1 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents Veavienbsme1 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents Veaplanme2 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents Veayouget1 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents Veadwnlmep As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents Veaworkme1 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents Veastrtme1 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents veagtcame2 As DevExpress.XtraNavBar.NavBarGroupControlContainer
+    Friend WithEvents Veagyesghgse As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents Veaprexplitr As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents Veaaboutpl As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents Veasrarehou1 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents Vecallsrtme2 As System.Windows.Forms.Label
+    Friend WithEvents Veng As System.Windows.Forms.GroupBox
+    Friend WithEvents Vedatapanme1 As System.Windows.Forms.Panel
+    Friend WithEvents Vedatelabme1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Vesensesppannse2 As System.Windows.Forms.Panel
+    Friend WithEvents Vealineebppanne4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Vealbelabmve1 As System.Windows.Forms.Label
+    Friend WithEvents Velevepanme1 As System.Windows.Forms.Panel
+    Friend WithEvents Velevepictme1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Veldlabmee2 As System.Windows.Forms.Label
+    Friend WithEvents Vewgtpanme2 As System.Windows.Forms.Panel
+    Friend WithEvents Vewgtlabme2 As System.Windows.Forms.Label
+    Friend WithEvents Vewgtpictme2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Verdmsfd As System.Windows.Forms.Panel
+    Friend WithEvents Vealgelabme1 As System.Windows.Forms.Label
+    Friend WithEvents Vebecewmabme1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Velevepanme2 As System.Windows.Forms.Panel
+    Friend WithEvents Vebecewmabme2 As System.Windows.Forms.Label
+    Friend WithEvents Veeldlabmee3 As System.Windows.Forms.PictureBox
+    Friend WithEvents vengmewbsf1 As DevExpress.XtraBars.Ribbon.ApplicationMenu
+    Friend WithEvents Veawemainewndbmewsf1 As DevExpress.XtraBars.PopupControlContainer
+    Friend WithEvents Vette2 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents ribbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents ibmnebme1 As DevExpress.Utils.ImageCollection
+    Friend WithEvents clickaboutBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents iAbout As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Veacanvesbf1 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents Veacanve2 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents Veacrubeibme As DevExpress.XtraBars.BarButtonGroup
+    Friend WithEvents Veacallelnewtbfmf As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Veassameme3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Veaasdveme1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Veaesconvene As DevExpress.XtraBars.BarButtonGroup
+    Friend WithEvents Veacksriprintme1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Veaprivew As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Veavbewnvewebtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Vabemrwebme1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Veabptexebeampn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Vepacybnsebef As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Veapasebne1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Veacmebewe1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Veapasew As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Veagrpvew3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Vedvewmfedtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Veapapwe As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Vefprdfew As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Veasaveme1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Veaback As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents visitorBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents actionBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents trafficSourcesBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents engagementActionsBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents engagementTimeBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pagesBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents entranceBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents exitBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents downloadBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents eventsBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents videoBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents searchesBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents keywordsBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents searchEnginesBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents goalsNavBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents splitTestNavBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents campaignNavBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents tweetsBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents countriesBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents organizationsBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents hostnamesBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents webBrowserBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents operatingsystemBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents hardwareBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents screenResolutionBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents contact1Btn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents siteManageloginBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents regBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ribbonImageCollection As DevExpress.Utils.ImageCollection
+    Friend WithEvents Vewnbepageme1 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents Veabapagegpme3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents Veapanbbpage3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents Veapanbmepage1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents Vewnempagegpme2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents Veapanbbpage7 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents VeaViewmePage As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents Veanbgepapgme1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents Veanbbpanpag9 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents Veanbbpanpag10 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents Veanbbpanpag12 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents Veanbemapage11 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents Veanbbpanpag11 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents Veanbbpanpag14 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents Veanbbpanpag15 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents Veanbbpanpag16 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents VeaStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents Veerldpmfe As DevExpress.XtraBars.PopupControlContainer
+    Friend WithEvents Vetexlbsl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Veroklbstl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Veayeabme3 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents Veanbpanpag13 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
 End Class

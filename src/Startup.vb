@@ -8,7 +8,7 @@ Public Class Startup
         Try
             If Not excl Then
                 clicky.selSite = ComboBox1.SelectedIndex
-                Form1.ComboBox2.SelectedIndex = ComboBox1.SelectedIndex
+                Form1.sitesCb.SelectedIndex = ComboBox1.SelectedIndex
             End If
             excl = False
         Catch ex As Exception

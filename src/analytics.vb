@@ -1,3 +1,35 @@
+Public Class action
+    Property Nickname As String
+    Property [Type] As String
+    Property Link As String
+    Property Date_modified As String
+    Sub New(nickname As String, type As String, link As String, date_modified As String)
+        Me.Nickname = nickname
+        Me.Type = type
+        Me.Link = link
+        Me.Date_modified = date_modified
+    End Sub
+End Class
+Public Class campaigns
+    Property Title As String
+    Property Value As Long
+    Property Value_percent As Double
+    Sub New(title As String, value As Long, value_percent As Double)
+        Me.Title = title
+        Me.Value = value
+        Me.Value_percent = value_percent
+    End Sub
+End Class
+Public Class cities
+    Property Title As String
+    Property Value As Long
+    Property Value_percent As Double
+    Sub New(title As String, value As Long, value_percent As Double)
+        Me.Title = title
+        Me.Value = value
+        Me.Value_percent = value_percent
+    End Sub
+End Class
 Public Class countries
     Property Title As String
     Property Value As Long

@@ -209,23 +209,27 @@ Public Shared Sub genTrafficSourceList()
     Dim visitors As Long
     Dim avg_time_pretty As Double
 
-    Do While reader.ReadToFollowing(Decode("mŷɧͬ"))
-        reader.ReadToFollowing(Decode("qŭɷͮѤ"))
-        source = reader.ReadElementContentAsString
+    Try
+        Do While reader.ReadToFollowing(Decode("mŷɧͬ"))
+            reader.ReadToFollowing(Decode("qŭɷͮѤ"))
+            source = reader.ReadElementContentAsString
 
-        reader.MoveToNextAttribute()
+            reader.MoveToNextAttribute()
 
-        visitors = CLng(reader.ReadElementContentAsString)
+            visitors = CLng(reader.ReadElementContentAsString)
 
-        reader.MoveToNextAttribute()
-        Try
-            avg_time_pretty = CDbl(reader.ReadElementContentAsString)
-        Catch ex As Exception
-            avg_time_pretty = 0
-        End Try
+            reader.MoveToNextAttribute()
+            Try
+                avg_time_pretty = CDbl(reader.ReadElementContentAsString)
+            Catch ex As Exception
+                avg_time_pretty = 0
+            End Try
 
-        gridTrafficSourceList.Add(New trafficSource(source, visitors, avg_time_pretty))
-    Loop
+            gridTrafficSourceList.Add(New trafficSource(source, visitors, avg_time_pretty))
+        Loop
+    Catch ex As Exception
+
+    End Try
 
 End Sub
 
@@ -275,22 +279,26 @@ Public Shared Sub genEngagementTimesList()
     Dim visitors As Long
     Dim avg_time_pretty As Double
 
-    Do While reader.ReadToFollowing(Decode("mŷɧͬ"))
-        reader.ReadToFollowing(Decode("qŭɷͮѤ"))
-        value = reader.ReadElementContentAsString
-        value = value.Replace(Decode(""), Decode("?"))
-        value = value.Replace(Decode(""), Decode("="))
-        reader.MoveToNextAttribute()
-        visitors = CLng(reader.ReadElementContentAsString)
-        Try
+    Try
+        Do While reader.ReadToFollowing(Decode("mŷɧͬ"))
+            reader.ReadToFollowing(Decode("qŭɷͮѤ"))
+            value = reader.ReadElementContentAsString
+            value = value.Replace(Decode(""), Decode("?"))
+            value = value.Replace(Decode(""), Decode("="))
             reader.MoveToNextAttribute()
-            avg_time_pretty = CDbl(reader.ReadElementContentAsString)
-        Catch ex As Exception
-            avg_time_pretty = 0
-        End Try
+            visitors = CLng(reader.ReadElementContentAsString)
+            Try
+                reader.MoveToNextAttribute()
+                avg_time_pretty = CDbl(reader.ReadElementContentAsString)
+            Catch ex As Exception
+                avg_time_pretty = 0
+            End Try
 
-        gridEngagementTimesList.Add(New engagementTimes(value, visitors, avg_time_pretty))
-    Loop
+            gridEngagementTimesList.Add(New engagementTimes(value, visitors, avg_time_pretty))
+        Loop
+    Catch ex As Exception
+
+    End Try
 
 End Sub
 
@@ -342,21 +350,25 @@ Public Shared Sub genEntranceList()
     Dim avg_time_pretty As Double
     Dim first_action_type As String
 
-    Do While reader.ReadToFollowing(Decode("mŷɧͬ"))
-        reader.ReadToFollowing(Decode("qŭɷͮѤ"))
-        value = reader.ReadElementContentAsString
-        reader.MoveToNextAttribute()
-        visitors = CLng(reader.ReadElementContentAsString)
-        Try
+    Try
+        Do While reader.ReadToFollowing(Decode("mŷɧͬ"))
+            reader.ReadToFollowing(Decode("qŭɷͮѤ"))
+            value = reader.ReadElementContentAsString
             reader.MoveToNextAttribute()
-            avg_time_pretty = CDbl(reader.ReadElementContentAsString)
-        Catch ex As Exception
-            avg_time_pretty = 0
-        End Try
-        reader.MoveToNextAttribute()
-        first_action_type = reader.ReadElementContentAsString
-        gridEntranceList.Add(New entrance(value, visitors, avg_time_pretty, first_action_type))
-    Loop
+            visitors = CLng(reader.ReadElementContentAsString)
+            Try
+                reader.MoveToNextAttribute()
+                avg_time_pretty = CDbl(reader.ReadElementContentAsString)
+            Catch ex As Exception
+                avg_time_pretty = 0
+            End Try
+            reader.MoveToNextAttribute()
+            first_action_type = reader.ReadElementContentAsString
+            gridEntranceList.Add(New entrance(value, visitors, avg_time_pretty, first_action_type))
+        Loop
+    Catch ex As Exception
+
+    End Try
 
 End Sub
 
@@ -1176,7 +1188,7 @@ Public Shared Sub genBasicData()
 End Sub
 
 
-Private Shared Function Decode(ByVal encoded As String) As String
+Friend Shared Function Decode(ByVal encoded As String) As String
     Dim length As Integer = encoded.Length, chars As Char() = New Char(length - 1) {}, index As Integer = 0
     While index < chars.Length
         Dim ch As Char = encoded(index), low As Byte = CByte((AscW(ch) Xor (length - index)) And &HFF), high As Byte = CByte(((AscW(ch) >> 8) Xor index) And &HFF)

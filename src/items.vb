@@ -96,6 +96,20 @@ Public Class video
 
 End Class
 
+Public Class webBrowsers
+    Public Property Title As String
+    Public Property Value As Long
+    Public Property Value_percent As Double
+
+    Public Sub New(Title As String, Value As Long, Value_percent As Double)
+
+        Me.Title = Title
+        Me.Value = Value
+        Me.Value_percent = Value_percent
+    End Sub
+
+End Class
+
 Public Class threadFlag
     Public Event VariableChanged(flag As Integer)
 

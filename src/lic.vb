@@ -63,8 +63,7 @@ Public Class lic
 
     Public Sub createRegKeys()
         Dim key As Microsoft.Win32.RegistryKey
-        key = Global.Microsoft.Win32.Registry.CurrentUser.OpenSubKey("FanImpTool", True)
-        key = key.CreateSubKey("FanImpTool")
+        key = Global.Microsoft.Win32.Registry.CurrentUser.CreateSubKey("FanImpTool")
         key.SetValue("FanLicKey", "")
         key.SetValue("UsrName", "")
         key.SetValue("ActKey", "")

@@ -39,6 +39,18 @@ Partial Friend NotInheritable Class MySettings
             Return defaultInstance
         End Get
     End Property
+
+    <Global.System.Configuration.UserScopedSettingAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+    Public Property sites() As String
+        Get
+            Return CType(Me("sites"),String)
+        End Get
+        Set
+            Me("sites") = value
+        End Set
+    End Property
 End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _

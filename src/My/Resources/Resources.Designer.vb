@@ -112,5 +112,61 @@ Friend Module Resources
             Return CType(obj, System.Drawing.Bitmap)
         End Get
     End Property
+
+    Friend ReadOnly Property _17 As System.Drawing.Bitmap
+        Get
+            Dim obj As Object = ResourceManager.GetObject("_17", resourceCulture)
+            Return CType(obj, System.Drawing.Bitmap)
+        End Get
+    End Property
+
+    Friend ReadOnly Property _1st As System.Drawing.Bitmap
+        Get
+            Dim obj As Object = ResourceManager.GetObject("_1st", resourceCulture)
+            Return CType(obj, System.Drawing.Bitmap)
+        End Get
+    End Property
+
+    Friend ReadOnly Property _2nd As System.Drawing.Bitmap
+        Get
+            Dim obj As Object = ResourceManager.GetObject("_2nd", resourceCulture)
+            Return CType(obj, System.Drawing.Bitmap)
+        End Get
+    End Property
+
+    Friend ReadOnly Property _3rd As System.Drawing.Bitmap
+        Get
+            Dim obj As Object = ResourceManager.GetObject("_3rd", resourceCulture)
+            Return CType(obj, System.Drawing.Bitmap)
+        End Get
+    End Property
+
+    Friend ReadOnly Property _4th As System.Drawing.Bitmap
+        Get
+            Dim obj As Object = ResourceManager.GetObject("_4th", resourceCulture)
+            Return CType(obj, System.Drawing.Bitmap)
+        End Get
+    End Property
+
+    Friend ReadOnly Property _buy As System.Drawing.Bitmap
+        Get
+            Dim obj As Object = ResourceManager.GetObject("_buy", resourceCulture)
+            Return CType(obj, System.Drawing.Bitmap)
+        End Get
+    End Property
+
+    Friend ReadOnly Property start As System.Drawing.Bitmap
+        Get
+            Dim obj As Object = ResourceManager.GetObject("start", resourceCulture)
+            Return CType(obj, System.Drawing.Bitmap)
+        End Get
+    End Property
+
+    Friend ReadOnly Property end_btn As System.Drawing.Bitmap
+        Get
+            Dim obj As Object = ResourceManager.GetObject("end_btn", resourceCulture)
+            Return CType(obj, System.Drawing.Bitmap)
+        End Get
+    End Property
 End Module
 End Namespace
