@@ -38,7 +38,7 @@ Public Module Ui
     Public Function MainWindow() As a.Form1
         Dim form As a.Form1 = a.My.MyProject.Forms.a_Form1
         If Not form.Visible Then
-            If a.My.MySettings.Default.sites = "" Then SaveSites("Demo", "1000", "k1")
+            If a.My.MySettings.Default.sites = "" Then a.My.MySettings.Default.sites = "Demo" & vbTab & "1000" & vbTab & "k1"
             OnForm(Of a.Startup)(Sub(startup) startup.Close())
             form.Show()
             WaitFor(Function() Not a.My.MyProject.Forms.Startup.Visible)
@@ -46,9 +46,10 @@ Public Module Ui
         Return form
     End Function
 
-    ''' <summary>Saves sites as the site manager keeps them: nickname, site id and site key for each.</summary>
-    Public Sub SaveSites(ParamArray fields As String())
+    ''' <summary>Saves sites as the site manager keeps them (nickname, site id and site key for each) and loads them as Startup does.</summary>
+    Public Sub LoadSites(ParamArray fields As String())
         a.My.MySettings.Default.sites = String.Join(vbLf, Enumerable.Range(0, fields.Length \ 3).Select(Function(i) String.Join(vbTab, fields, i * 3, 3)))
+        a.My.MyProject.Forms.siteManager.load_config()
     End Sub
 
     Public Sub WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 30)
@@ -69,9 +70,9 @@ Public Module Ui
         Return Nothing
     End Function
 
-    ''' <summary>A field of the form that the program keeps Private.</summary>
+    ''' <summary>A control of the form that the program keeps Private (a WithEvents field is a property).</summary>
     Public Function Field(Of T)(form As a.Form1, name As String) As T
-        Return CType(GetType(a.Form1).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form), T)
+        Return CType(GetType(a.Form1).GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form), T)
     End Function
 
     ''' <summary>Clicks the on-screen ribbon button of an item, on its page, as a user does.</summary>
