@@ -102,6 +102,22 @@ Public Module Ui
         timer.Start()
     End Sub
 
+    ''' <summary>Runs work, closing every message box it shows; returns how many it showed.</summary>
+    Public Function MessageBoxesDuring(work As Action) As Integer
+        Dim count As Integer = 0
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm").ToList()
+                                       count += 1
+                                       box.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        work()
+        timer.Stop()
+        Return count
+    End Function
+
     ''' <summary>The grid that shows the reports.</summary>
     Public Function Grid(form As a.Form1) As DataGridView
         Return Find(Of DataGridView)(form, Function(g) TypeOf g.Parent Is DevExpress.XtraGrid.GridControl)
