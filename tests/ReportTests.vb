@@ -3,14 +3,6 @@ Imports a
 
 Public Class ReportTests
 
-    Private Shared Sub Fetch(form As Form1, site As Integer, span As Integer)
-        form.sitesCb.SelectedIndex = site
-        form.ComboBox1.SelectedIndex = span
-        form.startBtn.PerformClick()
-        Assert.False(form.startBtn.Enabled OrElse form.sitesCb.Enabled OrElse form.ComboBox1.Enabled)
-        Ui.WaitFor(Function() form.startBtn.Enabled)
-    End Sub
-
     Private Shared Function Titles(form As Form1) As String()
         Dim grid = Ui.Grid(form)
         Return Enumerable.Range(0, grid.RowCount).Select(Function(r) CStr(grid.Rows(r).Cells(0).Value)).ToArray()
@@ -25,7 +17,7 @@ Public Class ReportTests
                    Dim form = Ui.MainWindow()
                    Ui.LoadSites("A", "1000", "k1", "B", "2000", "k2")
 
-                   Fetch(form, 0, 0)
+                   Ui.Fetch(form, 0, 0)
                    Dim progress = Ui.Find(Of ProgressBar)(form, Function(p) p.Tag Is form.progressLine)
                    Assert.Equal(100, progress.Value)
                    Assert.False(Ui.Field(Of DevExpress.XtraBars.BarButtonItem)(form, "stopReportBtn").Enabled)
@@ -34,11 +26,11 @@ Public Class ReportTests
                    Assert.Equal({"a1", "a2"}, Titles(form))
                    Assert.Equal({"Link", "Views"}, {Ui.Grid(form).Columns(2).HeaderText, Ui.Grid(form).Columns(3).HeaderText})
 
-                   Fetch(form, 1, 0)
+                   Ui.Fetch(form, 1, 0)
                    Ui.Click(form, form.pagesBtn)
                    Assert.Equal({"b1"}, Titles(form))
 
-                   Fetch(form, 0, 1)
+                   Ui.Fetch(form, 0, 1)
                    Ui.Click(form, form.countriesBtn)
                    Assert.Equal({"c1", "c2", "c3"}, Titles(form))
                End Sub)
@@ -47,10 +39,10 @@ Public Class ReportTests
     <Fact>
     Public Sub EveryReportButtonShowsItsListAndTakesThePressedState()
         Ui.Run(Sub()
-                   Reports.Write("1000", "k1", 0, "r1,5,50,1", "r2,3,30,2")
+                   Reports.Write("1001", "k1", 0, "r1,5,50,1", "r2,3,30,2")
                    Dim form = Ui.MainWindow()
-                   Ui.LoadSites("A", "1000", "k1")
-                   Fetch(form, 0, 0)
+                   Ui.LoadSites("A", "1001", "k1")
+                   Ui.Fetch(form, 0, 0)
                    ' Visitors, actions and the engagement reports look for blank names or replace a blank string: they read nothing.
                    Dim empty = {form.visitorBtn, form.actionBtn, form.engagementActionsBtn, form.engagementTimeBtn}
                    Dim filled = {form.trafficSourcesBtn, form.pagesBtn, form.entranceBtn, form.exitBtn, form.downloadBtn, form.eventsBtn,
@@ -71,11 +63,11 @@ Public Class ReportTests
     <Fact>
     Public Sub BasicDataButtonShowsThePanelAndAReportHidesIt()
         Ui.Run(Sub()
-                   Reports.Write("1000", "k1", 0, "r1,5,50,1")
+                   Reports.Write("1002", "k1", 0, "r1,5,50,1")
                    Dim form = Ui.MainWindow()
-                   Ui.LoadSites("A", "1000", "k1")
+                   Ui.LoadSites("A", "1002", "k1")
                    Dim export = Ui.Field(Of DevExpress.XtraBars.BarButtonItem)(form, "clickExportSelectedBtn")
-                   Fetch(form, 0, 0)
+                   Ui.Fetch(form, 0, 0)
                    Ui.Click(form, form.hostnamesBtn)
                    clicky.visitors = "12"
                    clicky.bounce_rate = "40%"
@@ -92,9 +84,9 @@ Public Class ReportTests
     <Fact>
     Public Sub StopEndsTheFetchAtTheNextReport()
         Ui.Run(Sub()
-                   Reports.Write("1000", "k1", 0, "r1,5,50,1")
+                   Reports.Write("1003", "k1", 0, "r1,5,50,1")
                    Dim form = Ui.MainWindow()
-                   Ui.LoadSites("A", "1000", "k1")
+                   Ui.LoadSites("A", "1003", "k1")
                    Dim stopBtn = Ui.Field(Of DevExpress.XtraBars.BarButtonItem)(form, "stopReportBtn")
                    Dim reached As New ManualResetEventSlim(), stopped As New ManualResetEventSlim()
                    Dim holdFetch As a.functions.ThreadBasicDataCompleteEventHandler = Sub()
@@ -122,10 +114,10 @@ Public Class ReportTests
     <Fact>
     Public Sub AReportThatCannotBeReadDoesNotStopTheLaterOnes()
         Ui.Run(Sub()
-                   Reports.Write("1000", "k1", 0, "r1,many,50,1")
+                   Reports.Write("1004", "k1", 0, "r1,many,50,1")
                    Dim form = Ui.MainWindow()
-                   Ui.LoadSites("A", "1000", "k1")
-                   Fetch(form, 0, 0)
+                   Ui.LoadSites("A", "1004", "k1")
+                   Ui.Fetch(form, 0, 0)
                    Assert.True(form.trafficSourcesBtn.Enabled AndAlso form.entranceBtn.Enabled AndAlso form.screenResolutionBtn.Enabled)
                End Sub)
     End Sub

@@ -52,6 +52,15 @@ Public Module Ui
         a.My.MyProject.Forms.siteManager.load_config()
     End Sub
 
+    ''' <summary>Picks a site and a time span in the main window and fetches its reports with Start.</summary>
+    Public Sub Fetch(form As a.Form1, site As Integer, span As Integer)
+        form.sitesCb.SelectedIndex = site
+        form.ComboBox1.SelectedIndex = span
+        form.startBtn.PerformClick()
+        Assert.False(form.startBtn.Enabled OrElse form.sitesCb.Enabled OrElse form.ComboBox1.Enabled)
+        WaitFor(Function() form.startBtn.Enabled)
+    End Sub
+
     Public Sub WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 30)
         Dim clock = Stopwatch.StartNew()
         While Not condition()
@@ -90,11 +99,11 @@ Public Module Ui
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Hands the next form of type T that shows (a dialog or a message box) to handle.</summary>
-    Public Sub OnForm(Of T As Form)(handle As Action(Of T))
+    ''' <summary>Hands the next form of type T (that match accepts) that shows to handle.</summary>
+    Public Sub OnForm(Of T As Form)(handle As Action(Of T), Optional match As Func(Of T, Boolean) = Nothing)
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   Dim shown As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                   Dim shown As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso (match Is Nothing OrElse match(f)))
                                    If shown Is Nothing Then Return
                                    timer.Stop()
                                    handle(shown)

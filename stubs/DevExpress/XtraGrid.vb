@@ -126,16 +126,21 @@ Namespace DevExpress.XtraGrid
         Private Sub OnCellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs)
             Dim column = TryCast(_table.Columns(e.ColumnIndex).Tag, GridColumn)
             Dim list = _list
-            Dim properties = _itemProperties
-            If column Is Nothing OrElse list Is Nothing OrElse properties Is Nothing OrElse String.IsNullOrEmpty(column.FieldName) Then Return
-            Dim [property] = properties.Find(column.FieldName, True)
-            If [property] Is Nothing Then Return
+            If column Is Nothing OrElse list Is Nothing Then Return
             Try
-                If e.RowIndex < list.Count Then e.Value = [property].GetValue(list(e.RowIndex))
+                If e.RowIndex < list.Count Then e.Value = CellValue(list(e.RowIndex), column)
             Catch ex As ArgumentOutOfRangeException
                 ' The list shrank on another thread; the refresh it posted follows.
             End Try
         End Sub
+
+        ''' <summary>The item's property named by the column's FieldName, or Nothing.</summary>
+        Private Function CellValue(item As Object, column As GridColumn) As Object
+            Dim properties = _itemProperties
+            If properties Is Nothing OrElse String.IsNullOrEmpty(column.FieldName) Then Return Nothing
+            Dim [property] = properties.Find(column.FieldName, True)
+            Return If([property] Is Nothing, Nothing, [property].GetValue(item))
+        End Function
 
         Protected Overrides Sub Dispose(disposing As Boolean)
             Dim list = TryCast(_list, IBindingList)
