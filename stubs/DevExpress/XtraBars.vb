@@ -112,25 +112,11 @@ Namespace DevExpress.XtraBars
         End Sub
     End Class
 
-    ''' <summary>A caption shown as text.</summary>
+    ''' <summary>A caption shown as text; the app links none, so it is never shown.</summary>
     Public Class BarStaticItem
         Inherits BarItem
 
-        Private _textAlignment As StringAlignment
-
         Public Property TextAlignment As StringAlignment
-            Get
-                Return _textAlignment
-            End Get
-            Set(value As StringAlignment)
-                _textAlignment = value
-                NotifyChanged()
-            End Set
-        End Property
-
-        Friend Overrides Function CreateView(buttonSize As Size) As Control
-            Return New BarStaticItemView(Me) With {.Height = buttonSize.Height}
-        End Function
     End Class
 
     ''' <summary>Items kept together; shown as one button of its own.</summary>
@@ -296,30 +282,6 @@ Namespace DevExpress.XtraBars
             BackColor = If(down, PressedColor, If(_item.Enabled, Color.White, Color.Gainsboro))
             FlatAppearance.BorderColor = If(down, Color.DarkOrange, Color.DarkGray)
             FlatAppearance.BorderSize = If(down, 2, 1)
-        End Sub
-    End Class
-
-    ''' <summary>The on-screen text of a BarStaticItem; Tag is the item.</summary>
-    Friend Class BarStaticItemView
-        Inherits Label
-
-        Private ReadOnly _item As BarStaticItem
-
-        Friend Sub New(item As BarStaticItem)
-            _item = item
-            Tag = item
-            Bind(Me, item, AddressOf ApplyState)
-        End Sub
-
-        Private Sub ApplyState()
-            Text = _item.Caption
-            Enabled = _item.Enabled
-            Select Case _item.TextAlignment
-                Case StringAlignment.Center : TextAlign = ContentAlignment.MiddleCenter
-                Case StringAlignment.Far : TextAlign = ContentAlignment.MiddleRight
-                Case Else : TextAlign = ContentAlignment.MiddleLeft
-            End Select
-            Width = Math.Max(PreferredWidth, 24)
         End Sub
     End Class
 
