@@ -45,6 +45,8 @@ Partial Public Class Form1
             progressLine.EditValue = 100
             stopAllFlag = False
             progressLine.Caption = clicky.Decode(2) & sitesCb.SelectedItem & clicky.Decode("#Īȡ") & ComboBox1.SelectedItem & clicky.Decode("#īȡ")
+            If func.errorMessage <> "" Then MessageBox.Show(func.errorMessage)
+            func.errorMessage = ""
         End If
     End Sub
 

@@ -50,12 +50,12 @@ Public Class Startup
         If clicky.nickname.Count < 1 Then
             siteManager.ShowDialog()
         End If
-        If (clicky.nickname.Count = 1) And (clicky.nickname(0) = "") Then
+        If (clicky.nickname.Count = 1) AndAlso (clicky.nickname(0) = "") Then
             siteManager.ShowDialog()
         End If
         clicky.seltime = 0
         ComboBox1.Items.AddRange(clicky.nickname.ToArray)
-        ComboBox1.SelectedIndex = 0
+        If ComboBox1.Items.Count > 0 Then ComboBox1.SelectedIndex = 0
         Form1.licEnforce()
     End Sub
 

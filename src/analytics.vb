@@ -90,24 +90,21 @@ Public Class events
     Property Value As Long
     Property Value_percent As Double
     ''' <summary>
-    ''' Exposed as a Double but held as text: each set formats with CStr and each get parses again
-    ''' with CDbl, both using the current culture.
+    ''' Held as text, as the other row kinds hold their url.
     ''' </summary>
-    Property Url As Double
+    Property Url As String
         Get
-            Return CDbl(_url)
+            Return _url
         End Get
-        Set(value As Double)
-            _url = CStr(value)
+        Set(value As String)
+            _url = value
         End Set
     End Property
     Sub New(title As String, value As Long, value_percent As Double, url As String)
         Me.Title = title
         Me.Value = value
         Me.Value_percent = value_percent
-        ' The url text must parse as a number under the current culture, or CDbl throws
-        ' InvalidCastException; "12.5" converts, a page path does not.
-        Me.Url = CDbl(url)
+        Me.Url = url
     End Sub
 End Class
 ''' <summary>

@@ -81,7 +81,9 @@ Public Shared Sub getAccData()
 
         Loop
     Catch ex As Exception
-
+        MessageBox.Show(ex.Message)
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -152,6 +154,8 @@ Public Shared Sub genVisitorList()
 
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -193,6 +197,8 @@ Public Shared Sub genActionList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -229,6 +235,8 @@ Public Shared Sub genTrafficSourceList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -263,6 +271,8 @@ Public Shared Sub genEngagementActionsList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -298,6 +308,8 @@ Public Shared Sub genEngagementTimesList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -333,6 +345,8 @@ Public Shared Sub genPagesList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -342,7 +356,7 @@ Public Shared Sub genEntranceList()
     gridEntranceList.Clear()
 
     Dim reqURL As String = Decode("") & site_id(selSite) & Decode("") & sitekey(selSite) & Decode("")
-    Dim url As String = reqURL & timeSpan(seltime)
+    Dim url As String = reqURL & timeSpan(seltime) & miscInfo
     Dim reader As New Xml.XmlTextReader(url) With {.DtdProcessing = Xml.DtdProcessing.Ignore}
 
     Dim value As String
@@ -368,6 +382,8 @@ Public Shared Sub genEntranceList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -397,6 +413,8 @@ Public Shared Sub genExitPagesList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -432,6 +450,8 @@ Public Shared Sub genDownloadsList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -467,6 +487,8 @@ Public Shared Sub genEventsList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -491,14 +513,20 @@ Public Shared Sub genVideoList()
             value = reader.ReadElementContentAsString
             reader.MoveToNextAttribute()
             visitors = CLng(reader.ReadElementContentAsString)
-            reader.MoveToNextAttribute()
-            avg_time_total = CDbl(reader.ReadElementContentAsString)
+            Try
+                reader.MoveToNextAttribute()
+                avg_time_total = CDbl(reader.ReadElementContentAsString)
+            Catch ex As Exception
+                avg_time_total = 0
+            End Try
             reader.MoveToNextAttribute()
             first_action_type = reader.ReadElementContentAsString
             gridVideoList.Add(New video(value, visitors, avg_time_total, first_action_type))
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -534,6 +562,8 @@ Public Shared Sub genReferrersList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -566,6 +596,8 @@ Public Shared Sub genReferingDomainsList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -601,6 +633,8 @@ Public Shared Sub genOutbondLinksList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -633,6 +667,8 @@ Public Shared Sub genSearchesList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -665,6 +701,8 @@ Public Shared Sub genKeywordsList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -697,6 +735,8 @@ Public Shared Sub genSearchesEngineList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -729,6 +769,8 @@ Public Shared Sub genGoalsList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -761,6 +803,8 @@ Public Shared Sub genSplitTestsList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -793,6 +837,8 @@ Public Shared Sub genCampaignsList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -825,6 +871,8 @@ Public Shared Sub genTweetsList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -857,6 +905,8 @@ Public Shared Sub genCountriesList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -889,6 +939,8 @@ Public Shared Sub genCitiesList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -921,6 +973,8 @@ Public Shared Sub genRegionsList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -953,6 +1007,8 @@ Public Shared Sub genLanguagesList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -985,6 +1041,8 @@ Public Shared Sub genOrganizationsList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -1017,6 +1075,8 @@ Public Shared Sub genHostnamesList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -1049,6 +1109,8 @@ Public Shared Sub genWebBrowsersList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -1081,6 +1143,8 @@ Public Shared Sub genOperatingSystemsList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -1113,6 +1177,8 @@ Public Shared Sub genHardwareList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -1145,6 +1211,8 @@ Public Shared Sub genScreenResolutionsList()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub
@@ -1183,6 +1251,8 @@ Public Shared Sub genBasicData()
         Loop
     Catch ex As Exception
 
+    Finally
+        reader.Close()
     End Try
 
 End Sub

@@ -69,6 +69,8 @@ Public Class functions
 
     Public Event ThreadScreenResolutionsListComplete()
 
+    Public errorMessage As String = ""
+
     Public Sub getAllData()
         Try
             If Form1.stopAllFlag Then
@@ -232,7 +234,7 @@ Public Class functions
             End If
             getScreenResolutionsList()
         Catch ex As System.Exception
-
+            If Not Form1.stopAllFlag Then errorMessage = ex.Message
         End Try
 
         RaiseEvent ThreadGetAllDataComplete()

@@ -76,11 +76,11 @@ Public Class video
     Public Property Action As String
 
     Private mUrl As String
-    Public Property Url As Double
+    Public Property Url As String
         Get
             Return mUrl
         End Get
-        Set(ByVal value As Double)
+        Set(ByVal value As String)
             mUrl = value
         End Set
     End Property

@@ -33,13 +33,13 @@ Public Class DialogTests
         Ui.Run(Sub()
                    Dim form = Ui.MainWindow()
                    Ui.LoadSites("A", "1000", "k1")
-                   Dim raised = False, shownRows = -1
+                   Dim raised = False, shownRows = -1, boxes = -1
                    Dim onAccData As functions.ThreadAccDataCompleteEventHandler = Sub() raised = True
                    AddHandler form.func.ThreadAccDataComplete, onAccData
                    Ui.OnForm(Of siteManager)(Sub(manager)
                                                  manager.unameBox.Text = "user"
                                                  manager.passBox.Text = "secret"
-                                                 manager.getSitesBtn.PerformClick()
+                                                 boxes = Ui.MessageBoxesDuring(AddressOf manager.getSitesBtn.PerformClick)
                                                  shownRows = manager.sitesGrid.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow)
                                                  manager.Close()
                                              End Sub)
@@ -47,7 +47,8 @@ Public Class DialogTests
                    RemoveHandler form.func.ThreadAccDataComplete, onAccData
                    Assert.True(raised)
                    Assert.Equal({"user", "secret"}, {clicky.uname, clicky.pass})
-                   ' The account's sites are read with a blank element name, so the answer holds none.
+                   ' No answer is to be had for this account: the error is shown and no site is read.
+                   Assert.Equal(1, boxes)
                    Assert.Empty(clicky.nickname)
                    Assert.Equal(0, shownRows)
                End Sub)

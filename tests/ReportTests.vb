@@ -112,6 +112,20 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub EventsAndVideosKeepPageUrlsAndRowsWithoutATime()
+        Ui.Run(Sub()
+                   Reports.Write("1006", "k1", 0, "v1,5,,/v1", "v2,3,30,/v2")
+                   Dim form = Ui.MainWindow()
+                   Ui.LoadSites("A", "1006", "k1")
+                   Ui.Fetch(form, 0, 0)
+                   For Each button In {form.eventsBtn, form.videoBtn}
+                       Ui.Click(form, button)
+                       Assert.Equal({"v1", "v2"}, Titles(form))
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AReportThatCannotBeReadDoesNotStopTheLaterOnes()
         Ui.Run(Sub()
                    Reports.Write("1004", "k1", 0, "r1,many,50,1")

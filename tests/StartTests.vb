@@ -11,4 +11,21 @@ Public Class StartTests
                    Assert.True(Ui.Grid(form).Visible)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub StartupOpensWithNoSiteSavedAndStartThenShowsTheError()
+        Ui.Run(Sub()
+                   Dim form = Ui.MainWindow()
+                   Ui.LoadSites()
+                   Ui.OnForm(Of a.siteManager)(Sub(manager) manager.Close())
+                   Dim boxes = -1
+                   Ui.OnForm(Of a.Startup)(Sub(startup) boxes = Ui.MessageBoxesDuring(Sub()
+                                                                                         startup.StartBtn.PerformClick()
+                                                                                         Ui.WaitFor(Function() form.startBtn.Enabled)
+                                                                                     End Sub))
+                   a.My.MyProject.Forms.Startup = Nothing
+                   a.My.MyProject.Forms.Startup.ShowDialog()
+                   Assert.Equal(1, boxes)
+               End Sub)
+    End Sub
 End Class
