@@ -10,89 +10,89 @@ Partial Class Form1
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.SplitContainerControl1 = New DevExpress.XtraEditors.SplitContainerControl
         Me.startBtn = New DevExpress.XtraEditors.SimpleButton
-        Me.Veanbveabme1 = New DevExpress.XtraNavBar.NavBarControl
-        Me.Veayeabme1 = New DevExpress.XtraNavBar.NavBarGroup
-        Me.veagtcame1 = New DevExpress.XtraNavBar.NavBarGroupControlContainer
+        Me.mainNavBar = New DevExpress.XtraNavBar.NavBarControl
+        Me.timeSpanGroup = New DevExpress.XtraNavBar.NavBarGroup
+        Me.timeSpanContainer = New DevExpress.XtraNavBar.NavBarGroupControlContainer
         Me.ComboBox1 = New System.Windows.Forms.ComboBox
-        Me.Veayomeabme1 = New DevExpress.XtraNavBar.NavBarItem
-        Me.Veatitlbeabme1 = New DevExpress.XtraNavBar.NavBarItem
-        Me.Veabyneabme1 = New DevExpress.XtraNavBar.NavBarItem
-        Me.Veavienbsme1 = New DevExpress.XtraNavBar.NavBarItem
-        Me.Veaplanme2 = New DevExpress.XtraNavBar.NavBarItem
-        Me.Veayouget1 = New DevExpress.XtraNavBar.NavBarItem
-        Me.Veadwnlmep = New DevExpress.XtraNavBar.NavBarItem
-        Me.Veaworkme1 = New DevExpress.XtraNavBar.NavBarItem
-        Me.Veastrtme1 = New DevExpress.XtraNavBar.NavBarItem
-        Me.veagtcame2 = New DevExpress.XtraNavBar.NavBarGroupControlContainer
+        Me.todayItem = New DevExpress.XtraNavBar.NavBarItem
+        Me.yesterdayItem = New DevExpress.XtraNavBar.NavBarItem
+        Me.twoDaysAgoItem = New DevExpress.XtraNavBar.NavBarItem
+        Me.last7daysItem = New DevExpress.XtraNavBar.NavBarItem
+        Me.last14daysItem = New DevExpress.XtraNavBar.NavBarItem
+        Me.last28daysItem = New DevExpress.XtraNavBar.NavBarItem
+        Me.last60daysItem = New DevExpress.XtraNavBar.NavBarItem
+        Me.last90daysItem = New DevExpress.XtraNavBar.NavBarItem
+        Me.last180daysItem = New DevExpress.XtraNavBar.NavBarItem
+        Me.sitesContainer = New DevExpress.XtraNavBar.NavBarGroupControlContainer
         Me.sitesCb = New System.Windows.Forms.ComboBox
-        Me.Veagyesghgse = New DevExpress.XtraNavBar.NavBarGroup
-        Me.Veaprexplitr = New DevExpress.XtraNavBar.NavBarItem
-        Me.Veaaboutpl = New DevExpress.XtraNavBar.NavBarItem
-        Me.Veasrarehou1 = New DevExpress.XtraNavBar.NavBarItem
+        Me.sitesGroup = New DevExpress.XtraNavBar.NavBarGroup
+        Me.demoItem = New DevExpress.XtraNavBar.NavBarItem
+        Me.calendarItem = New DevExpress.XtraNavBar.NavBarItem
+        Me.tasksItem = New DevExpress.XtraNavBar.NavBarItem
         Me.ImageList2 = New System.Windows.Forms.ImageList(Me.components)
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
         Me.basic_panel = New System.Windows.Forms.Panel
-        Me.Vecallsrtme2 = New System.Windows.Forms.Label
-        Me.Veng = New System.Windows.Forms.GroupBox
-        Me.Vedatapanme1 = New System.Windows.Forms.Panel
-        Me.Vedatelabme1 = New System.Windows.Forms.Label
-        Me.PictureBox1 = New System.Windows.Forms.PictureBox
+        Me.visitNow_label = New System.Windows.Forms.Label
+        Me.basicDataGroupBox = New System.Windows.Forms.GroupBox
+        Me.bounce_row = New System.Windows.Forms.Panel
+        Me.bounce_label = New System.Windows.Forms.Label
+        Me.bounce_icon = New System.Windows.Forms.PictureBox
         Me.bounce_value = New System.Windows.Forms.Label
-        Me.Vesensesppannse2 = New System.Windows.Forms.Panel
-        Me.Vealineebppanne4 = New System.Windows.Forms.PictureBox
-        Me.Vealbelabmve1 = New System.Windows.Forms.Label
+        Me.visits_row = New System.Windows.Forms.Panel
+        Me.visits_icon = New System.Windows.Forms.PictureBox
+        Me.visits_label = New System.Windows.Forms.Label
         Me.visits_value = New System.Windows.Forms.Label
-        Me.Velevepanme1 = New System.Windows.Forms.Panel
-        Me.Velevepictme1 = New System.Windows.Forms.PictureBox
+        Me.avgtmperv_row = New System.Windows.Forms.Panel
+        Me.avgtmperv_icon = New System.Windows.Forms.PictureBox
         Me.avgtmperv_value = New System.Windows.Forms.Label
-        Me.Veldlabmee2 = New System.Windows.Forms.Label
-        Me.Vewgtpanme2 = New System.Windows.Forms.Panel
+        Me.avgtmperv_label = New System.Windows.Forms.Label
+        Me.totalTime_row = New System.Windows.Forms.Panel
         Me.totalTime_value = New System.Windows.Forms.Label
-        Me.Vewgtlabme2 = New System.Windows.Forms.Label
-        Me.Vewgtpictme2 = New System.Windows.Forms.PictureBox
-        Me.Verdmsfd = New System.Windows.Forms.Panel
-        Me.Vealgelabme1 = New System.Windows.Forms.Label
+        Me.totalTime_label = New System.Windows.Forms.Label
+        Me.totalTime_icon = New System.Windows.Forms.PictureBox
+        Me.actions_row = New System.Windows.Forms.Panel
+        Me.actions_label = New System.Windows.Forms.Label
         Me.actions_value = New System.Windows.Forms.Label
-        Me.Vebecewmabme1 = New System.Windows.Forms.PictureBox
-        Me.Velevepanme2 = New System.Windows.Forms.Panel
-        Me.Vebecewmabme2 = New System.Windows.Forms.Label
+        Me.actions_icon = New System.Windows.Forms.PictureBox
+        Me.aplv_row = New System.Windows.Forms.Panel
+        Me.aplv_label = New System.Windows.Forms.Label
         Me.aplv_value = New System.Windows.Forms.Label
-        Me.Veeldlabmee3 = New System.Windows.Forms.PictureBox
+        Me.aplv_icon = New System.Windows.Forms.PictureBox
         Me.visitNow_value = New System.Windows.Forms.Label
         Me.rsView = New DevExpress.XtraGrid.GridControl
         Me.viewList = New DevExpress.XtraGrid.Views.Grid.GridView
-        Me.vengmewbsf1 = New DevExpress.XtraBars.Ribbon.ApplicationMenu(Me.components)
-        Me.Veawemainewndbmewsf1 = New DevExpress.XtraBars.PopupControlContainer(Me.components)
-        Me.Vette2 = New DevExpress.XtraEditors.ButtonEdit
+        Me.appMenu = New DevExpress.XtraBars.Ribbon.ApplicationMenu(Me.components)
+        Me.appMenuBottomPane = New DevExpress.XtraBars.PopupControlContainer(Me.components)
+        Me.appMenuButtonEdit = New DevExpress.XtraEditors.ButtonEdit
         Me.ribbonControl1 = New DevExpress.XtraBars.Ribbon.RibbonControl
-        Me.ibmnebme1 = New DevExpress.Utils.ImageCollection(Me.components)
+        Me.ribbonSmallImageCollection = New DevExpress.Utils.ImageCollection(Me.components)
         Me.clickExportSelectedBtn = New DevExpress.XtraBars.BarButtonItem
         Me.stopReportBtn = New DevExpress.XtraBars.BarButtonItem
         Me.clickaboutBtn = New DevExpress.XtraBars.BarButtonItem
         Me.iAbout = New DevExpress.XtraBars.BarButtonItem
-        Me.Veacanvesbf1 = New DevExpress.XtraBars.BarStaticItem
-        Me.Veacanve2 = New DevExpress.XtraBars.BarStaticItem
-        Me.Veacrubeibme = New DevExpress.XtraBars.BarButtonGroup
-        Me.Veacallelnewtbfmf = New DevExpress.XtraBars.BarButtonItem
-        Me.Veassameme3 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veaasdveme1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veaesconvene = New DevExpress.XtraBars.BarButtonGroup
-        Me.Veacksriprintme1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veaprivew = New DevExpress.XtraBars.BarButtonItem
-        Me.Veavbewnvewebtn = New DevExpress.XtraBars.BarButtonItem
+        Me.statusStaticItem = New DevExpress.XtraBars.BarStaticItem
+        Me.infoStaticItem = New DevExpress.XtraBars.BarStaticItem
+        Me.fontStyleButtonGroup = New DevExpress.XtraBars.BarButtonGroup
+        Me.boldFontStyleItem = New DevExpress.XtraBars.BarButtonItem
+        Me.italicFontStyleItem = New DevExpress.XtraBars.BarButtonItem
+        Me.underlinedFontStyleItem = New DevExpress.XtraBars.BarButtonItem
+        Me.textAlignButtonGroup = New DevExpress.XtraBars.BarButtonGroup
+        Me.leftTextAlignItem = New DevExpress.XtraBars.BarButtonItem
+        Me.centerTextAlignItem = New DevExpress.XtraBars.BarButtonItem
+        Me.rightTextAlignItem = New DevExpress.XtraBars.BarButtonItem
         Me.galleryItem = New DevExpress.XtraBars.RibbonGalleryBarItem
-        Me.Vabemrwebme1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veabptexebeampn = New DevExpress.XtraBars.BarButtonItem
-        Me.Vepacybnsebef = New DevExpress.XtraBars.BarButtonItem
-        Me.Veapasebne1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veacmebewe1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veapasew = New DevExpress.XtraBars.BarButtonItem
-        Me.Veagrpvew3 = New DevExpress.XtraBars.BarButtonItem
-        Me.Vedvewmfedtn = New DevExpress.XtraBars.BarButtonItem
-        Me.Veapapwe = New DevExpress.XtraBars.BarButtonItem
-        Me.Vefprdfew = New DevExpress.XtraBars.BarButtonItem
-        Me.Veasaveme1 = New DevExpress.XtraBars.BarButtonItem
-        Me.Veaback = New DevExpress.XtraBars.BarButtonItem
+        Me.unlinkedPagesBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.unlinkedEntranceBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.unlinkedExitBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.unlinkedDownloadsBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.unlinkedEventsBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.unlinkedVideoBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.unlinkedLinksBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.unlinkedReferringDomainsBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.unlinkedOutboundLinksBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.unlinkedSearchesBtn = New DevExpress.XtraBars.BarButtonItem
+        Me.unlinkedBtn1 = New DevExpress.XtraBars.BarButtonItem
+        Me.unlinkedBtn2 = New DevExpress.XtraBars.BarButtonItem
         Me.visitorBtn = New DevExpress.XtraBars.BarButtonItem
         Me.actionBtn = New DevExpress.XtraBars.BarButtonItem
         Me.trafficSourcesBtn = New DevExpress.XtraBars.BarButtonItem
@@ -135,61 +135,61 @@ Partial Class Form1
         Me.upgradeBtn = New DevExpress.XtraBars.BarButtonItem
         Me.regBtn = New DevExpress.XtraBars.BarButtonItem
         Me.ribbonImageCollection = New DevExpress.Utils.ImageCollection(Me.components)
-        Me.Vewnbepageme1 = New DevExpress.XtraBars.Ribbon.RibbonPage
-        Me.Veabapagegpme3 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
-        Me.Veapanbbpage3 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
-        Me.Veapanbmepage1 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
-        Me.Vewnempagegpme2 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
-        Me.Veapanbbpage7 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
-        Me.VeaViewmePage = New DevExpress.XtraBars.Ribbon.RibbonPage
-        Me.Veanbgepapgme1 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
-        Me.Veanbbpanpag9 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
-        Me.Veanbbpanpag10 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
-        Me.Veanbbpanpag12 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
-        Me.Veanbemapage11 = New DevExpress.XtraBars.Ribbon.RibbonPage
-        Me.Veanbbpanpag11 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
-        Me.Veanbbpanpag14 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
-        Me.Veanbbpanpag15 = New DevExpress.XtraBars.Ribbon.RibbonPage
-        Me.Veanbbpanpag16 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
-        Me.VeaStatusBar = New DevExpress.XtraBars.Ribbon.RibbonStatusBar
-        Me.Veerldpmfe = New DevExpress.XtraBars.PopupControlContainer(Me.components)
-        Me.Vetexlbsl1 = New DevExpress.XtraEditors.LabelControl
-        Me.Veroklbstl1 = New DevExpress.XtraEditors.LabelControl
-        Me.Veayeabme3 = New DevExpress.XtraNavBar.NavBarGroup
-        Me.Veanbpanpag13 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
+        Me.homeRibbonPage = New DevExpress.XtraBars.Ribbon.RibbonPage
+        Me.filePageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
+        Me.basicDataPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
+        Me.visitorsPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
+        Me.linksPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
+        Me.stopPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
+        Me.contentRibbonPage = New DevExpress.XtraBars.Ribbon.RibbonPage
+        Me.twitterPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
+        Me.searchesPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
+        Me.contentPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
+        Me.goalsCampaignsPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
+        Me.localePlatformsRibbonPage = New DevExpress.XtraBars.Ribbon.RibbonPage
+        Me.localePageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
+        Me.platformsPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
+        Me.helpRibbonPage = New DevExpress.XtraBars.Ribbon.RibbonPage
+        Me.helpPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
+        Me.mainStatusBar = New DevExpress.XtraBars.Ribbon.RibbonStatusBar
+        Me.appMenuRightPane = New DevExpress.XtraBars.PopupControlContainer(Me.components)
+        Me.appMenuLabel1 = New DevExpress.XtraEditors.LabelControl
+        Me.appMenuLabel2 = New DevExpress.XtraEditors.LabelControl
+        Me.organizerGroup = New DevExpress.XtraNavBar.NavBarGroup
+        Me.goalsCampaignsNavPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
         Me.savingFD = New System.Windows.Forms.SaveFileDialog
         CType(Me.SplitContainerControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SplitContainerControl1.SuspendLayout()
-        CType(Me.Veanbveabme1, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Veanbveabme1.SuspendLayout()
-        Me.veagtcame1.SuspendLayout()
-        Me.veagtcame2.SuspendLayout()
+        CType(Me.mainNavBar, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.mainNavBar.SuspendLayout()
+        Me.timeSpanContainer.SuspendLayout()
+        Me.sitesContainer.SuspendLayout()
         Me.basic_panel.SuspendLayout()
-        Me.Veng.SuspendLayout()
-        Me.Vedatapanme1.SuspendLayout()
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Vesensesppannse2.SuspendLayout()
-        CType(Me.Vealineebppanne4, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Velevepanme1.SuspendLayout()
-        CType(Me.Velevepictme1, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Vewgtpanme2.SuspendLayout()
-        CType(Me.Vewgtpictme2, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Verdmsfd.SuspendLayout()
-        CType(Me.Vebecewmabme1, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Velevepanme2.SuspendLayout()
-        CType(Me.Veeldlabmee3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.basicDataGroupBox.SuspendLayout()
+        Me.bounce_row.SuspendLayout()
+        CType(Me.bounce_icon, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.visits_row.SuspendLayout()
+        CType(Me.visits_icon, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.avgtmperv_row.SuspendLayout()
+        CType(Me.avgtmperv_icon, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.totalTime_row.SuspendLayout()
+        CType(Me.totalTime_icon, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.actions_row.SuspendLayout()
+        CType(Me.actions_icon, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.aplv_row.SuspendLayout()
+        CType(Me.aplv_icon, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.rsView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.viewList, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.vengmewbsf1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Veawemainewndbmewsf1, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Veawemainewndbmewsf1.SuspendLayout()
-        CType(Me.Vette2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.appMenu, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.appMenuBottomPane, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.appMenuBottomPane.SuspendLayout()
+        CType(Me.appMenuButtonEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ribbonControl1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ibmnebme1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ribbonSmallImageCollection, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RepositoryItemProgressBar1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ribbonImageCollection, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Veerldpmfe, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Veerldpmfe.SuspendLayout()
+        CType(Me.appMenuRightPane, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.appMenuRightPane.SuspendLayout()
         Me.SuspendLayout()
         '
         'SplitContainerControl1
@@ -202,7 +202,7 @@ Partial Class Form1
         'SplitContainerControl1.Panel1
         '
         Me.SplitContainerControl1.Panel1.Controls.Add(Me.startBtn)
-        Me.SplitContainerControl1.Panel1.Controls.Add(Me.Veanbveabme1)
+        Me.SplitContainerControl1.Panel1.Controls.Add(Me.mainNavBar)
         Me.SplitContainerControl1.Panel1.Text = ""
         '
         'SplitContainerControl1.Panel2
@@ -223,42 +223,42 @@ Partial Class Form1
         Me.startBtn.TabIndex = 3
         Me.startBtn.Text = ""
         '
-        'Veanbveabme1
+        'mainNavBar
         '
-        Me.Veanbveabme1.ActiveGroup = Me.Veayeabme1
-        Me.Veanbveabme1.Controls.Add(Me.veagtcame1)
-        Me.Veanbveabme1.Controls.Add(Me.veagtcame2)
-        Me.Veanbveabme1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Veanbveabme1.Groups.AddRange(New DevExpress.XtraNavBar.NavBarGroup() {Me.Veayeabme1, Me.Veagyesghgse})
-        Me.Veanbveabme1.Items.AddRange(New DevExpress.XtraNavBar.NavBarItem() {Me.Veayomeabme1, Me.Veatitlbeabme1, Me.Veabyneabme1, Me.Veavienbsme1, Me.Veaaboutpl, Me.Veasrarehou1, Me.Veaplanme2, Me.Veayouget1, Me.Veadwnlmep, Me.Veaworkme1, Me.Veastrtme1, Me.Veaprexplitr})
-        Me.Veanbveabme1.LargeImages = Me.ImageList2
-        Me.Veanbveabme1.Location = New System.Drawing.Point(0, 0)
-        Me.Veanbveabme1.Name = ""
-        Me.Veanbveabme1.OptionsNavPane.ExpandedWidth = 174
-        Me.Veanbveabme1.PaintStyleKind = DevExpress.XtraNavBar.NavBarViewKind.NavigationPane
-        Me.Veanbveabme1.Size = New System.Drawing.Size(174, 350)
-        Me.Veanbveabme1.SmallImages = Me.ImageList1
-        Me.Veanbveabme1.StoreDefaultPaintStyleName = True
-        Me.Veanbveabme1.TabIndex = 1
-        Me.Veanbveabme1.Text = ""
+        Me.mainNavBar.ActiveGroup = Me.timeSpanGroup
+        Me.mainNavBar.Controls.Add(Me.timeSpanContainer)
+        Me.mainNavBar.Controls.Add(Me.sitesContainer)
+        Me.mainNavBar.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.mainNavBar.Groups.AddRange(New DevExpress.XtraNavBar.NavBarGroup() {Me.timeSpanGroup, Me.sitesGroup})
+        Me.mainNavBar.Items.AddRange(New DevExpress.XtraNavBar.NavBarItem() {Me.todayItem, Me.yesterdayItem, Me.twoDaysAgoItem, Me.last7daysItem, Me.calendarItem, Me.tasksItem, Me.last14daysItem, Me.last28daysItem, Me.last60daysItem, Me.last90daysItem, Me.last180daysItem, Me.demoItem})
+        Me.mainNavBar.LargeImages = Me.ImageList2
+        Me.mainNavBar.Location = New System.Drawing.Point(0, 0)
+        Me.mainNavBar.Name = ""
+        Me.mainNavBar.OptionsNavPane.ExpandedWidth = 174
+        Me.mainNavBar.PaintStyleKind = DevExpress.XtraNavBar.NavBarViewKind.NavigationPane
+        Me.mainNavBar.Size = New System.Drawing.Size(174, 350)
+        Me.mainNavBar.SmallImages = Me.ImageList1
+        Me.mainNavBar.StoreDefaultPaintStyleName = True
+        Me.mainNavBar.TabIndex = 1
+        Me.mainNavBar.Text = ""
         '
-        'Veayeabme1
+        'timeSpanGroup
         '
-        Me.Veayeabme1.Caption = ""
-        Me.Veayeabme1.ControlContainer = Me.veagtcame1
-        Me.Veayeabme1.Expanded = True
-        Me.Veayeabme1.GroupClientHeight = 47
-        Me.Veayeabme1.GroupStyle = DevExpress.XtraNavBar.NavBarGroupStyle.ControlContainer
-        Me.Veayeabme1.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.Veayomeabme1), New DevExpress.XtraNavBar.NavBarItemLink(Me.Veatitlbeabme1), New DevExpress.XtraNavBar.NavBarItemLink(Me.Veabyneabme1), New DevExpress.XtraNavBar.NavBarItemLink(Me.Veavienbsme1), New DevExpress.XtraNavBar.NavBarItemLink(Me.Veaplanme2), New DevExpress.XtraNavBar.NavBarItemLink(Me.Veayouget1), New DevExpress.XtraNavBar.NavBarItemLink(Me.Veadwnlmep), New DevExpress.XtraNavBar.NavBarItemLink(Me.Veaworkme1), New DevExpress.XtraNavBar.NavBarItemLink(Me.Veastrtme1)})
-        Me.Veayeabme1.LargeImageIndex = 1
-        Me.Veayeabme1.Name = ""
+        Me.timeSpanGroup.Caption = ""
+        Me.timeSpanGroup.ControlContainer = Me.timeSpanContainer
+        Me.timeSpanGroup.Expanded = True
+        Me.timeSpanGroup.GroupClientHeight = 47
+        Me.timeSpanGroup.GroupStyle = DevExpress.XtraNavBar.NavBarGroupStyle.ControlContainer
+        Me.timeSpanGroup.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.todayItem), New DevExpress.XtraNavBar.NavBarItemLink(Me.yesterdayItem), New DevExpress.XtraNavBar.NavBarItemLink(Me.twoDaysAgoItem), New DevExpress.XtraNavBar.NavBarItemLink(Me.last7daysItem), New DevExpress.XtraNavBar.NavBarItemLink(Me.last14daysItem), New DevExpress.XtraNavBar.NavBarItemLink(Me.last28daysItem), New DevExpress.XtraNavBar.NavBarItemLink(Me.last60daysItem), New DevExpress.XtraNavBar.NavBarItemLink(Me.last90daysItem), New DevExpress.XtraNavBar.NavBarItemLink(Me.last180daysItem)})
+        Me.timeSpanGroup.LargeImageIndex = 1
+        Me.timeSpanGroup.Name = ""
         '
-        'veagtcame1
+        'timeSpanContainer
         '
-        Me.veagtcame1.Controls.Add(Me.ComboBox1)
-        Me.veagtcame1.Name = ""
-        Me.veagtcame1.Size = New System.Drawing.Size(166, 40)
-        Me.veagtcame1.TabIndex = 0
+        Me.timeSpanContainer.Controls.Add(Me.ComboBox1)
+        Me.timeSpanContainer.Name = ""
+        Me.timeSpanContainer.Size = New System.Drawing.Size(166, 40)
+        Me.timeSpanContainer.TabIndex = 0
         '
         'ComboBox1
         '
@@ -271,65 +271,65 @@ Partial Class Form1
         Me.ComboBox1.Size = New System.Drawing.Size(157, 23)
         Me.ComboBox1.TabIndex = 0
         '
-        'Veayomeabme1
+        'todayItem
         '
-        Me.Veayomeabme1.AppearancePressed.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.Veayomeabme1.AppearancePressed.BorderColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.Veayomeabme1.AppearancePressed.Options.UseBackColor = True
-        Me.Veayomeabme1.AppearancePressed.Options.UseBorderColor = True
-        Me.Veayomeabme1.Caption = ""
-        Me.Veayomeabme1.Name = ""
-        Me.Veayomeabme1.SmallImageIndex = 0
+        Me.todayItem.AppearancePressed.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.todayItem.AppearancePressed.BorderColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.todayItem.AppearancePressed.Options.UseBackColor = True
+        Me.todayItem.AppearancePressed.Options.UseBorderColor = True
+        Me.todayItem.Caption = ""
+        Me.todayItem.Name = ""
+        Me.todayItem.SmallImageIndex = 0
         '
-        'Veatitlbeabme1
+        'yesterdayItem
         '
-        Me.Veatitlbeabme1.Caption = ""
-        Me.Veatitlbeabme1.Name = ""
-        Me.Veatitlbeabme1.SmallImageIndex = 1
+        Me.yesterdayItem.Caption = ""
+        Me.yesterdayItem.Name = ""
+        Me.yesterdayItem.SmallImageIndex = 1
         '
-        'Veabyneabme1
+        'twoDaysAgoItem
         '
-        Me.Veabyneabme1.Caption = ""
-        Me.Veabyneabme1.Name = ""
-        Me.Veabyneabme1.SmallImageIndex = 2
+        Me.twoDaysAgoItem.Caption = ""
+        Me.twoDaysAgoItem.Name = ""
+        Me.twoDaysAgoItem.SmallImageIndex = 2
         '
-        'Veavienbsme1
+        'last7daysItem
         '
-        Me.Veavienbsme1.Caption = ""
-        Me.Veavienbsme1.Name = ""
-        Me.Veavienbsme1.SmallImageIndex = 3
+        Me.last7daysItem.Caption = ""
+        Me.last7daysItem.Name = ""
+        Me.last7daysItem.SmallImageIndex = 3
         '
-        'Veaplanme2
+        'last14daysItem
         '
-        Me.Veaplanme2.Caption = ""
-        Me.Veaplanme2.Name = ""
+        Me.last14daysItem.Caption = ""
+        Me.last14daysItem.Name = ""
         '
-        'Veayouget1
+        'last28daysItem
         '
-        Me.Veayouget1.Caption = ""
-        Me.Veayouget1.Name = ""
+        Me.last28daysItem.Caption = ""
+        Me.last28daysItem.Name = ""
         '
-        'Veadwnlmep
+        'last60daysItem
         '
-        Me.Veadwnlmep.Caption = ""
-        Me.Veadwnlmep.Name = ""
+        Me.last60daysItem.Caption = ""
+        Me.last60daysItem.Name = ""
         '
-        'Veaworkme1
+        'last90daysItem
         '
-        Me.Veaworkme1.Caption = ""
-        Me.Veaworkme1.Name = ""
+        Me.last90daysItem.Caption = ""
+        Me.last90daysItem.Name = ""
         '
-        'Veastrtme1
+        'last180daysItem
         '
-        Me.Veastrtme1.Caption = ""
-        Me.Veastrtme1.Name = ""
+        Me.last180daysItem.Caption = ""
+        Me.last180daysItem.Name = ""
         '
-        'veagtcame2
+        'sitesContainer
         '
-        Me.veagtcame2.Controls.Add(Me.sitesCb)
-        Me.veagtcame2.Name = ""
-        Me.veagtcame2.Size = New System.Drawing.Size(166, 35)
-        Me.veagtcame2.TabIndex = 1
+        Me.sitesContainer.Controls.Add(Me.sitesCb)
+        Me.sitesContainer.Name = ""
+        Me.sitesContainer.Size = New System.Drawing.Size(166, 35)
+        Me.sitesContainer.TabIndex = 1
         '
         'sitesCb
         '
@@ -341,33 +341,33 @@ Partial Class Form1
         Me.sitesCb.Size = New System.Drawing.Size(157, 23)
         Me.sitesCb.TabIndex = 1
         '
-        'Veagyesghgse
+        'sitesGroup
         '
-        Me.Veagyesghgse.Caption = ""
-        Me.Veagyesghgse.ControlContainer = Me.veagtcame2
-        Me.Veagyesghgse.Expanded = True
-        Me.Veagyesghgse.GroupClientHeight = 42
-        Me.Veagyesghgse.GroupStyle = DevExpress.XtraNavBar.NavBarGroupStyle.ControlContainer
-        Me.Veagyesghgse.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.Veaprexplitr)})
-        Me.Veagyesghgse.LargeImage = My.Resources.Resources._17
-        Me.Veagyesghgse.Name = ""
+        Me.sitesGroup.Caption = ""
+        Me.sitesGroup.ControlContainer = Me.sitesContainer
+        Me.sitesGroup.Expanded = True
+        Me.sitesGroup.GroupClientHeight = 42
+        Me.sitesGroup.GroupStyle = DevExpress.XtraNavBar.NavBarGroupStyle.ControlContainer
+        Me.sitesGroup.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.demoItem)})
+        Me.sitesGroup.LargeImage = My.Resources.Resources._17
+        Me.sitesGroup.Name = ""
         '
-        'Veaprexplitr
+        'demoItem
         '
-        Me.Veaprexplitr.Caption = ""
-        Me.Veaprexplitr.Name = ""
+        Me.demoItem.Caption = ""
+        Me.demoItem.Name = ""
         '
-        'Veaaboutpl
+        'calendarItem
         '
-        Me.Veaaboutpl.Caption = ""
-        Me.Veaaboutpl.Name = ""
-        Me.Veaaboutpl.SmallImageIndex = 4
+        Me.calendarItem.Caption = ""
+        Me.calendarItem.Name = ""
+        Me.calendarItem.SmallImageIndex = 4
         '
-        'Veasrarehou1
+        'tasksItem
         '
-        Me.Veasrarehou1.Caption = ""
-        Me.Veasrarehou1.Name = ""
-        Me.Veasrarehou1.SmallImageIndex = 5
+        Me.tasksItem.Caption = ""
+        Me.tasksItem.Name = ""
+        Me.tasksItem.SmallImageIndex = 5
         '
         'ImageList2
         '
@@ -382,8 +382,8 @@ Partial Class Form1
         'basic_panel
         '
         Me.basic_panel.BackColor = System.Drawing.Color.White
-        Me.basic_panel.Controls.Add(Me.Vecallsrtme2)
-        Me.basic_panel.Controls.Add(Me.Veng)
+        Me.basic_panel.Controls.Add(Me.visitNow_label)
+        Me.basic_panel.Controls.Add(Me.basicDataGroupBox)
         Me.basic_panel.Controls.Add(Me.visitNow_value)
         Me.basic_panel.Dock = System.Windows.Forms.DockStyle.Fill
         Me.basic_panel.Font = New System.Drawing.Font("", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -392,57 +392,57 @@ Partial Class Form1
         Me.basic_panel.Size = New System.Drawing.Size(691, 350)
         Me.basic_panel.TabIndex = 2
         '
-        'Vecallsrtme2
+        'visitNow_label
         '
-        Me.Vecallsrtme2.AutoSize = True
-        Me.Vecallsrtme2.Font = New System.Drawing.Font("", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Vecallsrtme2.Location = New System.Drawing.Point(311, 41)
-        Me.Vecallsrtme2.Name = ""
-        Me.Vecallsrtme2.Size = New System.Drawing.Size(141, 25)
-        Me.Vecallsrtme2.TabIndex = 12
-        Me.Vecallsrtme2.Text = ""
+        Me.visitNow_label.AutoSize = True
+        Me.visitNow_label.Font = New System.Drawing.Font("", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.visitNow_label.Location = New System.Drawing.Point(311, 41)
+        Me.visitNow_label.Name = ""
+        Me.visitNow_label.Size = New System.Drawing.Size(141, 25)
+        Me.visitNow_label.TabIndex = 12
+        Me.visitNow_label.Text = ""
         '
-        'Veng
+        'basicDataGroupBox
         '
-        Me.Veng.Controls.Add(Me.Vedatapanme1)
-        Me.Veng.Controls.Add(Me.Vesensesppannse2)
-        Me.Veng.Controls.Add(Me.Velevepanme1)
-        Me.Veng.Controls.Add(Me.Vewgtpanme2)
-        Me.Veng.Controls.Add(Me.Verdmsfd)
-        Me.Veng.Controls.Add(Me.Velevepanme2)
-        Me.Veng.Location = New System.Drawing.Point(193, 66)
-        Me.Veng.Name = ""
-        Me.Veng.Size = New System.Drawing.Size(322, 245)
-        Me.Veng.TabIndex = 15
-        Me.Veng.TabStop = False
+        Me.basicDataGroupBox.Controls.Add(Me.bounce_row)
+        Me.basicDataGroupBox.Controls.Add(Me.visits_row)
+        Me.basicDataGroupBox.Controls.Add(Me.avgtmperv_row)
+        Me.basicDataGroupBox.Controls.Add(Me.totalTime_row)
+        Me.basicDataGroupBox.Controls.Add(Me.actions_row)
+        Me.basicDataGroupBox.Controls.Add(Me.aplv_row)
+        Me.basicDataGroupBox.Location = New System.Drawing.Point(193, 66)
+        Me.basicDataGroupBox.Name = ""
+        Me.basicDataGroupBox.Size = New System.Drawing.Size(322, 245)
+        Me.basicDataGroupBox.TabIndex = 15
+        Me.basicDataGroupBox.TabStop = False
         '
-        'Vedatapanme1
+        'bounce_row
         '
-        Me.Vedatapanme1.Controls.Add(Me.Vedatelabme1)
-        Me.Vedatapanme1.Controls.Add(Me.PictureBox1)
-        Me.Vedatapanme1.Controls.Add(Me.bounce_value)
-        Me.Vedatapanme1.Location = New System.Drawing.Point(14, 209)
-        Me.Vedatapanme1.Name = ""
-        Me.Vedatapanme1.Size = New System.Drawing.Size(295, 28)
-        Me.Vedatapanme1.TabIndex = 17
+        Me.bounce_row.Controls.Add(Me.bounce_label)
+        Me.bounce_row.Controls.Add(Me.bounce_icon)
+        Me.bounce_row.Controls.Add(Me.bounce_value)
+        Me.bounce_row.Location = New System.Drawing.Point(14, 209)
+        Me.bounce_row.Name = ""
+        Me.bounce_row.Size = New System.Drawing.Size(295, 28)
+        Me.bounce_row.TabIndex = 17
         '
-        'Vedatelabme1
+        'bounce_label
         '
-        Me.Vedatelabme1.AutoSize = True
-        Me.Vedatelabme1.Location = New System.Drawing.Point(34, 4)
-        Me.Vedatelabme1.Name = ""
-        Me.Vedatelabme1.Size = New System.Drawing.Size(98, 21)
-        Me.Vedatelabme1.TabIndex = 6
-        Me.Vedatelabme1.Text = ""
+        Me.bounce_label.AutoSize = True
+        Me.bounce_label.Location = New System.Drawing.Point(34, 4)
+        Me.bounce_label.Name = ""
+        Me.bounce_label.Size = New System.Drawing.Size(98, 21)
+        Me.bounce_label.TabIndex = 6
+        Me.bounce_label.Text = ""
         '
-        'PictureBox1
+        'bounce_icon
         '
-        Me.PictureBox1.Image = My.Resources.Resources._3rd
-        Me.PictureBox1.Location = New System.Drawing.Point(9, 4)
-        Me.PictureBox1.Name = ""
-        Me.PictureBox1.Size = New System.Drawing.Size(18, 18)
-        Me.PictureBox1.TabIndex = 17
-        Me.PictureBox1.TabStop = False
+        Me.bounce_icon.Image = My.Resources.Resources._3rd
+        Me.bounce_icon.Location = New System.Drawing.Point(9, 4)
+        Me.bounce_icon.Name = ""
+        Me.bounce_icon.Size = New System.Drawing.Size(18, 18)
+        Me.bounce_icon.TabIndex = 17
+        Me.bounce_icon.TabStop = False
         '
         'bounce_value
         '
@@ -453,34 +453,34 @@ Partial Class Form1
         Me.bounce_value.TabIndex = 3
         Me.bounce_value.Text = ""
         '
-        'Vesensesppannse2
+        'visits_row
         '
-        Me.Vesensesppannse2.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
-        Me.Vesensesppannse2.Controls.Add(Me.Vealineebppanne4)
-        Me.Vesensesppannse2.Controls.Add(Me.Vealbelabmve1)
-        Me.Vesensesppannse2.Controls.Add(Me.visits_value)
-        Me.Vesensesppannse2.Location = New System.Drawing.Point(14, 32)
-        Me.Vesensesppannse2.Name = ""
-        Me.Vesensesppannse2.Size = New System.Drawing.Size(295, 28)
-        Me.Vesensesppannse2.TabIndex = 16
+        Me.visits_row.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
+        Me.visits_row.Controls.Add(Me.visits_icon)
+        Me.visits_row.Controls.Add(Me.visits_label)
+        Me.visits_row.Controls.Add(Me.visits_value)
+        Me.visits_row.Location = New System.Drawing.Point(14, 32)
+        Me.visits_row.Name = ""
+        Me.visits_row.Size = New System.Drawing.Size(295, 28)
+        Me.visits_row.TabIndex = 16
         '
-        'Vealineebppanne4
+        'visits_icon
         '
-        Me.Vealineebppanne4.Image = My.Resources.Resources._2nd
-        Me.Vealineebppanne4.Location = New System.Drawing.Point(9, 3)
-        Me.Vealineebppanne4.Name = ""
-        Me.Vealineebppanne4.Size = New System.Drawing.Size(18, 18)
-        Me.Vealineebppanne4.TabIndex = 12
-        Me.Vealineebppanne4.TabStop = False
+        Me.visits_icon.Image = My.Resources.Resources._2nd
+        Me.visits_icon.Location = New System.Drawing.Point(9, 3)
+        Me.visits_icon.Name = ""
+        Me.visits_icon.Size = New System.Drawing.Size(18, 18)
+        Me.visits_icon.TabIndex = 12
+        Me.visits_icon.TabStop = False
         '
-        'Vealbelabmve1
+        'visits_label
         '
-        Me.Vealbelabmve1.AutoSize = True
-        Me.Vealbelabmve1.Location = New System.Drawing.Point(34, 2)
-        Me.Vealbelabmve1.Name = ""
-        Me.Vealbelabmve1.Size = New System.Drawing.Size(64, 21)
-        Me.Vealbelabmve1.TabIndex = 11
-        Me.Vealbelabmve1.Text = ""
+        Me.visits_label.AutoSize = True
+        Me.visits_label.Location = New System.Drawing.Point(34, 2)
+        Me.visits_label.Name = ""
+        Me.visits_label.Size = New System.Drawing.Size(64, 21)
+        Me.visits_label.TabIndex = 11
+        Me.visits_label.Text = ""
         '
         'visits_value
         '
@@ -491,25 +491,25 @@ Partial Class Form1
         Me.visits_value.TabIndex = 0
         Me.visits_value.Text = ""
         '
-        'Velevepanme1
+        'avgtmperv_row
         '
-        Me.Velevepanme1.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
-        Me.Velevepanme1.Controls.Add(Me.Velevepictme1)
-        Me.Velevepanme1.Controls.Add(Me.avgtmperv_value)
-        Me.Velevepanme1.Controls.Add(Me.Veldlabmee2)
-        Me.Velevepanme1.Location = New System.Drawing.Point(14, 173)
-        Me.Velevepanme1.Name = ""
-        Me.Velevepanme1.Size = New System.Drawing.Size(295, 28)
-        Me.Velevepanme1.TabIndex = 15
+        Me.avgtmperv_row.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
+        Me.avgtmperv_row.Controls.Add(Me.avgtmperv_icon)
+        Me.avgtmperv_row.Controls.Add(Me.avgtmperv_value)
+        Me.avgtmperv_row.Controls.Add(Me.avgtmperv_label)
+        Me.avgtmperv_row.Location = New System.Drawing.Point(14, 173)
+        Me.avgtmperv_row.Name = ""
+        Me.avgtmperv_row.Size = New System.Drawing.Size(295, 28)
+        Me.avgtmperv_row.TabIndex = 15
         '
-        'Velevepictme1
+        'avgtmperv_icon
         '
-        Me.Velevepictme1.Image = My.Resources.Resources._4th
-        Me.Velevepictme1.Location = New System.Drawing.Point(9, 6)
-        Me.Velevepictme1.Name = ""
-        Me.Velevepictme1.Size = New System.Drawing.Size(18, 18)
-        Me.Velevepictme1.TabIndex = 16
-        Me.Velevepictme1.TabStop = False
+        Me.avgtmperv_icon.Image = My.Resources.Resources._4th
+        Me.avgtmperv_icon.Location = New System.Drawing.Point(9, 6)
+        Me.avgtmperv_icon.Name = ""
+        Me.avgtmperv_icon.Size = New System.Drawing.Size(18, 18)
+        Me.avgtmperv_icon.TabIndex = 16
+        Me.avgtmperv_icon.TabStop = False
         '
         'avgtmperv_value
         '
@@ -520,24 +520,24 @@ Partial Class Form1
         Me.avgtmperv_value.TabIndex = 4
         Me.avgtmperv_value.Text = ""
         '
-        'Veldlabmee2
+        'avgtmperv_label
         '
-        Me.Veldlabmee2.AutoSize = True
-        Me.Veldlabmee2.Location = New System.Drawing.Point(30, 4)
-        Me.Veldlabmee2.Name = ""
-        Me.Veldlabmee2.Size = New System.Drawing.Size(170, 21)
-        Me.Veldlabmee2.TabIndex = 7
-        Me.Veldlabmee2.Text = ""
+        Me.avgtmperv_label.AutoSize = True
+        Me.avgtmperv_label.Location = New System.Drawing.Point(30, 4)
+        Me.avgtmperv_label.Name = ""
+        Me.avgtmperv_label.Size = New System.Drawing.Size(170, 21)
+        Me.avgtmperv_label.TabIndex = 7
+        Me.avgtmperv_label.Text = ""
         '
-        'Vewgtpanme2
+        'totalTime_row
         '
-        Me.Vewgtpanme2.Controls.Add(Me.totalTime_value)
-        Me.Vewgtpanme2.Controls.Add(Me.Vewgtlabme2)
-        Me.Vewgtpanme2.Controls.Add(Me.Vewgtpictme2)
-        Me.Vewgtpanme2.Location = New System.Drawing.Point(14, 139)
-        Me.Vewgtpanme2.Name = ""
-        Me.Vewgtpanme2.Size = New System.Drawing.Size(295, 28)
-        Me.Vewgtpanme2.TabIndex = 16
+        Me.totalTime_row.Controls.Add(Me.totalTime_value)
+        Me.totalTime_row.Controls.Add(Me.totalTime_label)
+        Me.totalTime_row.Controls.Add(Me.totalTime_icon)
+        Me.totalTime_row.Location = New System.Drawing.Point(14, 139)
+        Me.totalTime_row.Name = ""
+        Me.totalTime_row.Size = New System.Drawing.Size(295, 28)
+        Me.totalTime_row.TabIndex = 16
         '
         'totalTime_value
         '
@@ -548,42 +548,42 @@ Partial Class Form1
         Me.totalTime_value.TabIndex = 5
         Me.totalTime_value.Text = ""
         '
-        'Vewgtlabme2
+        'totalTime_label
         '
-        Me.Vewgtlabme2.AutoSize = True
-        Me.Vewgtlabme2.Location = New System.Drawing.Point(30, 4)
-        Me.Vewgtlabme2.Name = ""
-        Me.Vewgtlabme2.Size = New System.Drawing.Size(84, 21)
-        Me.Vewgtlabme2.TabIndex = 8
-        Me.Vewgtlabme2.Text = ""
+        Me.totalTime_label.AutoSize = True
+        Me.totalTime_label.Location = New System.Drawing.Point(30, 4)
+        Me.totalTime_label.Name = ""
+        Me.totalTime_label.Size = New System.Drawing.Size(84, 21)
+        Me.totalTime_label.TabIndex = 8
+        Me.totalTime_label.Text = ""
         '
-        'Vewgtpictme2
+        'totalTime_icon
         '
-        Me.Vewgtpictme2.Image = My.Resources.Resources._4th
-        Me.Vewgtpictme2.Location = New System.Drawing.Point(7, 4)
-        Me.Vewgtpictme2.Name = ""
-        Me.Vewgtpictme2.Size = New System.Drawing.Size(18, 18)
-        Me.Vewgtpictme2.TabIndex = 15
-        Me.Vewgtpictme2.TabStop = False
+        Me.totalTime_icon.Image = My.Resources.Resources._4th
+        Me.totalTime_icon.Location = New System.Drawing.Point(7, 4)
+        Me.totalTime_icon.Name = ""
+        Me.totalTime_icon.Size = New System.Drawing.Size(18, 18)
+        Me.totalTime_icon.TabIndex = 15
+        Me.totalTime_icon.TabStop = False
         '
-        'Verdmsfd
+        'actions_row
         '
-        Me.Verdmsfd.Controls.Add(Me.Vealgelabme1)
-        Me.Verdmsfd.Controls.Add(Me.actions_value)
-        Me.Verdmsfd.Controls.Add(Me.Vebecewmabme1)
-        Me.Verdmsfd.Location = New System.Drawing.Point(14, 66)
-        Me.Verdmsfd.Name = ""
-        Me.Verdmsfd.Size = New System.Drawing.Size(295, 28)
-        Me.Verdmsfd.TabIndex = 16
+        Me.actions_row.Controls.Add(Me.actions_label)
+        Me.actions_row.Controls.Add(Me.actions_value)
+        Me.actions_row.Controls.Add(Me.actions_icon)
+        Me.actions_row.Location = New System.Drawing.Point(14, 66)
+        Me.actions_row.Name = ""
+        Me.actions_row.Size = New System.Drawing.Size(295, 28)
+        Me.actions_row.TabIndex = 16
         '
-        'Vealgelabme1
+        'actions_label
         '
-        Me.Vealgelabme1.AutoSize = True
-        Me.Vealgelabme1.Location = New System.Drawing.Point(30, 3)
-        Me.Vealgelabme1.Name = ""
-        Me.Vealgelabme1.Size = New System.Drawing.Size(65, 21)
-        Me.Vealgelabme1.TabIndex = 10
-        Me.Vealgelabme1.Text = ""
+        Me.actions_label.AutoSize = True
+        Me.actions_label.Location = New System.Drawing.Point(30, 3)
+        Me.actions_label.Name = ""
+        Me.actions_label.Size = New System.Drawing.Size(65, 21)
+        Me.actions_label.TabIndex = 10
+        Me.actions_label.Text = ""
         '
         'actions_value
         '
@@ -594,34 +594,34 @@ Partial Class Form1
         Me.actions_value.TabIndex = 1
         Me.actions_value.Text = ""
         '
-        'Vebecewmabme1
+        'actions_icon
         '
-        Me.Vebecewmabme1.Image = My.Resources.Resources._1st
-        Me.Vebecewmabme1.Location = New System.Drawing.Point(9, 5)
-        Me.Vebecewmabme1.Name = ""
-        Me.Vebecewmabme1.Size = New System.Drawing.Size(18, 18)
-        Me.Vebecewmabme1.TabIndex = 13
-        Me.Vebecewmabme1.TabStop = False
+        Me.actions_icon.Image = My.Resources.Resources._1st
+        Me.actions_icon.Location = New System.Drawing.Point(9, 5)
+        Me.actions_icon.Name = ""
+        Me.actions_icon.Size = New System.Drawing.Size(18, 18)
+        Me.actions_icon.TabIndex = 13
+        Me.actions_icon.TabStop = False
         '
-        'Velevepanme2
+        'aplv_row
         '
-        Me.Velevepanme2.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
-        Me.Velevepanme2.Controls.Add(Me.Vebecewmabme2)
-        Me.Velevepanme2.Controls.Add(Me.aplv_value)
-        Me.Velevepanme2.Controls.Add(Me.Veeldlabmee3)
-        Me.Velevepanme2.Location = New System.Drawing.Point(14, 105)
-        Me.Velevepanme2.Name = ""
-        Me.Velevepanme2.Size = New System.Drawing.Size(295, 28)
-        Me.Velevepanme2.TabIndex = 16
+        Me.aplv_row.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
+        Me.aplv_row.Controls.Add(Me.aplv_label)
+        Me.aplv_row.Controls.Add(Me.aplv_value)
+        Me.aplv_row.Controls.Add(Me.aplv_icon)
+        Me.aplv_row.Location = New System.Drawing.Point(14, 105)
+        Me.aplv_row.Name = ""
+        Me.aplv_row.Size = New System.Drawing.Size(295, 28)
+        Me.aplv_row.TabIndex = 16
         '
-        'Vebecewmabme2
+        'aplv_label
         '
-        Me.Vebecewmabme2.AutoSize = True
-        Me.Vebecewmabme2.Location = New System.Drawing.Point(30, 4)
-        Me.Vebecewmabme2.Name = ""
-        Me.Vebecewmabme2.Size = New System.Drawing.Size(127, 21)
-        Me.Vebecewmabme2.TabIndex = 9
-        Me.Vebecewmabme2.Text = ""
+        Me.aplv_label.AutoSize = True
+        Me.aplv_label.Location = New System.Drawing.Point(30, 4)
+        Me.aplv_label.Name = ""
+        Me.aplv_label.Size = New System.Drawing.Size(127, 21)
+        Me.aplv_label.TabIndex = 9
+        Me.aplv_label.Text = ""
         '
         'aplv_value
         '
@@ -632,14 +632,14 @@ Partial Class Form1
         Me.aplv_value.TabIndex = 2
         Me.aplv_value.Text = ""
         '
-        'Veeldlabmee3
+        'aplv_icon
         '
-        Me.Veeldlabmee3.Image = My.Resources.Resources._1st
-        Me.Veeldlabmee3.Location = New System.Drawing.Point(9, 6)
-        Me.Veeldlabmee3.Name = ""
-        Me.Veeldlabmee3.Size = New System.Drawing.Size(18, 18)
-        Me.Veeldlabmee3.TabIndex = 14
-        Me.Veeldlabmee3.TabStop = False
+        Me.aplv_icon.Image = My.Resources.Resources._1st
+        Me.aplv_icon.Location = New System.Drawing.Point(9, 6)
+        Me.aplv_icon.Name = ""
+        Me.aplv_icon.Size = New System.Drawing.Size(18, 18)
+        Me.aplv_icon.TabIndex = 14
+        Me.aplv_icon.TabStop = False
         '
         'visitNow_value
         '
@@ -668,110 +668,110 @@ Partial Class Form1
         Me.viewList.GridControl = Me.rsView
         Me.viewList.Name = ""
         '
-        'vengmewbsf1
+        'appMenu
         '
-        Me.vengmewbsf1.BottomPaneControlContainer = Me.Veawemainewndbmewsf1
-        Me.vengmewbsf1.Name = ""
-        Me.vengmewbsf1.Ribbon = Me.ribbonControl1
-        Me.vengmewbsf1.RightPaneControlContainer = Me.Veerldpmfe
-        Me.vengmewbsf1.ShowRightPane = True
+        Me.appMenu.BottomPaneControlContainer = Me.appMenuBottomPane
+        Me.appMenu.Name = ""
+        Me.appMenu.Ribbon = Me.ribbonControl1
+        Me.appMenu.RightPaneControlContainer = Me.appMenuRightPane
+        Me.appMenu.ShowRightPane = True
         '
-        'Veawemainewndbmewsf1
+        'appMenuBottomPane
         '
-        Me.Veawemainewndbmewsf1.Appearance.BackColor = System.Drawing.Color.Transparent
-        Me.Veawemainewndbmewsf1.Appearance.Options.UseBackColor = True
-        Me.Veawemainewndbmewsf1.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
-        Me.Veawemainewndbmewsf1.Controls.Add(Me.Vette2)
-        Me.Veawemainewndbmewsf1.Location = New System.Drawing.Point(238, 289)
-        Me.Veawemainewndbmewsf1.Name = ""
-        Me.Veawemainewndbmewsf1.Ribbon = Me.ribbonControl1
-        Me.Veawemainewndbmewsf1.Size = New System.Drawing.Size(118, 28)
-        Me.Veawemainewndbmewsf1.TabIndex = 7
-        Me.Veawemainewndbmewsf1.Visible = False
+        Me.appMenuBottomPane.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.appMenuBottomPane.Appearance.Options.UseBackColor = True
+        Me.appMenuBottomPane.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.appMenuBottomPane.Controls.Add(Me.appMenuButtonEdit)
+        Me.appMenuBottomPane.Location = New System.Drawing.Point(238, 289)
+        Me.appMenuBottomPane.Name = ""
+        Me.appMenuBottomPane.Ribbon = Me.ribbonControl1
+        Me.appMenuBottomPane.Size = New System.Drawing.Size(118, 28)
+        Me.appMenuBottomPane.TabIndex = 7
+        Me.appMenuBottomPane.Visible = False
         '
-        'Vette2
+        'appMenuButtonEdit
         '
-        Me.Vette2.EditValue = ""
-        Me.Vette2.Location = New System.Drawing.Point(3, 5)
-        Me.Vette2.MenuManager = Me.ribbonControl1
-        Me.Vette2.Name = ""
-        Me.Vette2.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton})
-        Me.Vette2.Size = New System.Drawing.Size(100, 20)
-        Me.Vette2.TabIndex = 0
+        Me.appMenuButtonEdit.EditValue = ""
+        Me.appMenuButtonEdit.Location = New System.Drawing.Point(3, 5)
+        Me.appMenuButtonEdit.MenuManager = Me.ribbonControl1
+        Me.appMenuButtonEdit.Name = ""
+        Me.appMenuButtonEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton})
+        Me.appMenuButtonEdit.Size = New System.Drawing.Size(100, 20)
+        Me.appMenuButtonEdit.TabIndex = 0
         '
         'ribbonControl1
         '
-        Me.ribbonControl1.ApplicationButtonDropDownControl = Me.vengmewbsf1
+        Me.ribbonControl1.ApplicationButtonDropDownControl = Me.appMenu
         Me.ribbonControl1.ApplicationButtonText = Nothing
         Me.ribbonControl1.ExpandCollapseItem.Id = 0
-        Me.ribbonControl1.Images = Me.ibmnebme1
-        Me.ribbonControl1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.ribbonControl1.ExpandCollapseItem, Me.clickExportSelectedBtn, Me.stopReportBtn, Me.clickaboutBtn, Me.iAbout, Me.Veacanvesbf1, Me.Veacanve2, Me.Veacrubeibme, Me.Veacallelnewtbfmf, Me.Veassameme3, Me.Veaasdveme1, Me.Veaesconvene, Me.Veacksriprintme1, Me.Veaprivew, Me.Veavbewnvewebtn, Me.galleryItem, Me.Vabemrwebme1, Me.Veabptexebeampn, Me.Vepacybnsebef, Me.Veapasebne1, Me.Veacmebewe1, Me.Veapasew, Me.Veagrpvew3, Me.Vedvewmfedtn, Me.Veapapwe, Me.Vefprdfew, Me.Veasaveme1, Me.Veaback, Me.visitorBtn, Me.actionBtn, Me.trafficSourcesBtn, Me.engagementActionsBtn, Me.engagementTimeBtn, Me.pagesBtn, Me.entranceBtn, Me.exitBtn, Me.downloadBtn, Me.eventsBtn, Me.videoBtn, Me.referrerBtn, Me.referringDomainBtn, Me.outboundLinksBtn, Me.searchesBtn, Me.keywordsBtn, Me.searchEnginesBtn, Me.goalsNavBtn, Me.splitTestNavBtn, Me.campaignNavBtn, Me.tweetsBtn, Me.countriesBtn, Me.regionsBtn, Me.citiesBtn, Me.languageBtn, Me.organizationsBtn, Me.hostnamesBtn, Me.webBrowserBtn, Me.operatingsystemBtn, Me.hardwareBtn, Me.screenResolutionBtn, Me.contact1Btn, Me.refreshBtn, Me.siteManageloginBtn, Me.progressLine, Me.goalsBtn, Me.splitTestBtn, Me.campaignBtn, Me.upgradeBtn, Me.regBtn})
+        Me.ribbonControl1.Images = Me.ribbonSmallImageCollection
+        Me.ribbonControl1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.ribbonControl1.ExpandCollapseItem, Me.clickExportSelectedBtn, Me.stopReportBtn, Me.clickaboutBtn, Me.iAbout, Me.statusStaticItem, Me.infoStaticItem, Me.fontStyleButtonGroup, Me.boldFontStyleItem, Me.italicFontStyleItem, Me.underlinedFontStyleItem, Me.textAlignButtonGroup, Me.leftTextAlignItem, Me.centerTextAlignItem, Me.rightTextAlignItem, Me.galleryItem, Me.unlinkedPagesBtn, Me.unlinkedEntranceBtn, Me.unlinkedExitBtn, Me.unlinkedDownloadsBtn, Me.unlinkedEventsBtn, Me.unlinkedVideoBtn, Me.unlinkedLinksBtn, Me.unlinkedReferringDomainsBtn, Me.unlinkedOutboundLinksBtn, Me.unlinkedSearchesBtn, Me.unlinkedBtn1, Me.unlinkedBtn2, Me.visitorBtn, Me.actionBtn, Me.trafficSourcesBtn, Me.engagementActionsBtn, Me.engagementTimeBtn, Me.pagesBtn, Me.entranceBtn, Me.exitBtn, Me.downloadBtn, Me.eventsBtn, Me.videoBtn, Me.referrerBtn, Me.referringDomainBtn, Me.outboundLinksBtn, Me.searchesBtn, Me.keywordsBtn, Me.searchEnginesBtn, Me.goalsNavBtn, Me.splitTestNavBtn, Me.campaignNavBtn, Me.tweetsBtn, Me.countriesBtn, Me.regionsBtn, Me.citiesBtn, Me.languageBtn, Me.organizationsBtn, Me.hostnamesBtn, Me.webBrowserBtn, Me.operatingsystemBtn, Me.hardwareBtn, Me.screenResolutionBtn, Me.contact1Btn, Me.refreshBtn, Me.siteManageloginBtn, Me.progressLine, Me.goalsBtn, Me.splitTestBtn, Me.campaignBtn, Me.upgradeBtn, Me.regBtn})
         Me.ribbonControl1.LargeImages = Me.ribbonImageCollection
         Me.ribbonControl1.Location = New System.Drawing.Point(0, 0)
         Me.ribbonControl1.MaxItemId = 125
         Me.ribbonControl1.Name = ""
         Me.ribbonControl1.PageHeaderItemLinks.Add(Me.iAbout)
-        Me.ribbonControl1.Pages.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPage() {Me.Vewnbepageme1, Me.VeaViewmePage, Me.Veanbemapage11, Me.Veanbbpanpag15})
+        Me.ribbonControl1.Pages.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPage() {Me.homeRibbonPage, Me.contentRibbonPage, Me.localePlatformsRibbonPage, Me.helpRibbonPage})
         Me.ribbonControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemProgressBar1})
         Me.ribbonControl1.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonControlStyle.Office2010
         Me.ribbonControl1.Size = New System.Drawing.Size(882, 144)
-        Me.ribbonControl1.StatusBar = Me.VeaStatusBar
+        Me.ribbonControl1.StatusBar = Me.mainStatusBar
         Me.ribbonControl1.Toolbar.ItemLinks.Add(Me.clickExportSelectedBtn)
         Me.ribbonControl1.Toolbar.ItemLinks.Add(Me.clickaboutBtn)
         '
-        'ibmnebme1
+        'ribbonSmallImageCollection
         '
-        Me.ibmnebme1.ImageStream = CType(resources.GetObject(""), DevExpress.Utils.ImageCollectionStreamer)
-        Me.ibmnebme1.Images.SetKeyName(0, "")
-        Me.ibmnebme1.Images.SetKeyName(1, "")
-        Me.ibmnebme1.Images.SetKeyName(2, "")
-        Me.ibmnebme1.Images.SetKeyName(3, "")
-        Me.ibmnebme1.Images.SetKeyName(4, "")
-        Me.ibmnebme1.Images.SetKeyName(5, "")
-        Me.ibmnebme1.Images.SetKeyName(6, "")
-        Me.ibmnebme1.Images.SetKeyName(7, "")
-        Me.ibmnebme1.Images.SetKeyName(8, "")
-        Me.ibmnebme1.Images.SetKeyName(9, "")
-        Me.ibmnebme1.Images.SetKeyName(10, "")
-        Me.ibmnebme1.Images.SetKeyName(11, "")
-        Me.ibmnebme1.Images.SetKeyName(12, "")
-        Me.ibmnebme1.Images.SetKeyName(13, "")
-        Me.ibmnebme1.Images.SetKeyName(14, "")
-        Me.ibmnebme1.Images.SetKeyName(15, "")
-        Me.ibmnebme1.Images.SetKeyName(16, "")
-        Me.ibmnebme1.Images.SetKeyName(17, "")
-        Me.ibmnebme1.Images.SetKeyName(18, "")
-        Me.ibmnebme1.Images.SetKeyName(19, "")
-        Me.ibmnebme1.Images.SetKeyName(20, "")
-        Me.ibmnebme1.Images.SetKeyName(21, "")
-        Me.ibmnebme1.Images.SetKeyName(22, "")
-        Me.ibmnebme1.Images.SetKeyName(23, "")
-        Me.ibmnebme1.Images.SetKeyName(24, "")
-        Me.ibmnebme1.Images.SetKeyName(25, "")
-        Me.ibmnebme1.Images.SetKeyName(26, "")
-        Me.ibmnebme1.Images.SetKeyName(27, "")
-        Me.ibmnebme1.Images.SetKeyName(28, "")
-        Me.ibmnebme1.Images.SetKeyName(29, "")
-        Me.ibmnebme1.Images.SetKeyName(30, "")
-        Me.ibmnebme1.Images.SetKeyName(31, "")
-        Me.ibmnebme1.Images.SetKeyName(32, "")
-        Me.ibmnebme1.Images.SetKeyName(33, "")
-        Me.ibmnebme1.Images.SetKeyName(34, "")
-        Me.ibmnebme1.Images.SetKeyName(35, "")
-        Me.ibmnebme1.Images.SetKeyName(36, "")
-        Me.ibmnebme1.Images.SetKeyName(37, "")
-        Me.ibmnebme1.Images.SetKeyName(38, "")
-        Me.ibmnebme1.Images.SetKeyName(39, "")
-        Me.ibmnebme1.Images.SetKeyName(40, "")
-        Me.ibmnebme1.Images.SetKeyName(41, "")
-        Me.ibmnebme1.Images.SetKeyName(42, "")
-        Me.ibmnebme1.Images.SetKeyName(43, "")
-        Me.ibmnebme1.Images.SetKeyName(44, "")
-        Me.ibmnebme1.Images.SetKeyName(45, "")
-        Me.ibmnebme1.Images.SetKeyName(46, "")
-        Me.ibmnebme1.Images.SetKeyName(47, "")
-        Me.ibmnebme1.Images.SetKeyName(48, "")
-        Me.ibmnebme1.Images.SetKeyName(49, "")
+        Me.ribbonSmallImageCollection.ImageStream = CType(resources.GetObject(""), DevExpress.Utils.ImageCollectionStreamer)
+        Me.ribbonSmallImageCollection.Images.SetKeyName(0, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(1, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(2, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(3, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(4, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(5, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(6, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(7, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(8, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(9, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(10, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(11, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(12, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(13, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(14, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(15, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(16, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(17, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(18, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(19, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(20, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(21, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(22, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(23, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(24, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(25, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(26, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(27, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(28, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(29, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(30, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(31, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(32, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(33, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(34, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(35, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(36, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(37, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(38, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(39, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(40, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(41, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(42, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(43, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(44, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(45, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(46, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(47, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(48, "")
+        Me.ribbonSmallImageCollection.Images.SetKeyName(49, "")
         '
         'clickExportSelectedBtn
         '
@@ -813,79 +813,79 @@ Partial Class Form1
         Me.iAbout.LargeImageIndex = 8
         Me.iAbout.Name = ""
         '
-        'Veacanvesbf1
+        'statusStaticItem
         '
-        Me.Veacanvesbf1.Caption = ""
-        Me.Veacanvesbf1.Id = 31
-        Me.Veacanvesbf1.Name = ""
-        Me.Veacanvesbf1.TextAlignment = System.Drawing.StringAlignment.Near
+        Me.statusStaticItem.Caption = ""
+        Me.statusStaticItem.Id = 31
+        Me.statusStaticItem.Name = ""
+        Me.statusStaticItem.TextAlignment = System.Drawing.StringAlignment.Near
         '
-        'Veacanve2
+        'infoStaticItem
         '
-        Me.Veacanve2.Caption = ""
-        Me.Veacanve2.Id = 32
-        Me.Veacanve2.Name = ""
-        Me.Veacanve2.TextAlignment = System.Drawing.StringAlignment.Near
+        Me.infoStaticItem.Caption = ""
+        Me.infoStaticItem.Id = 32
+        Me.infoStaticItem.Name = ""
+        Me.infoStaticItem.TextAlignment = System.Drawing.StringAlignment.Near
         '
-        'Veacrubeibme
+        'fontStyleButtonGroup
         '
-        Me.Veacrubeibme.Caption = ""
-        Me.Veacrubeibme.Id = 52
-        Me.Veacrubeibme.ItemLinks.Add(Me.Veacallelnewtbfmf)
-        Me.Veacrubeibme.ItemLinks.Add(Me.Veassameme3)
-        Me.Veacrubeibme.ItemLinks.Add(Me.Veaasdveme1)
-        Me.Veacrubeibme.Name = ""
+        Me.fontStyleButtonGroup.Caption = ""
+        Me.fontStyleButtonGroup.Id = 52
+        Me.fontStyleButtonGroup.ItemLinks.Add(Me.boldFontStyleItem)
+        Me.fontStyleButtonGroup.ItemLinks.Add(Me.italicFontStyleItem)
+        Me.fontStyleButtonGroup.ItemLinks.Add(Me.underlinedFontStyleItem)
+        Me.fontStyleButtonGroup.Name = ""
         '
-        'Veacallelnewtbfmf
+        'boldFontStyleItem
         '
-        Me.Veacallelnewtbfmf.Caption = ""
-        Me.Veacallelnewtbfmf.Id = 53
-        Me.Veacallelnewtbfmf.ImageIndex = 9
-        Me.Veacallelnewtbfmf.Name = ""
+        Me.boldFontStyleItem.Caption = ""
+        Me.boldFontStyleItem.Id = 53
+        Me.boldFontStyleItem.ImageIndex = 9
+        Me.boldFontStyleItem.Name = ""
         '
-        'Veassameme3
+        'italicFontStyleItem
         '
-        Me.Veassameme3.Caption = ""
-        Me.Veassameme3.Id = 54
-        Me.Veassameme3.ImageIndex = 10
-        Me.Veassameme3.Name = ""
+        Me.italicFontStyleItem.Caption = ""
+        Me.italicFontStyleItem.Id = 54
+        Me.italicFontStyleItem.ImageIndex = 10
+        Me.italicFontStyleItem.Name = ""
         '
-        'Veaasdveme1
+        'underlinedFontStyleItem
         '
-        Me.Veaasdveme1.Caption = ""
-        Me.Veaasdveme1.Id = 55
-        Me.Veaasdveme1.ImageIndex = 11
-        Me.Veaasdveme1.Name = ""
+        Me.underlinedFontStyleItem.Caption = ""
+        Me.underlinedFontStyleItem.Id = 55
+        Me.underlinedFontStyleItem.ImageIndex = 11
+        Me.underlinedFontStyleItem.Name = ""
         '
-        'Veaesconvene
+        'textAlignButtonGroup
         '
-        Me.Veaesconvene.Caption = ""
-        Me.Veaesconvene.Id = 56
-        Me.Veaesconvene.ItemLinks.Add(Me.Veacksriprintme1)
-        Me.Veaesconvene.ItemLinks.Add(Me.Veaprivew)
-        Me.Veaesconvene.ItemLinks.Add(Me.Veavbewnvewebtn)
-        Me.Veaesconvene.Name = ""
+        Me.textAlignButtonGroup.Caption = ""
+        Me.textAlignButtonGroup.Id = 56
+        Me.textAlignButtonGroup.ItemLinks.Add(Me.leftTextAlignItem)
+        Me.textAlignButtonGroup.ItemLinks.Add(Me.centerTextAlignItem)
+        Me.textAlignButtonGroup.ItemLinks.Add(Me.rightTextAlignItem)
+        Me.textAlignButtonGroup.Name = ""
         '
-        'Veacksriprintme1
+        'leftTextAlignItem
         '
-        Me.Veacksriprintme1.Caption = ""
-        Me.Veacksriprintme1.Id = 57
-        Me.Veacksriprintme1.ImageIndex = 12
-        Me.Veacksriprintme1.Name = ""
+        Me.leftTextAlignItem.Caption = ""
+        Me.leftTextAlignItem.Id = 57
+        Me.leftTextAlignItem.ImageIndex = 12
+        Me.leftTextAlignItem.Name = ""
         '
-        'Veaprivew
+        'centerTextAlignItem
         '
-        Me.Veaprivew.Caption = ""
-        Me.Veaprivew.Id = 58
-        Me.Veaprivew.ImageIndex = 13
-        Me.Veaprivew.Name = ""
+        Me.centerTextAlignItem.Caption = ""
+        Me.centerTextAlignItem.Id = 58
+        Me.centerTextAlignItem.ImageIndex = 13
+        Me.centerTextAlignItem.Name = ""
         '
-        'Veavbewnvewebtn
+        'rightTextAlignItem
         '
-        Me.Veavbewnvewebtn.Caption = ""
-        Me.Veavbewnvewebtn.Id = 59
-        Me.Veavbewnvewebtn.ImageIndex = 14
-        Me.Veavbewnvewebtn.Name = ""
+        Me.rightTextAlignItem.Caption = ""
+        Me.rightTextAlignItem.Id = 59
+        Me.rightTextAlignItem.ImageIndex = 14
+        Me.rightTextAlignItem.Name = ""
         '
         'galleryItem
         '
@@ -902,77 +902,77 @@ Partial Class Form1
         Me.galleryItem.Id = 60
         Me.galleryItem.Name = ""
         '
-        'Vabemrwebme1
+        'unlinkedPagesBtn
         '
-        Me.Vabemrwebme1.Caption = ""
-        Me.Vabemrwebme1.Id = 62
-        Me.Vabemrwebme1.Name = ""
+        Me.unlinkedPagesBtn.Caption = ""
+        Me.unlinkedPagesBtn.Id = 62
+        Me.unlinkedPagesBtn.Name = ""
         '
-        'Veabptexebeampn
+        'unlinkedEntranceBtn
         '
-        Me.Veabptexebeampn.Caption = ""
-        Me.Veabptexebeampn.Id = 63
-        Me.Veabptexebeampn.Name = ""
+        Me.unlinkedEntranceBtn.Caption = ""
+        Me.unlinkedEntranceBtn.Id = 63
+        Me.unlinkedEntranceBtn.Name = ""
         '
-        'Vepacybnsebef
+        'unlinkedExitBtn
         '
-        Me.Vepacybnsebef.Caption = ""
-        Me.Vepacybnsebef.Id = 64
-        Me.Vepacybnsebef.Name = ""
+        Me.unlinkedExitBtn.Caption = ""
+        Me.unlinkedExitBtn.Id = 64
+        Me.unlinkedExitBtn.Name = ""
         '
-        'Veapasebne1
+        'unlinkedDownloadsBtn
         '
-        Me.Veapasebne1.Caption = ""
-        Me.Veapasebne1.Id = 65
-        Me.Veapasebne1.Name = ""
+        Me.unlinkedDownloadsBtn.Caption = ""
+        Me.unlinkedDownloadsBtn.Id = 65
+        Me.unlinkedDownloadsBtn.Name = ""
         '
-        'Veacmebewe1
+        'unlinkedEventsBtn
         '
-        Me.Veacmebewe1.Caption = ""
-        Me.Veacmebewe1.Id = 66
-        Me.Veacmebewe1.Name = ""
+        Me.unlinkedEventsBtn.Caption = ""
+        Me.unlinkedEventsBtn.Id = 66
+        Me.unlinkedEventsBtn.Name = ""
         '
-        'Veapasew
+        'unlinkedVideoBtn
         '
-        Me.Veapasew.Caption = ""
-        Me.Veapasew.Id = 67
-        Me.Veapasew.Name = ""
+        Me.unlinkedVideoBtn.Caption = ""
+        Me.unlinkedVideoBtn.Id = 67
+        Me.unlinkedVideoBtn.Name = ""
         '
-        'Veagrpvew3
+        'unlinkedLinksBtn
         '
-        Me.Veagrpvew3.Caption = ""
-        Me.Veagrpvew3.Id = 68
-        Me.Veagrpvew3.Name = ""
+        Me.unlinkedLinksBtn.Caption = ""
+        Me.unlinkedLinksBtn.Id = 68
+        Me.unlinkedLinksBtn.Name = ""
         '
-        'Vedvewmfedtn
+        'unlinkedReferringDomainsBtn
         '
-        Me.Vedvewmfedtn.Caption = ""
-        Me.Vedvewmfedtn.Id = 69
-        Me.Vedvewmfedtn.Name = ""
+        Me.unlinkedReferringDomainsBtn.Caption = ""
+        Me.unlinkedReferringDomainsBtn.Id = 69
+        Me.unlinkedReferringDomainsBtn.Name = ""
         '
-        'Veapapwe
+        'unlinkedOutboundLinksBtn
         '
-        Me.Veapapwe.Caption = ""
-        Me.Veapapwe.Id = 70
-        Me.Veapapwe.Name = ""
+        Me.unlinkedOutboundLinksBtn.Caption = ""
+        Me.unlinkedOutboundLinksBtn.Id = 70
+        Me.unlinkedOutboundLinksBtn.Name = ""
         '
-        'Vefprdfew
+        'unlinkedSearchesBtn
         '
-        Me.Vefprdfew.Caption = ""
-        Me.Vefprdfew.Id = 72
-        Me.Vefprdfew.Name = ""
+        Me.unlinkedSearchesBtn.Caption = ""
+        Me.unlinkedSearchesBtn.Id = 72
+        Me.unlinkedSearchesBtn.Name = ""
         '
-        'Veasaveme1
+        'unlinkedBtn1
         '
-        Me.Veasaveme1.Caption = ""
-        Me.Veasaveme1.Id = 73
-        Me.Veasaveme1.Name = ""
+        Me.unlinkedBtn1.Caption = ""
+        Me.unlinkedBtn1.Id = 73
+        Me.unlinkedBtn1.Name = ""
         '
-        'Veaback
+        'unlinkedBtn2
         '
-        Me.Veaback.Caption = ""
-        Me.Veaback.Id = 75
-        Me.Veaback.Name = ""
+        Me.unlinkedBtn2.Caption = ""
+        Me.unlinkedBtn2.Id = 75
+        Me.unlinkedBtn2.Name = ""
         '
         'visitorBtn
         '
@@ -1388,180 +1388,180 @@ Partial Class Form1
         Me.ribbonImageCollection.Images.SetKeyName(42, "")
         Me.ribbonImageCollection.Images.SetKeyName(43, "")
         '
-        'Vewnbepageme1
+        'homeRibbonPage
         '
-        Me.Vewnbepageme1.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.Veabapagegpme3, Me.Veapanbbpage3, Me.Veapanbmepage1, Me.Vewnempagegpme2, Me.Veapanbbpage7})
-        Me.Vewnbepageme1.Name = ""
-        Me.Vewnbepageme1.Text = ""
+        Me.homeRibbonPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.filePageGroup, Me.basicDataPageGroup, Me.visitorsPageGroup, Me.linksPageGroup, Me.stopPageGroup})
+        Me.homeRibbonPage.Name = ""
+        Me.homeRibbonPage.Text = ""
         '
-        'Veabapagegpme3
+        'filePageGroup
         '
-        Me.Veabapagegpme3.ItemLinks.Add(Me.clickExportSelectedBtn)
-        Me.Veabapagegpme3.ItemLinks.Add(Me.siteManageloginBtn)
-        Me.Veabapagegpme3.Name = ""
-        Me.Veabapagegpme3.Text = ""
+        Me.filePageGroup.ItemLinks.Add(Me.clickExportSelectedBtn)
+        Me.filePageGroup.ItemLinks.Add(Me.siteManageloginBtn)
+        Me.filePageGroup.Name = ""
+        Me.filePageGroup.Text = ""
         '
-        'Veapanbbpage3
+        'basicDataPageGroup
         '
-        Me.Veapanbbpage3.ItemLinks.Add(Me.refreshBtn)
-        Me.Veapanbbpage3.Name = ""
-        Me.Veapanbbpage3.Text = ""
+        Me.basicDataPageGroup.ItemLinks.Add(Me.refreshBtn)
+        Me.basicDataPageGroup.Name = ""
+        Me.basicDataPageGroup.Text = ""
         '
-        'Veapanbmepage1
+        'visitorsPageGroup
         '
-        Me.Veapanbmepage1.ItemLinks.Add(Me.visitorBtn)
-        Me.Veapanbmepage1.ItemLinks.Add(Me.actionBtn)
-        Me.Veapanbmepage1.ItemLinks.Add(Me.trafficSourcesBtn)
-        Me.Veapanbmepage1.ItemLinks.Add(Me.engagementActionsBtn)
-        Me.Veapanbmepage1.ItemLinks.Add(Me.engagementTimeBtn)
-        Me.Veapanbmepage1.Name = ""
-        Me.Veapanbmepage1.Text = ""
+        Me.visitorsPageGroup.ItemLinks.Add(Me.visitorBtn)
+        Me.visitorsPageGroup.ItemLinks.Add(Me.actionBtn)
+        Me.visitorsPageGroup.ItemLinks.Add(Me.trafficSourcesBtn)
+        Me.visitorsPageGroup.ItemLinks.Add(Me.engagementActionsBtn)
+        Me.visitorsPageGroup.ItemLinks.Add(Me.engagementTimeBtn)
+        Me.visitorsPageGroup.Name = ""
+        Me.visitorsPageGroup.Text = ""
         '
-        'Vewnempagegpme2
+        'linksPageGroup
         '
-        Me.Vewnempagegpme2.ItemLinks.Add(Me.referrerBtn)
-        Me.Vewnempagegpme2.ItemLinks.Add(Me.referringDomainBtn)
-        Me.Vewnempagegpme2.ItemLinks.Add(Me.outboundLinksBtn)
-        Me.Vewnempagegpme2.Name = ""
-        Me.Vewnempagegpme2.Text = ""
+        Me.linksPageGroup.ItemLinks.Add(Me.referrerBtn)
+        Me.linksPageGroup.ItemLinks.Add(Me.referringDomainBtn)
+        Me.linksPageGroup.ItemLinks.Add(Me.outboundLinksBtn)
+        Me.linksPageGroup.Name = ""
+        Me.linksPageGroup.Text = ""
         '
-        'Veapanbbpage7
+        'stopPageGroup
         '
-        Me.Veapanbbpage7.ItemLinks.Add(Me.stopReportBtn)
-        Me.Veapanbbpage7.Name = ""
-        Me.Veapanbbpage7.Text = ""
+        Me.stopPageGroup.ItemLinks.Add(Me.stopReportBtn)
+        Me.stopPageGroup.Name = ""
+        Me.stopPageGroup.Text = ""
         '
-        'VeaViewmePage
+        'contentRibbonPage
         '
-        Me.VeaViewmePage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.Veanbgepapgme1, Me.Veanbbpanpag9, Me.Veanbbpanpag10, Me.Veanbbpanpag12})
-        Me.VeaViewmePage.Name = ""
-        Me.VeaViewmePage.Text = ""
+        Me.contentRibbonPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.twitterPageGroup, Me.searchesPageGroup, Me.contentPageGroup, Me.goalsCampaignsPageGroup})
+        Me.contentRibbonPage.Name = ""
+        Me.contentRibbonPage.Text = ""
         '
-        'Veanbgepapgme1
+        'twitterPageGroup
         '
-        Me.Veanbgepapgme1.ItemLinks.Add(Me.tweetsBtn)
-        Me.Veanbgepapgme1.Name = ""
-        Me.Veanbgepapgme1.Text = ""
+        Me.twitterPageGroup.ItemLinks.Add(Me.tweetsBtn)
+        Me.twitterPageGroup.Name = ""
+        Me.twitterPageGroup.Text = ""
         '
-        'Veanbbpanpag9
+        'searchesPageGroup
         '
-        Me.Veanbbpanpag9.ItemLinks.Add(Me.searchesBtn)
-        Me.Veanbbpanpag9.ItemLinks.Add(Me.keywordsBtn)
-        Me.Veanbbpanpag9.ItemLinks.Add(Me.searchEnginesBtn)
-        Me.Veanbbpanpag9.Name = ""
-        Me.Veanbbpanpag9.Text = ""
+        Me.searchesPageGroup.ItemLinks.Add(Me.searchesBtn)
+        Me.searchesPageGroup.ItemLinks.Add(Me.keywordsBtn)
+        Me.searchesPageGroup.ItemLinks.Add(Me.searchEnginesBtn)
+        Me.searchesPageGroup.Name = ""
+        Me.searchesPageGroup.Text = ""
         '
-        'Veanbbpanpag10
+        'contentPageGroup
         '
-        Me.Veanbbpanpag10.ItemLinks.Add(Me.pagesBtn)
-        Me.Veanbbpanpag10.ItemLinks.Add(Me.entranceBtn)
-        Me.Veanbbpanpag10.ItemLinks.Add(Me.exitBtn)
-        Me.Veanbbpanpag10.ItemLinks.Add(Me.downloadBtn)
-        Me.Veanbbpanpag10.ItemLinks.Add(Me.eventsBtn)
-        Me.Veanbbpanpag10.ItemLinks.Add(Me.videoBtn)
-        Me.Veanbbpanpag10.Name = ""
-        Me.Veanbbpanpag10.Text = ""
+        Me.contentPageGroup.ItemLinks.Add(Me.pagesBtn)
+        Me.contentPageGroup.ItemLinks.Add(Me.entranceBtn)
+        Me.contentPageGroup.ItemLinks.Add(Me.exitBtn)
+        Me.contentPageGroup.ItemLinks.Add(Me.downloadBtn)
+        Me.contentPageGroup.ItemLinks.Add(Me.eventsBtn)
+        Me.contentPageGroup.ItemLinks.Add(Me.videoBtn)
+        Me.contentPageGroup.Name = ""
+        Me.contentPageGroup.Text = ""
         '
-        'Veanbbpanpag12
+        'goalsCampaignsPageGroup
         '
-        Me.Veanbbpanpag12.ItemLinks.Add(Me.goalsBtn)
-        Me.Veanbbpanpag12.ItemLinks.Add(Me.splitTestBtn)
-        Me.Veanbbpanpag12.ItemLinks.Add(Me.campaignBtn)
-        Me.Veanbbpanpag12.Name = ""
-        Me.Veanbbpanpag12.Text = ""
+        Me.goalsCampaignsPageGroup.ItemLinks.Add(Me.goalsBtn)
+        Me.goalsCampaignsPageGroup.ItemLinks.Add(Me.splitTestBtn)
+        Me.goalsCampaignsPageGroup.ItemLinks.Add(Me.campaignBtn)
+        Me.goalsCampaignsPageGroup.Name = ""
+        Me.goalsCampaignsPageGroup.Text = ""
         '
-        'Veanbemapage11
+        'localePlatformsRibbonPage
         '
-        Me.Veanbemapage11.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.Veanbbpanpag11, Me.Veanbbpanpag14})
-        Me.Veanbemapage11.Name = ""
-        Me.Veanbemapage11.Text = ""
+        Me.localePlatformsRibbonPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.localePageGroup, Me.platformsPageGroup})
+        Me.localePlatformsRibbonPage.Name = ""
+        Me.localePlatformsRibbonPage.Text = ""
         '
-        'Veanbbpanpag11
+        'localePageGroup
         '
-        Me.Veanbbpanpag11.ItemLinks.Add(Me.countriesBtn)
-        Me.Veanbbpanpag11.ItemLinks.Add(Me.citiesBtn)
-        Me.Veanbbpanpag11.ItemLinks.Add(Me.regionsBtn)
-        Me.Veanbbpanpag11.ItemLinks.Add(Me.languageBtn)
-        Me.Veanbbpanpag11.ItemLinks.Add(Me.organizationsBtn)
-        Me.Veanbbpanpag11.ItemLinks.Add(Me.hostnamesBtn)
-        Me.Veanbbpanpag11.Name = ""
-        Me.Veanbbpanpag11.Text = ""
+        Me.localePageGroup.ItemLinks.Add(Me.countriesBtn)
+        Me.localePageGroup.ItemLinks.Add(Me.citiesBtn)
+        Me.localePageGroup.ItemLinks.Add(Me.regionsBtn)
+        Me.localePageGroup.ItemLinks.Add(Me.languageBtn)
+        Me.localePageGroup.ItemLinks.Add(Me.organizationsBtn)
+        Me.localePageGroup.ItemLinks.Add(Me.hostnamesBtn)
+        Me.localePageGroup.Name = ""
+        Me.localePageGroup.Text = ""
         '
-        'Veanbbpanpag14
+        'platformsPageGroup
         '
-        Me.Veanbbpanpag14.ItemLinks.Add(Me.webBrowserBtn)
-        Me.Veanbbpanpag14.ItemLinks.Add(Me.operatingsystemBtn)
-        Me.Veanbbpanpag14.ItemLinks.Add(Me.hardwareBtn)
-        Me.Veanbbpanpag14.ItemLinks.Add(Me.screenResolutionBtn)
-        Me.Veanbbpanpag14.Name = ""
-        Me.Veanbbpanpag14.Text = ""
+        Me.platformsPageGroup.ItemLinks.Add(Me.webBrowserBtn)
+        Me.platformsPageGroup.ItemLinks.Add(Me.operatingsystemBtn)
+        Me.platformsPageGroup.ItemLinks.Add(Me.hardwareBtn)
+        Me.platformsPageGroup.ItemLinks.Add(Me.screenResolutionBtn)
+        Me.platformsPageGroup.Name = ""
+        Me.platformsPageGroup.Text = ""
         '
-        'Veanbbpanpag15
+        'helpRibbonPage
         '
-        Me.Veanbbpanpag15.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.Veanbbpanpag16})
-        Me.Veanbbpanpag15.Name = ""
-        Me.Veanbbpanpag15.Text = ""
+        Me.helpRibbonPage.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.helpPageGroup})
+        Me.helpRibbonPage.Name = ""
+        Me.helpRibbonPage.Text = ""
         '
-        'Veanbbpanpag16
+        'helpPageGroup
         '
-        Me.Veanbbpanpag16.ItemLinks.Add(Me.iAbout)
-        Me.Veanbbpanpag16.ItemLinks.Add(Me.contact1Btn)
-        Me.Veanbbpanpag16.ItemLinks.Add(Me.upgradeBtn)
-        Me.Veanbbpanpag16.ItemLinks.Add(Me.regBtn)
-        Me.Veanbbpanpag16.Name = ""
-        Me.Veanbbpanpag16.Text = ""
+        Me.helpPageGroup.ItemLinks.Add(Me.iAbout)
+        Me.helpPageGroup.ItemLinks.Add(Me.contact1Btn)
+        Me.helpPageGroup.ItemLinks.Add(Me.upgradeBtn)
+        Me.helpPageGroup.ItemLinks.Add(Me.regBtn)
+        Me.helpPageGroup.Name = ""
+        Me.helpPageGroup.Text = ""
         '
-        'VeaStatusBar
+        'mainStatusBar
         '
-        Me.VeaStatusBar.ItemLinks.Add(Me.progressLine)
-        Me.VeaStatusBar.Location = New System.Drawing.Point(0, 506)
-        Me.VeaStatusBar.Name = ""
-        Me.VeaStatusBar.Ribbon = Me.ribbonControl1
-        Me.VeaStatusBar.Size = New System.Drawing.Size(882, 31)
+        Me.mainStatusBar.ItemLinks.Add(Me.progressLine)
+        Me.mainStatusBar.Location = New System.Drawing.Point(0, 506)
+        Me.mainStatusBar.Name = ""
+        Me.mainStatusBar.Ribbon = Me.ribbonControl1
+        Me.mainStatusBar.Size = New System.Drawing.Size(882, 31)
         '
-        'Veerldpmfe
+        'appMenuRightPane
         '
-        Me.Veerldpmfe.Appearance.BackColor = System.Drawing.Color.Transparent
-        Me.Veerldpmfe.Appearance.Options.UseBackColor = True
-        Me.Veerldpmfe.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
-        Me.Veerldpmfe.Controls.Add(Me.Vetexlbsl1)
-        Me.Veerldpmfe.Controls.Add(Me.Veroklbstl1)
-        Me.Veerldpmfe.Location = New System.Drawing.Point(111, 197)
-        Me.Veerldpmfe.Name = ""
-        Me.Veerldpmfe.Ribbon = Me.ribbonControl1
-        Me.Veerldpmfe.Size = New System.Drawing.Size(76, 70)
-        Me.Veerldpmfe.TabIndex = 6
-        Me.Veerldpmfe.Visible = False
+        Me.appMenuRightPane.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.appMenuRightPane.Appearance.Options.UseBackColor = True
+        Me.appMenuRightPane.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.appMenuRightPane.Controls.Add(Me.appMenuLabel1)
+        Me.appMenuRightPane.Controls.Add(Me.appMenuLabel2)
+        Me.appMenuRightPane.Location = New System.Drawing.Point(111, 197)
+        Me.appMenuRightPane.Name = ""
+        Me.appMenuRightPane.Ribbon = Me.ribbonControl1
+        Me.appMenuRightPane.Size = New System.Drawing.Size(76, 70)
+        Me.appMenuRightPane.TabIndex = 6
+        Me.appMenuRightPane.Visible = False
         '
-        'Vetexlbsl1
+        'appMenuLabel1
         '
-        Me.Vetexlbsl1.Location = New System.Drawing.Point(3, 57)
-        Me.Vetexlbsl1.Name = ""
-        Me.Vetexlbsl1.Size = New System.Drawing.Size(49, 13)
-        Me.Vetexlbsl1.TabIndex = 0
-        Me.Vetexlbsl1.Text = ""
+        Me.appMenuLabel1.Location = New System.Drawing.Point(3, 57)
+        Me.appMenuLabel1.Name = ""
+        Me.appMenuLabel1.Size = New System.Drawing.Size(49, 13)
+        Me.appMenuLabel1.TabIndex = 0
+        Me.appMenuLabel1.Text = ""
         '
-        'Veroklbstl1
+        'appMenuLabel2
         '
-        Me.Veroklbstl1.Location = New System.Drawing.Point(3, 3)
-        Me.Veroklbstl1.Name = ""
-        Me.Veroklbstl1.Size = New System.Drawing.Size(49, 13)
-        Me.Veroklbstl1.TabIndex = 0
-        Me.Veroklbstl1.Text = ""
+        Me.appMenuLabel2.Location = New System.Drawing.Point(3, 3)
+        Me.appMenuLabel2.Name = ""
+        Me.appMenuLabel2.Size = New System.Drawing.Size(49, 13)
+        Me.appMenuLabel2.TabIndex = 0
+        Me.appMenuLabel2.Text = ""
         '
-        'Veayeabme3
+        'organizerGroup
         '
-        Me.Veayeabme3.Caption = ""
-        Me.Veayeabme3.LargeImageIndex = 1
-        Me.Veayeabme3.Name = ""
+        Me.organizerGroup.Caption = ""
+        Me.organizerGroup.LargeImageIndex = 1
+        Me.organizerGroup.Name = ""
         '
-        'Veanbpanpag13
+        'goalsCampaignsNavPageGroup
         '
-        Me.Veanbpanpag13.ItemLinks.Add(Me.goalsNavBtn)
-        Me.Veanbpanpag13.ItemLinks.Add(Me.splitTestNavBtn)
-        Me.Veanbpanpag13.ItemLinks.Add(Me.campaignNavBtn)
-        Me.Veanbpanpag13.Name = ""
-        Me.Veanbpanpag13.Text = ""
+        Me.goalsCampaignsNavPageGroup.ItemLinks.Add(Me.goalsNavBtn)
+        Me.goalsCampaignsNavPageGroup.ItemLinks.Add(Me.splitTestNavBtn)
+        Me.goalsCampaignsNavPageGroup.ItemLinks.Add(Me.campaignNavBtn)
+        Me.goalsCampaignsNavPageGroup.Name = ""
+        Me.goalsCampaignsNavPageGroup.Text = ""
         '
         'Form1
         '
@@ -1571,54 +1571,54 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(882, 537)
         Me.Controls.Add(Me.SplitContainerControl1)
         Me.Controls.Add(Me.ribbonControl1)
-        Me.Controls.Add(Me.Veerldpmfe)
-        Me.Controls.Add(Me.Veawemainewndbmewsf1)
-        Me.Controls.Add(Me.VeaStatusBar)
+        Me.Controls.Add(Me.appMenuRightPane)
+        Me.Controls.Add(Me.appMenuBottomPane)
+        Me.Controls.Add(Me.mainStatusBar)
         Me.Icon = CType(resources.GetObject(""), System.Drawing.Icon)
         Me.Name = ""
         Me.Ribbon = Me.ribbonControl1
-        Me.StatusBar = Me.VeaStatusBar
+        Me.StatusBar = Me.mainStatusBar
         Me.Text = ""
         CType(Me.SplitContainerControl1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SplitContainerControl1.ResumeLayout(False)
-        CType(Me.Veanbveabme1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.Veanbveabme1.ResumeLayout(False)
-        Me.veagtcame1.ResumeLayout(False)
-        Me.veagtcame2.ResumeLayout(False)
+        CType(Me.mainNavBar, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.mainNavBar.ResumeLayout(False)
+        Me.timeSpanContainer.ResumeLayout(False)
+        Me.sitesContainer.ResumeLayout(False)
         Me.basic_panel.ResumeLayout(False)
         Me.basic_panel.PerformLayout()
-        Me.Veng.ResumeLayout(False)
-        Me.Vedatapanme1.ResumeLayout(False)
-        Me.Vedatapanme1.PerformLayout()
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.Vesensesppannse2.ResumeLayout(False)
-        Me.Vesensesppannse2.PerformLayout()
-        CType(Me.Vealineebppanne4, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.Velevepanme1.ResumeLayout(False)
-        Me.Velevepanme1.PerformLayout()
-        CType(Me.Velevepictme1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.Vewgtpanme2.ResumeLayout(False)
-        Me.Vewgtpanme2.PerformLayout()
-        CType(Me.Vewgtpictme2, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.Verdmsfd.ResumeLayout(False)
-        Me.Verdmsfd.PerformLayout()
-        CType(Me.Vebecewmabme1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.Velevepanme2.ResumeLayout(False)
-        Me.Velevepanme2.PerformLayout()
-        CType(Me.Veeldlabmee3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.basicDataGroupBox.ResumeLayout(False)
+        Me.bounce_row.ResumeLayout(False)
+        Me.bounce_row.PerformLayout()
+        CType(Me.bounce_icon, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.visits_row.ResumeLayout(False)
+        Me.visits_row.PerformLayout()
+        CType(Me.visits_icon, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.avgtmperv_row.ResumeLayout(False)
+        Me.avgtmperv_row.PerformLayout()
+        CType(Me.avgtmperv_icon, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.totalTime_row.ResumeLayout(False)
+        Me.totalTime_row.PerformLayout()
+        CType(Me.totalTime_icon, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.actions_row.ResumeLayout(False)
+        Me.actions_row.PerformLayout()
+        CType(Me.actions_icon, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.aplv_row.ResumeLayout(False)
+        Me.aplv_row.PerformLayout()
+        CType(Me.aplv_icon, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.rsView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.viewList, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.vengmewbsf1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Veawemainewndbmewsf1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.Veawemainewndbmewsf1.ResumeLayout(False)
-        CType(Me.Vette2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.appMenu, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.appMenuBottomPane, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.appMenuBottomPane.ResumeLayout(False)
+        CType(Me.appMenuButtonEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ribbonControl1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ibmnebme1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ribbonSmallImageCollection, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RepositoryItemProgressBar1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ribbonImageCollection, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Veerldpmfe, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.Veerldpmfe.ResumeLayout(False)
-        Me.Veerldpmfe.PerformLayout()
+        CType(Me.appMenuRightPane, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.appMenuRightPane.ResumeLayout(False)
+        Me.appMenuRightPane.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub
@@ -1626,73 +1626,73 @@ Partial Class Form1
 
     Private components As System.ComponentModel.IContainer
     Friend WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
-    Friend WithEvents Veanbveabme1 As DevExpress.XtraNavBar.NavBarControl
-    Friend WithEvents Veayeabme1 As DevExpress.XtraNavBar.NavBarGroup
-    Friend WithEvents veagtcame1 As DevExpress.XtraNavBar.NavBarGroupControlContainer
+    Friend WithEvents mainNavBar As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents timeSpanGroup As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents timeSpanContainer As DevExpress.XtraNavBar.NavBarGroupControlContainer
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
-    Friend WithEvents Veayomeabme1 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents Veatitlbeabme1 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents Veabyneabme1 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents Veavienbsme1 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents Veaplanme2 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents Veayouget1 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents Veadwnlmep As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents Veaworkme1 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents Veastrtme1 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents veagtcame2 As DevExpress.XtraNavBar.NavBarGroupControlContainer
-    Friend WithEvents Veagyesghgse As DevExpress.XtraNavBar.NavBarGroup
-    Friend WithEvents Veaprexplitr As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents Veaaboutpl As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents Veasrarehou1 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents Vecallsrtme2 As System.Windows.Forms.Label
-    Friend WithEvents Veng As System.Windows.Forms.GroupBox
-    Friend WithEvents Vedatapanme1 As System.Windows.Forms.Panel
-    Friend WithEvents Vedatelabme1 As System.Windows.Forms.Label
-    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    Friend WithEvents Vesensesppannse2 As System.Windows.Forms.Panel
-    Friend WithEvents Vealineebppanne4 As System.Windows.Forms.PictureBox
-    Friend WithEvents Vealbelabmve1 As System.Windows.Forms.Label
-    Friend WithEvents Velevepanme1 As System.Windows.Forms.Panel
-    Friend WithEvents Velevepictme1 As System.Windows.Forms.PictureBox
-    Friend WithEvents Veldlabmee2 As System.Windows.Forms.Label
-    Friend WithEvents Vewgtpanme2 As System.Windows.Forms.Panel
-    Friend WithEvents Vewgtlabme2 As System.Windows.Forms.Label
-    Friend WithEvents Vewgtpictme2 As System.Windows.Forms.PictureBox
-    Friend WithEvents Verdmsfd As System.Windows.Forms.Panel
-    Friend WithEvents Vealgelabme1 As System.Windows.Forms.Label
-    Friend WithEvents Vebecewmabme1 As System.Windows.Forms.PictureBox
-    Friend WithEvents Velevepanme2 As System.Windows.Forms.Panel
-    Friend WithEvents Vebecewmabme2 As System.Windows.Forms.Label
-    Friend WithEvents Veeldlabmee3 As System.Windows.Forms.PictureBox
-    Friend WithEvents vengmewbsf1 As DevExpress.XtraBars.Ribbon.ApplicationMenu
-    Friend WithEvents Veawemainewndbmewsf1 As DevExpress.XtraBars.PopupControlContainer
-    Friend WithEvents Vette2 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents todayItem As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents yesterdayItem As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents twoDaysAgoItem As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents last7daysItem As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents last14daysItem As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents last28daysItem As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents last60daysItem As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents last90daysItem As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents last180daysItem As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents sitesContainer As DevExpress.XtraNavBar.NavBarGroupControlContainer
+    Friend WithEvents sitesGroup As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents demoItem As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents calendarItem As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents tasksItem As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents visitNow_label As System.Windows.Forms.Label
+    Friend WithEvents basicDataGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents bounce_row As System.Windows.Forms.Panel
+    Friend WithEvents bounce_label As System.Windows.Forms.Label
+    Friend WithEvents bounce_icon As System.Windows.Forms.PictureBox
+    Friend WithEvents visits_row As System.Windows.Forms.Panel
+    Friend WithEvents visits_icon As System.Windows.Forms.PictureBox
+    Friend WithEvents visits_label As System.Windows.Forms.Label
+    Friend WithEvents avgtmperv_row As System.Windows.Forms.Panel
+    Friend WithEvents avgtmperv_icon As System.Windows.Forms.PictureBox
+    Friend WithEvents avgtmperv_label As System.Windows.Forms.Label
+    Friend WithEvents totalTime_row As System.Windows.Forms.Panel
+    Friend WithEvents totalTime_label As System.Windows.Forms.Label
+    Friend WithEvents totalTime_icon As System.Windows.Forms.PictureBox
+    Friend WithEvents actions_row As System.Windows.Forms.Panel
+    Friend WithEvents actions_label As System.Windows.Forms.Label
+    Friend WithEvents actions_icon As System.Windows.Forms.PictureBox
+    Friend WithEvents aplv_row As System.Windows.Forms.Panel
+    Friend WithEvents aplv_label As System.Windows.Forms.Label
+    Friend WithEvents aplv_icon As System.Windows.Forms.PictureBox
+    Friend WithEvents appMenu As DevExpress.XtraBars.Ribbon.ApplicationMenu
+    Friend WithEvents appMenuBottomPane As DevExpress.XtraBars.PopupControlContainer
+    Friend WithEvents appMenuButtonEdit As DevExpress.XtraEditors.ButtonEdit
     Friend WithEvents ribbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
-    Friend WithEvents ibmnebme1 As DevExpress.Utils.ImageCollection
+    Friend WithEvents ribbonSmallImageCollection As DevExpress.Utils.ImageCollection
     Friend WithEvents clickaboutBtn As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents iAbout As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Veacanvesbf1 As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents Veacanve2 As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents Veacrubeibme As DevExpress.XtraBars.BarButtonGroup
-    Friend WithEvents Veacallelnewtbfmf As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Veassameme3 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Veaasdveme1 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Veaesconvene As DevExpress.XtraBars.BarButtonGroup
-    Friend WithEvents Veacksriprintme1 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Veaprivew As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Veavbewnvewebtn As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Vabemrwebme1 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Veabptexebeampn As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Vepacybnsebef As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Veapasebne1 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Veacmebewe1 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Veapasew As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Veagrpvew3 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Vedvewmfedtn As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Veapapwe As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Vefprdfew As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Veasaveme1 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Veaback As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents statusStaticItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents infoStaticItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents fontStyleButtonGroup As DevExpress.XtraBars.BarButtonGroup
+    Friend WithEvents boldFontStyleItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents italicFontStyleItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents underlinedFontStyleItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents textAlignButtonGroup As DevExpress.XtraBars.BarButtonGroup
+    Friend WithEvents leftTextAlignItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents centerTextAlignItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rightTextAlignItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents unlinkedPagesBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents unlinkedEntranceBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents unlinkedExitBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents unlinkedDownloadsBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents unlinkedEventsBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents unlinkedVideoBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents unlinkedLinksBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents unlinkedReferringDomainsBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents unlinkedOutboundLinksBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents unlinkedSearchesBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents unlinkedBtn1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents unlinkedBtn2 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents visitorBtn As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents actionBtn As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents trafficSourcesBtn As DevExpress.XtraBars.BarButtonItem
@@ -1722,26 +1722,26 @@ Partial Class Form1
     Friend WithEvents siteManageloginBtn As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents regBtn As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ribbonImageCollection As DevExpress.Utils.ImageCollection
-    Friend WithEvents Vewnbepageme1 As DevExpress.XtraBars.Ribbon.RibbonPage
-    Friend WithEvents Veabapagegpme3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents Veapanbbpage3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents Veapanbmepage1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents Vewnempagegpme2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents Veapanbbpage7 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents VeaViewmePage As DevExpress.XtraBars.Ribbon.RibbonPage
-    Friend WithEvents Veanbgepapgme1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents Veanbbpanpag9 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents Veanbbpanpag10 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents Veanbbpanpag12 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents Veanbemapage11 As DevExpress.XtraBars.Ribbon.RibbonPage
-    Friend WithEvents Veanbbpanpag11 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents Veanbbpanpag14 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents Veanbbpanpag15 As DevExpress.XtraBars.Ribbon.RibbonPage
-    Friend WithEvents Veanbbpanpag16 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents VeaStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
-    Friend WithEvents Veerldpmfe As DevExpress.XtraBars.PopupControlContainer
-    Friend WithEvents Vetexlbsl1 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents Veroklbstl1 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents Veayeabme3 As DevExpress.XtraNavBar.NavBarGroup
-    Friend WithEvents Veanbpanpag13 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents homeRibbonPage As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents filePageGroup As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents basicDataPageGroup As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents visitorsPageGroup As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents linksPageGroup As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents stopPageGroup As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents contentRibbonPage As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents twitterPageGroup As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents searchesPageGroup As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents contentPageGroup As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents goalsCampaignsPageGroup As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents localePlatformsRibbonPage As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents localePageGroup As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents platformsPageGroup As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents helpRibbonPage As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents helpPageGroup As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents mainStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents appMenuRightPane As DevExpress.XtraBars.PopupControlContainer
+    Friend WithEvents appMenuLabel1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents appMenuLabel2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents organizerGroup As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents goalsCampaignsNavPageGroup As DevExpress.XtraBars.Ribbon.RibbonPageGroup
 End Class
