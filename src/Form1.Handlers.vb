@@ -8,22 +8,7 @@ Partial Public Class Form1
 
     Public gotAccData As Boolean = False
     Public WithEvents func As New functions
-    Private ej As Boolean = True
 
-    Private ᰅ As DevExpress.XtraGrid.GridControl
-    Private ᰆ As DevExpress.XtraGrid.Views.Grid.GridView
-    Private ᰉ As DevExpress.XtraBars.BarButtonItem
-    Private ᰖ As DevExpress.XtraBars.RibbonGalleryBarItem
-    Friend WithEvents ᱍ As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ᱎ As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ᱏ As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ᱛ As System.Windows.Forms.ComboBox
-    Friend WithEvents ᱝ As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ᱟ As System.Windows.Forms.Panel
-    Friend WithEvents ᱯ As DevExpress.XtraBars.BarEditItem
-    Friend WithEvents ᲀ As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ᲁ As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ᲂ As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents startBtn As DevExpress.XtraEditors.SimpleButton
 
     Public Sub New()
