@@ -74,163 +74,131 @@ Public Class functions
     Public Sub getAllData()
         Try
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getBasicData()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getVisitorList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getActionList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getTrafficSourceList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getEngagementActionsList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getEngagementTimesList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getReferrersList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getReferingDomainsList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getOutbondLinksList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getTweetsList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getSearchesList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getKeywordsList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getSearchesEngineList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getPagesList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getEntranceList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getExitPagesList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getDownloadsList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getEventsList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getVideoList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getGoalsList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getSplitTestsList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getCampaignsList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getCountriesList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getCitiesList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getRegionsList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getLanguagesList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getOrganizationsList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getHostnamesList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getWebBrowsersList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getOperatingSystemsList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getHardwareList()
             If Form1.stopAllFlag Then
-                Dim e As New System.Exception("")
-                Throw e
+                Throw New System.Exception("")
             End If
             getScreenResolutionsList()
         Catch ex As System.Exception
