@@ -41,7 +41,7 @@ Partial Public Class Form1
     Sub disableAllBtn()
 
 
-        GoalsBtn.Enabled = False
+        goalsBtn.Enabled = False
 
         actionBtn.Enabled = False
         engagementActionsBtn.Enabled = False
@@ -57,10 +57,10 @@ Partial Public Class Form1
         trafficSourcesBtn.Enabled = False
 
         refreshBtn.Enabled = False
-        screenresolutionBtn.Enabled = False
+        screenResolutionBtn.Enabled = False
         operatingsystemBtn.Enabled = False
         webBrowserBtn.Enabled = False
-        Hostnamesbtn.Enabled = False
+        hostnamesBtn.Enabled = False
         organizationsBtn.Enabled = False
         languageBtn.Enabled = False
         regionsBtn.Enabled = False
@@ -85,7 +85,7 @@ Partial Public Class Form1
         basic_panel.Hide()
 
 
-        GoalsBtn.Down = False
+        goalsBtn.Down = False
 
         actionBtn.Down = False
         engagementActionsBtn.Down = False
@@ -101,10 +101,10 @@ Partial Public Class Form1
         trafficSourcesBtn.Down = False
 
         refreshBtn.Down = False
-        screenresolutionBtn.Down = False
+        screenResolutionBtn.Down = False
         operatingsystemBtn.Down = False
         webBrowserBtn.Down = False
-        Hostnamesbtn.Down = False
+        hostnamesBtn.Down = False
         organizationsBtn.Down = False
         languageBtn.Down = False
         regionsBtn.Down = False
@@ -134,7 +134,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub BarButtonItem1_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles stopReportBtn.ItemClick
+    Private Sub stopReportBtn_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles stopReportBtn.ItemClick
         stopReportBtn.Enabled = False
         stopAllFlag = True
     End Sub

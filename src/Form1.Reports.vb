@@ -25,7 +25,7 @@ Partial Public Class Form1
     Friend WithEvents campaignBtn As DevExpress.XtraBars.BarButtonItem
 
 #Region "Pages"
-    Private Sub PagesEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles pagesBtn.ItemClick
+    Private Sub PagesEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles pagesBtn.ItemClick
         resetAllBtn()
         pagesBtn.Down = True
         rsView.DataSource = Nothing
@@ -49,7 +49,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Entrance Pages"
-    Private Sub EntrancePagesEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles entranceBtn.ItemClick
+    Private Sub EntrancePagesEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles entranceBtn.ItemClick
         resetAllBtn()
         entranceBtn.Down = True
         rsView.DataSource = Nothing
@@ -73,7 +73,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Exit Pages"
-    Private Sub ExitPagesEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles exitBtn.ItemClick
+    Private Sub ExitPagesEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles exitBtn.ItemClick
         resetAllBtn()
         exitBtn.Down = True
         rsView.DataSource = Nothing
@@ -96,7 +96,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Downloads"
-    Private Sub DownloadsEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles downloadBtn.ItemClick
+    Private Sub DownloadsEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles downloadBtn.ItemClick
         resetAllBtn()
         downloadBtn.Down = True
         rsView.DataSource = Nothing
@@ -121,7 +121,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Events"
-    Private Sub EventsEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles eventsBtn.ItemClick
+    Private Sub EventsEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles eventsBtn.ItemClick
         resetAllBtn()
         eventsBtn.Down = True
         rsView.DataSource = Nothing
@@ -145,7 +145,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Videos"
-    Private Sub VideoEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles videoBtn.ItemClick
+    Private Sub VideoEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles videoBtn.ItemClick
         resetAllBtn()
         videoBtn.Down = True
         rsView.DataSource = Nothing
@@ -168,7 +168,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Goals"
-    Private Sub GoalsEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles goalsNavBtn.ItemClick, goalsBtn.ItemClick
+    Private Sub GoalsEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles goalsNavBtn.ItemClick, goalsBtn.ItemClick
         resetAllBtn()
         goalsBtn.Down = True
         rsView.DataSource = Nothing
@@ -191,7 +191,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Split Tests"
-    Private Sub splitTestEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles splitTestNavBtn.ItemClick, splitTestBtn.ItemClick
+    Private Sub splitTestEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles splitTestNavBtn.ItemClick, splitTestBtn.ItemClick
         resetAllBtn()
         splitTestBtn.Down = True
         rsView.DataSource = Nothing
@@ -214,7 +214,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Campaigns"
-    Private Sub CampaignEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles campaignNavBtn.ItemClick, campaignBtn.ItemClick
+    Private Sub CampaignEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles campaignNavBtn.ItemClick, campaignBtn.ItemClick
         resetAllBtn()
         campaignBtn.Down = True
         rsView.DataSource = Nothing
@@ -237,7 +237,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Searches"
-    Private Sub SearchesEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles searchesBtn.ItemClick
+    Private Sub SearchesEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles searchesBtn.ItemClick
         resetAllBtn()
         searchesBtn.Down = True
         rsView.DataSource = Nothing
@@ -260,7 +260,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Keywords"
-    Private Sub KeywordsEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles keywordsBtn.ItemClick
+    Private Sub KeywordsEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles keywordsBtn.ItemClick
         resetAllBtn()
         keywordsBtn.Down = True
         rsView.DataSource = Nothing
@@ -284,7 +284,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Search Engines"
-    Private Sub SearchEnginesEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles searchEnginesBtn.ItemClick
+    Private Sub SearchEnginesEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles searchEnginesBtn.ItemClick
         resetAllBtn()
         searchEnginesBtn.Down = True
         rsView.DataSource = Nothing
@@ -307,7 +307,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Tweets"
-    Private Sub TweetsEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles tweetsBtn.ItemClick
+    Private Sub TweetsEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles tweetsBtn.ItemClick
         resetAllBtn()
         tweetsBtn.Down = True
         rsView.DataSource = Nothing
@@ -330,7 +330,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Countries"
-    Private Sub CountriesEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles countriesBtn.ItemClick
+    Private Sub CountriesEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles countriesBtn.ItemClick
         resetAllBtn()
         countriesBtn.Down = True
         rsView.DataSource = Nothing
@@ -353,7 +353,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Cities"
-    Private Sub CitiesEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles citiesBtn.ItemClick
+    Private Sub CitiesEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles citiesBtn.ItemClick
         resetAllBtn()
         citiesBtn.Down = True
         rsView.DataSource = Nothing
@@ -376,7 +376,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Regions"
-    Private Sub RegionsEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles regionsBtn.ItemClick
+    Private Sub RegionsEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles regionsBtn.ItemClick
         resetAllBtn()
         regionsBtn.Down = True
         rsView.DataSource = Nothing
@@ -399,7 +399,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Languages"
-    Private Sub LanguageEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles languageBtn.ItemClick
+    Private Sub LanguageEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles languageBtn.ItemClick
         resetAllBtn()
         languageBtn.Down = True
         rsView.DataSource = Nothing
@@ -422,7 +422,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Organizations"
-    Private Sub OrganizationsEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles organizationsBtn.ItemClick
+    Private Sub OrganizationsEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles organizationsBtn.ItemClick
         resetAllBtn()
         organizationsBtn.Down = True
         rsView.DataSource = Nothing
@@ -431,10 +431,10 @@ Partial Public Class Form1
         viewList.Columns(2).Caption = "visits"
     End Sub
 
-    Public Sub organizatiobBtnProcess()
+    Public Sub organizationsBtnProcess()
         If rsView.InvokeRequired Then
             Dim d As New SetTextCallback(
-        AddressOf organizatiobBtnProcess)
+        AddressOf organizationsBtnProcess)
             Me.Invoke(d, New Object() {Me.Text})
         Else
             rsView.DataSource = Nothing
@@ -445,7 +445,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Hostnames"
-    Private Sub HostnamesEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles hostnamesBtn.ItemClick
+    Private Sub HostnamesEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles hostnamesBtn.ItemClick
         resetAllBtn()
         hostnamesBtn.Down = True
         rsView.DataSource = Nothing
@@ -454,10 +454,10 @@ Partial Public Class Form1
         viewList.Columns(2).Caption = "Visits"
     End Sub
 
-    Public Sub HostnamesBtnProcess()
+    Public Sub hostnamesBtnProcess()
         If rsView.InvokeRequired Then
             Dim d As New SetTextCallback(
-        AddressOf HostnamesBtnProcess)
+        AddressOf hostnamesBtnProcess)
             Me.Invoke(d, New Object() {Me.Text})
         Else
             rsView.DataSource = Nothing
@@ -468,7 +468,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Web Browser"
-    Private Sub WebBrowserEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles webBrowserBtn.ItemClick
+    Private Sub WebBrowserEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles webBrowserBtn.ItemClick
         resetAllBtn()
         webBrowserBtn.Down = True
         rsView.DataSource = Nothing
@@ -491,7 +491,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Operating Systems"
-    Private Sub operatingsystemEvent2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles operatingsystemBtn.ItemClick
+    Private Sub operatingsystemEvent(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles operatingsystemBtn.ItemClick
         resetAllBtn()
         operatingsystemBtn.Down = True
         rsView.DataSource = Nothing

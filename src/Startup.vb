@@ -1,16 +1,16 @@
 Imports System.Web.Script.Serialization
 Public Class Startup
-    Dim crt As New functions
-    Dim excl As Boolean = True
-    Dim times As Boolean = True
+    Dim func As New functions
+    Dim ignoreSiteChange As Boolean = True
+    Dim ignoreTimeChange As Boolean = True
 
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
         Try
-            If Not excl Then
+            If Not ignoreSiteChange Then
                 clicky.selSite = ComboBox1.SelectedIndex
                 Form1.sitesCb.SelectedIndex = ComboBox1.SelectedIndex
             End If
-            excl = False
+            ignoreSiteChange = False
         Catch ex As Exception
         End Try
 
@@ -18,11 +18,11 @@ Public Class Startup
 
     Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
         Try
-            If Not times Then
+            If Not ignoreTimeChange Then
                 clicky.seltime = ComboBox2.SelectedIndex
                 Form1.ComboBox1.SelectedIndex = ComboBox2.SelectedIndex
             End If
-            times = False
+            ignoreTimeChange = False
         Catch ex As Exception
 
         End Try
@@ -33,10 +33,10 @@ Public Class Startup
         End
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub Startup_Load(sender As Object, e As EventArgs) Handles Me.Load
 
 
-        While Not crt.CheckForInternetConnection()
+        While Not func.CheckForInternetConnection()
             Dim result As DialogResult = MessageBox.Show("Unable to reach server. Please check your internet connection", "Internet Connection", MessageBoxButtons.RetryCancel)
             If result = DialogResult.Cancel Then
                 End
@@ -68,11 +68,11 @@ Public Class Startup
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles BuyNow1.Click
+    Private Sub BuyNow1_Click(sender As Object, e As EventArgs) Handles BuyNow1.Click
         Process.Start("http://www.shop.example/buy")
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles StartBtn.Click
+    Private Sub StartBtn_Click(sender As Object, e As EventArgs) Handles StartBtn.Click
         Form1.startProcessFirst()
         Me.Close()
 
